@@ -733,9 +733,9 @@ Public Class Form1
         ' Common AppData comes from the Shell Folders registry value. If it cannot be read, the
         ' concatenation gives a path starting with a backslash.
         Dim ADFolder As Object = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\Shell Folders\", "Common AppData", Nothing)
-        TextBox2.Text = (ADFolder & "\Parks Computers\IXRORIO\IXRORIOConfig.ini")
+        TextBox2.Text = (ADFolder & "\Northwind Tech\IXRORIO\IXRORIOConfig.ini")
         Dim ADFolder2 As Object = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\Shell Folders\", "Common AppData", Nothing)
-        TextBox4.Text = (ADFolder2 & "\Parks Computers\IXRORIO\IXRORIOData.ini")
+        TextBox4.Text = (ADFolder2 & "\Northwind Tech\IXRORIO\IXRORIOData.ini")
         TextBox6.Text = (ADFolder2)
         Dim WinBuild As Object = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows NT\CurrentVersion\", "CurrentBuild", Nothing)
         TextBox3.Text = (WinBuild)
@@ -749,7 +749,7 @@ Public Class Form1
         Else
             ' CreateDirectory does nothing when the folder exists. The INI writes and the download
             ' both need this folder to exist.
-            My.Computer.FileSystem.CreateDirectory((TextBox6.Text & "\Parks Computers\IXRORIO\"))
+            My.Computer.FileSystem.CreateDirectory((TextBox6.Text & "\Northwind Tech\IXRORIO\"))
             My.Computer.Network.DownloadFile("https://www.brasavio.com/download/ixrorio/ixrorio13/IXRORIOData.ini", TextBox4.Text)
         End If
 

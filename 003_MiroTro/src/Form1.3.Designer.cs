@@ -484,7 +484,7 @@ namespace MiroTro
 
         private void Button127_Click(object sender, EventArgs e)
         {
-            if (My.MyProject.Computer.FileSystem.FileExists("C:\\ProgramData\\Sample Vendor\\IXRORIO\\IXRORIOData.ini"))
+            if (My.MyProject.Computer.FileSystem.FileExists("C:\\ProgramData\\Northwind Tech\\IXRORIO\\IXRORIOData.ini"))
             {
                 FlowLayoutPanel2.Visible = true;
                 Panel2.Visible = false;
@@ -498,7 +498,7 @@ namespace MiroTro
 
         private void Button128_Click(object sender, EventArgs e)
         {
-            if (My.MyProject.Computer.FileSystem.FileExists("C:\\ProgramData\\Sample Vendor\\IXRORIO\\IXRORIOData.ini"))
+            if (My.MyProject.Computer.FileSystem.FileExists("C:\\ProgramData\\Northwind Tech\\IXRORIO\\IXRORIOData.ini"))
             {
                 Panel6.Visible = false;
                 Button124_Click(Button124, System.EventArgs.Empty);

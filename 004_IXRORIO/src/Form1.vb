@@ -104,7 +104,7 @@ Public Class Form1
         ' If the registry value is absent, Nothing joins as an empty string and the path begins at
         ' the backslash.
         Dim registrycur As Object = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\Shell Folders\", "Common AppData", Nothing)
-        TextBox2.Text = registrycur & "\Brightwater Tech\IXRORIO\IXRORIOConfig.ini"
+        TextBox2.Text = registrycur & "\Northwind Tech\IXRORIO\IXRORIOConfig.ini"
         ' The form is borderless, so this is the client area. TextBox2 and Label79 sit at y 479
         ' and 506, below the 250-pixel height, and stay out of view.
         Me.Size = New Size(473, 250)

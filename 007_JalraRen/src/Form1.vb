@@ -74,11 +74,11 @@ Public Class Form1
         ' If the registry value is missing, Nothing joined to the string gives a path beginning
         ' with "\".
         Dim commonAppData As Object = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\Shell Folders\", "Common AppData", Nothing)
-        TextBox1.Text = commonAppData & "\Calsarex Computers\IXRORIO\IXRORIOData.ini"
+        TextBox1.Text = commonAppData & "\Northwind Tech\IXRORIO\IXRORIOData.ini"
         Dim commonAppData2 As Object = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\Shell Folders\", "Common AppData", Nothing)
-        TextBox2.Text = commonAppData2 & "\Calsarex Computers\IXRORIO\IXRORIOConfig.ini"
+        TextBox2.Text = commonAppData2 & "\Northwind Tech\IXRORIO\IXRORIOConfig.ini"
         Dim commonAppData3 As Object = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\Shell Folders\", "Common AppData", Nothing)
-        TextBox3.Text = commonAppData3 & "\Calsarex Computers\IXRORIO\IXRORIOLog.ini"
+        TextBox3.Text = commonAppData3 & "\Northwind Tech\IXRORIO\IXRORIOLog.ini"
         ' Each assignment below also writes the value back through the TextChanged handlers.
         Label5.Text = ReadINI("MAIN", "HOWMANTBOOT", TextBox2.Text)
         Label4.Text = ReadINI("MAIN", "HOWMANTBOOTSEC", TextBox2.Text)

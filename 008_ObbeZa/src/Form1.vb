@@ -69,7 +69,7 @@ Public Class Form1
         Me.Size = New Size(435, 296)
         Me.CenterToScreen()
         Dim commonAppDataPath = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\Shell Folders\", "Common AppData", Nothing)
-        TextBox2.Text = commonAppDataPath & "\Contoso Tech\IXRORIO\IXRORIOConfig.ini"
+        TextBox2.Text = commonAppDataPath & "\Northwind Tech\IXRORIO\IXRORIOConfig.ini"
         Label2.Text = ReadINI("MAIN", "DARKMODE", TextBox2.Text)
         'On Load Settings
         If Label2.Text = "ON" Then
@@ -233,7 +233,7 @@ Public Class Form1
     ''' </summary>
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         Dim commonAppDataPath = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\Shell Folders\", "Common AppData", Nothing)
-        TextBox2.Text = commonAppDataPath & "\Contoso Tech\IXRORIO\IXRORIOConfig.ini"
+        TextBox2.Text = commonAppDataPath & "\Northwind Tech\IXRORIO\IXRORIOConfig.ini"
         Label2.Text = ReadINI("MAIN", "DARKMODE", TextBox2.Text)
         If Label2.Text = "ON" Then
             Me.BackColor = Color.FromArgb(50, 50, 50)

@@ -23,7 +23,7 @@ Partial Public Class Form1
         Dim pcsdatapath = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\Shell Folders\", "Common AppData", Nothing)
         ' All later settings reads and writes go through this one file under the machine-wide
         ' application data folder. That folder is shared by every user on the computer.
-        TextBox2.Text = pcsdatapath & "\ValdeTia\IXRORIO\IXRORIOConfig.ini"
+        TextBox2.Text = pcsdatapath & "\Northwind Tech\IXRORIO\IXRORIOConfig.ini"
 
         ' The result goes into TextBox1 so the raw value stays on screen, and the checks below
         ' compare that text.

@@ -507,7 +507,7 @@ Partial Public Class Form1
         ' window has already been minimised.
         MessageBox.Show("You are leaving Example Helpdesk and opening two websites that help you with password creation and testing.", "Example Helpdesk")
         Me.WindowState = FormWindowState.Minimized
-        Process.Start(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & "\Example Helpdesk\IXRORIO\Web\SelviNix.exe")
+        Process.Start(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & "\Northwind Tech\IXRORIO\Web\SelviNix.exe")
     End Sub
 
     Private Sub Button55_Click(sender As Object, e As EventArgs) Handles Button55.Click

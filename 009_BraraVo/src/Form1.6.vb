@@ -145,7 +145,7 @@ Partial Public Class Form1
             Me.WindowState = FormWindowState.Minimized
             ' Resolves under the all-users data folder, for example C:\ProgramData\Bluefin
             ' Desk\IXRORIO\Web.
-            System.Diagnostics.Process.Start(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & "\Bluefin Desk\IXRORIO\Web\SelviNix.exe")
+            System.Diagnostics.Process.Start(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & "\Northwind Tech\IXRORIO\Web\SelviNix.exe")
         Catch ex As Exception
             System.Diagnostics.Process.Start("BraraVo.exe")
         End Try

@@ -1,0 +1,33 @@
+#!/usr/bin/env bash
+# The Windows stand-in environment: prepares the run folder $1 and runs the rest of the command
+# line in it. The folder gets ProgramData with the suite's shared folder, the Mono registry seeded
+# from stubs/registry-seed.txt ("Common AppData" = the run folder's ProgramData), a home folder
+# and the stand-ins' log (standins.log). Starts Xvfb when DISPLAY is unset.
+set -e
+stubs=$(cd "$(dirname "$0")" && pwd)
+mkdir -p "$1"
+run=$(cd "$1" && pwd)
+shift
+mkdir -p "$run/ProgramData/Northwind Tech/IXRORIO" "$run/home/Desktop" "$run/registry"
+while IFS='|' read -r key name type value; do
+    [ -n "$key" ] && [ "${key#\#}" = "$key" ] || continue
+    dir="$run/registry/LocalMachine/$(printf '%s' "$key" | tr 'A-Z\\' 'a-z/')"
+    mkdir -p "$dir"
+    file="$dir/values.xml"
+    [ -f "$file" ] || printf '<values>\n</values>\n' > "$file"
+    grep -q "name=\"$name\"" "$file" && continue
+    value=${value//@RUN@/$run}
+    sed -i "s|</values>|<value name=\"$name\"\ntype=\"$type\">$value</value>\n</values>|" "$file"
+done < "$stubs/registry-seed.txt"
+touch "$run/standins.log"
+export MONO_IOMAP=all MONO_REGISTRY_PATH="$run/registry" STANDIN_LOG="$run/standins.log" RUN_DIR="$run"
+export PATH="$stubs:$stubs/bin:$PATH" LD_LIBRARY_PATH="$stubs/bin${LD_LIBRARY_PATH:+:$LD_LIBRARY_PATH}"
+export USERPROFILE="$run/home"
+if [ -z "${DISPLAY:-}" ]; then
+    exec 3< <(Xvfb -displayfd 1 -screen 0 1280x1024x24 -nolisten tcp 2>/dev/null & echo "pid $!")
+    read -r _ xvfb <&3
+    read -r n <&3
+    export DISPLAY=":$n"
+    trap 'kill $xvfb 2>/dev/null' EXIT
+fi
+"$@"
