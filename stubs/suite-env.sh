@@ -1,8 +1,9 @@
 #!/usr/bin/env bash
 # The Windows stand-in environment: prepares the run folder $1 and runs the rest of the command
 # line in it. The folder gets ProgramData with the suite's shared folder, the Mono registry seeded
-# from stubs/registry-seed.txt ("Common AppData" = the run folder's ProgramData), a home folder
-# and the stand-ins' log (standins.log). Starts Xvfb when DISPLAY is unset.
+# from stubs/registry-seed.txt ("Common AppData" = the run folder's ProgramData), a home folder,
+# the stand-ins' log (standins.log) and path/, where the URIs of stubs/uris.txt and the names of
+# stubs/windows-programs.txt are linked to their stand-ins. Starts Xvfb when DISPLAY is unset.
 set -e
 stubs=$(cd "$(dirname "$0")" && pwd)
 mkdir -p "$1"
@@ -20,8 +21,15 @@ while IFS='|' read -r key name type value; do
     sed -i "s|</values>|<value name=\"$name\"\ntype=\"$type\">$value</value>\n</values>|" "$file"
 done < "$stubs/registry-seed.txt"
 touch "$run/standins.log"
+link() { # $1 list, $2 stand-in: each name of the list becomes a link to it in $run/path (on PATH)
+    grep -v '^#' "$stubs/$1" | while read -r name; do
+        [ -n "$name" ] && mkdir -p "$(dirname "$run/path/$name")" && ln -sf "$stubs/$2" "$run/path/$name"
+    done
+}
+link uris.txt shell-open
+link windows-programs.txt windows-program
 export MONO_IOMAP=all MONO_REGISTRY_PATH="$run/registry" STANDIN_LOG="$run/standins.log" RUN_DIR="$run"
-export PATH="$stubs:$stubs/bin:$PATH" LD_LIBRARY_PATH="$stubs/bin${LD_LIBRARY_PATH:+:$LD_LIBRARY_PATH}"
+export PATH="$stubs:$stubs/bin:$PATH:$run/path" LD_LIBRARY_PATH="$stubs/bin${LD_LIBRARY_PATH:+:$LD_LIBRARY_PATH}"
 export USERPROFILE="$run/home"
 if [ -z "${DISPLAY:-}" ]; then
     exec 3< <(Xvfb -displayfd 1 -screen 0 1280x1024x24 -nolisten tcp 2>/dev/null & echo "pid $!")
