@@ -1,17 +1,22 @@
 # make test: builds every part and the stand-ins in stubs/, then runs each test project in its own
 #            stand-in environment (run/test/<project>/).
+# make check P=<NNN_Part>: the same for one part only.
 # make run APP=<Name>: builds, prepares run/ and starts that program under Mono from its folder.
 SHELL := /bin/bash
 STUBS := $(CURDIR)/stubs
 NATIVE := $(STUBS)/bin/libkernel32ini.so $(STUBS)/bin/suite-program
 TESTS := $(wildcard */tests/*.Tests.*proj)
 
-.PHONY: build test run clean
+.PHONY: build test check run clean install-standins run-tests
 build: $(NATIVE)
 	dotnet build Suite.slnx -v q -nologo -clp:NoSummary
+	@$(MAKE) -s install-standins
+
+# The suite-program stand-in under each name of stubs/suite-programs.txt, next to that part's program.
+install-standins:
 	@grep -v '^#' $(STUBS)/suite-programs.txt | while IFS='|' read -r app name; do \
-	    for dir in */src/bin/Debug/net48/$$app.exe */tests/bin/Debug/net48/$$app.exe; do \
-	        [ -f "$$dir" ] && cp $(STUBS)/bin/suite-program "$$(dirname "$$dir")/$$name"; \
+	    for exe in */src/bin/Debug/net48/$$app.exe */tests/bin/Debug/net48/$$app.exe; do \
+	        [ -f "$$exe" ] && cp $(STUBS)/bin/suite-program "$$(dirname "$$exe")/$$name"; \
 	    done; done; true
 
 $(STUBS)/bin/libkernel32ini.so: $(STUBS)/kernel32ini.c
@@ -23,6 +28,14 @@ $(STUBS)/bin/suite-program: $(STUBS)/suite-program.c
 	gcc -O2 -Wall -o $@ $<
 
 test: build
+	@$(MAKE) -s run-tests TESTS="$(TESTS)"
+
+check: $(NATIVE)
+	@for proj in $(P)/tests/*.Tests.*proj; do dotnet build $$proj -v q -nologo -clp:NoSummary || exit 1; done
+	@$(MAKE) -s install-standins
+	@$(MAKE) -s run-tests TESTS="$$(ls $(P)/tests/*.Tests.*proj)"
+
+run-tests:
 	@status=0; for proj in $(TESTS); do \
 	    name=$$(basename $${proj%.*}); \
 	    rm -rf run/test/$$name; \
