@@ -7,7 +7,7 @@ using Microsoft.VisualBasic.FileIO;
 
 namespace MiroTro
 {
-    [DesignerGenerated()] public partial class Form1 : Form
+    public partial class Form1 : Form
     {
         internal virtual Button Button93
         {

@@ -3,7 +3,6 @@ using System.Runtime.CompilerServices;
 
 namespace MiroTro
 {
-    [global::Microsoft.VisualBasic.CompilerServices.DesignerGenerated()]
     public partial class Form1 : global::System.Windows.Forms.Form
     {
         internal virtual global::System.Windows.Forms.Label Label471

@@ -3,7 +3,6 @@ using System;
 using System.Windows.Forms;
 namespace MiroTro
 {
-    [global::Microsoft.VisualBasic.CompilerServices.DesignerGenerated()]
     public partial class Form1 : System.Windows.Forms.Form
     {
         private void Timer14_Tick(object sender, EventArgs e)

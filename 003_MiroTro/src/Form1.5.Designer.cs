@@ -11,7 +11,6 @@ using Microsoft.VisualBasic.CompilerServices;
 
 namespace MiroTro
 {
-    [DesignerGenerated]
     public partial class Form1 : Form
     {
         [DebuggerBrowsable(DebuggerBrowsableState.Never)]
@@ -30,53 +29,29 @@ namespace MiroTro
 
         internal virtual Button Button99 { get; set; }
 
-        internal virtual Button Button93 { get; set; }
 
-        internal virtual Button Button118 { get; set; }
 
-        internal virtual Button Button119 { get; set; }
 
-        internal virtual Button Button120 { get; set; }
 
-        internal virtual Button Button121 { get; set; }
 
-        internal virtual Button Button122 { get; set; }
 
-        internal virtual Button Button123 { get; set; }
 
-        internal virtual Button Button108 { get; set; }
 
-        internal virtual Button Button109 { get; set; }
 
-        internal virtual Button Button110 { get; set; }
 
-        internal virtual Button Button111 { get; set; }
 
-        internal virtual Button Button112 { get; set; }
 
-        internal virtual Button Button113 { get; set; }
 
-        internal virtual Button Button114 { get; set; }
 
-        internal virtual Button Button116 { get; set; }
 
-        internal virtual Button Button117 { get; set; }
 
-        internal virtual Button Button103 { get; set; }
 
-        internal virtual Button Button104 { get; set; }
 
-        internal virtual Button Button105 { get; set; }
 
-        internal virtual Button Button106 { get; set; }
 
-        internal virtual Button Button107 { get; set; }
 
-        internal virtual Button Button102 { get; set; }
 
-        internal virtual Button Button128 { get; set; }
 
-        internal virtual Button Button115 { get; set; }
 
         internal virtual PictureBox PictureBox130 { get; set; }
 
@@ -116,6 +91,9 @@ namespace MiroTro
 
         [DllImport("kernel32.dll", EntryPoint = "WritePrivateProfileStringA", ExactSpelling = true, CharSet = CharSet.Ansi, SetLastError = true)]
         private static extern int WritePrivateProfileString([MarshalAs(UnmanagedType.VBByRefStr)] ref string lpApplicationName, [MarshalAs(UnmanagedType.VBByRefStr)] ref string lpKeyName, [MarshalAs(UnmanagedType.VBByRefStr)] ref string lpString, [MarshalAs(UnmanagedType.VBByRefStr)] ref string lpFileName);
+
+        [DllImport("kernel32.dll", EntryPoint = "GetPrivateProfileStringA", ExactSpelling = true, CharSet = CharSet.Ansi, SetLastError = true)]
+        private static extern int GetPrivateProfileStringA([MarshalAs(UnmanagedType.VBByRefStr)] ref string lpApplicationName, [MarshalAs(UnmanagedType.VBByRefStr)] ref string lpKeyName, [MarshalAs(UnmanagedType.VBByRefStr)] ref string lpDefault, System.Text.StringBuilder lpReturnedString, int nSize, [MarshalAs(UnmanagedType.VBByRefStr)] ref string lpFileName);
 
         private void Button160_Click(object sender, EventArgs e)
         {

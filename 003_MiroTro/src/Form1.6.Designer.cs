@@ -4,7 +4,6 @@ using System.Windows.Forms;
 
 namespace MiroTro
 {
-    [global::Microsoft.VisualBasic.CompilerServices.DesignerGenerated()]
     public partial class Form1 : Form
     {
         internal virtual LinkLabel LinkLabel3

@@ -11,7 +11,6 @@ namespace MiroTro
         internal virtual System.Windows.Forms.Button Button29 { get; set; }
         internal virtual System.Windows.Forms.Button Button30 { get; set; }
         internal virtual System.Windows.Forms.ProgressBar ProgressBar27 { get; set; }
-        internal virtual System.Windows.Forms.ProgressBar ProgressBar52 { get; set; }
         internal virtual System.Windows.Forms.Label Label356 { get; set; }
         internal virtual System.Windows.Forms.Label Label353 { get; set; }
         internal virtual System.Windows.Forms.Label Label354 { get; set; }

@@ -34,18 +34,6 @@ public partial class Form1 : Form
     [field: AccessedThroughProperty("PictureBox4")]
     internal virtual PictureBox PictureBox4 { get; set; }
 
-    [field: AccessedThroughProperty("GroupBox10")]
-    internal virtual GroupBox GroupBox10 { get; set; }
-
-    [field: AccessedThroughProperty("PictureBox12")]
-    internal virtual PictureBox PictureBox12 { get; set; }
-
-    [field: AccessedThroughProperty("Label120")]
-    internal virtual Label Label120 { get; set; }
-
-    [field: AccessedThroughProperty("Label121")]
-    internal virtual Label Label121 { get; set; }
-
     [field: AccessedThroughProperty("Label162")]
     internal virtual Label Label162 { get; set; }
 
@@ -66,21 +54,6 @@ public partial class Form1 : Form
 
     [field: AccessedThroughProperty("Panel6")]
     internal virtual Panel Panel6 { get; set; }
-
-    [field: AccessedThroughProperty("ProgressBar1")]
-    internal virtual ProgressBar ProgressBar1 { get; set; }
-
-    [field: AccessedThroughProperty("Label298")]
-    internal virtual Label Label298 { get; set; }
-
-    [field: AccessedThroughProperty("Label303")]
-    internal virtual Label Label303 { get; set; }
-
-    [field: AccessedThroughProperty("FlowLayoutPanel3")]
-    internal virtual FlowLayoutPanel FlowLayoutPanel3 { get; set; }
-
-    [field: AccessedThroughProperty("Button146")]
-    internal virtual Button Button146 { get; set; }
 
     [field: AccessedThroughProperty("Panel45")]
     internal virtual Panel Panel45 { get; set; }
