@@ -1357,10 +1357,12 @@ namespace MiroTro
             FlowLayoutPanel1.Location = new Point(0, 60);
             FlowLayoutPanel1.Size = new Size(700, 440);
             FlowLayoutPanel1.AutoScroll = true;
+            FlowLayoutPanel1.BackColor = Color.White;
             FlowLayoutPanel2.Name = "FlowLayoutPanel2";
             FlowLayoutPanel2.Location = new Point(0, 100);
             FlowLayoutPanel2.Size = new Size(720, 500);
             FlowLayoutPanel2.AutoScroll = true;
+            FlowLayoutPanel2.BackColor = Color.White;
             FlowLayoutPanel2.FlowDirection = FlowDirection.TopDown;
             FlowLayoutPanel2.WrapContents = false;
             FlowLayoutPanel2.Visible = false;
@@ -1368,6 +1370,7 @@ namespace MiroTro
             FlowLayoutPanel3.Location = new Point(400, 108);
             FlowLayoutPanel3.Size = new Size(310, 475);
             FlowLayoutPanel3.AutoScroll = true;
+            FlowLayoutPanel3.BackColor = SystemColors.GradientActiveCaption;
             FlowLayoutPanel3.FlowDirection = FlowDirection.TopDown;
             FlowLayoutPanel3.WrapContents = false;
             FlowLayoutPanel3.Visible = false;
@@ -1462,6 +1465,7 @@ namespace MiroTro
             Label4.Name = "Label4";
             Label4.MaximumSize = new Size(280, 0);
             Label4.AutoSize = true;
+            Label4.Visible = false;
             Label6.Name = "Label6";
             Label6.Location = new Point(568, 234);
             Label6.AutoSize = true;
@@ -1901,6 +1905,7 @@ namespace MiroTro
             Label237.Name = "Label237";
             Label237.MaximumSize = new Size(280, 0);
             Label237.AutoSize = true;
+            Label237.Visible = false;
             Label238.Name = "Label238";
             Label238.MaximumSize = new Size(280, 0);
             Label238.AutoSize = true;
@@ -1913,6 +1918,7 @@ namespace MiroTro
             Label241.Name = "Label241";
             Label241.MaximumSize = new Size(280, 0);
             Label241.AutoSize = true;
+            Label241.Visible = false;
             Label244.Name = "Label244";
             Label244.AutoSize = true;
             Label244.Text = "";
@@ -2241,6 +2247,8 @@ namespace MiroTro
             Label350.Name = "Label350";
             Label350.MaximumSize = new Size(280, 0);
             Label350.AutoSize = true;
+            Label350.Text = "Server change detected.";
+            Label350.Visible = false;
             Label351.Name = "Label351";
             Label351.AutoSize = true;
             Label351.Text = "0";
@@ -2384,8 +2392,6 @@ namespace MiroTro
             Label410.Name = "Label410";
             Label410.MaximumSize = new Size(280, 0);
             Label410.AutoSize = true;
-            Label410.Text = "";
-            Label410.Visible = false;
             Label416.Name = "Label416";
             Label416.AutoSize = true;
             Label416.Text = "";
@@ -2422,8 +2428,6 @@ namespace MiroTro
             Label425.Name = "Label425";
             Label425.MaximumSize = new Size(280, 0);
             Label425.AutoSize = true;
-            Label425.Text = "0";
-            Label425.Visible = false;
             Label426.Name = "Label426";
             Label426.AutoSize = true;
             Label426.Text = "0";
@@ -2726,6 +2730,7 @@ namespace MiroTro
             Label520.Name = "Label520";
             Label520.MaximumSize = new Size(280, 0);
             Label520.AutoSize = true;
+            Label520.Visible = false;
             Label521.Name = "Label521";
             Label521.AutoSize = true;
             Label521.Text = "0";
@@ -2771,16 +2776,19 @@ namespace MiroTro
             Panel2.Location = new Point(0, 100);
             Panel2.Size = new Size(720, 500);
             Panel2.AutoScroll = true;
+            Panel2.BackColor = Color.White;
             Panel3.Name = "Panel3";
             Panel3.Location = new Point(0, 100);
             Panel3.Size = new Size(720, 500);
             Panel3.AutoScroll = true;
+            Panel3.BackColor = Color.White;
             Panel3.Visible = false;
             Panel4.Name = "Panel4";
             Panel4.Location = new Point(568, 676);
             Panel5.Name = "Panel5";
             Panel5.Size = new Size(290, 60);
             Panel5.BorderStyle = BorderStyle.FixedSingle;
+            Panel5.Visible = false;
             Panel6.Name = "Panel6";
             Panel6.Location = new Point(8, 40);
             Panel6.Size = new Size(200, 458);
@@ -2859,15 +2867,19 @@ namespace MiroTro
             Panel42.Name = "Panel42";
             Panel42.Size = new Size(290, 60);
             Panel42.BorderStyle = BorderStyle.FixedSingle;
+            Panel42.Visible = false;
             Panel43.Name = "Panel43";
             Panel43.Size = new Size(290, 60);
             Panel43.BorderStyle = BorderStyle.FixedSingle;
+            Panel43.Visible = false;
             Panel44.Name = "Panel44";
             Panel44.Size = new Size(290, 60);
             Panel44.BorderStyle = BorderStyle.FixedSingle;
+            Panel44.Visible = false;
             Panel45.Name = "Panel45";
             Panel45.Size = new Size(290, 60);
             Panel45.BorderStyle = BorderStyle.FixedSingle;
+            Panel45.Visible = false;
             PictureBox1.Name = "PictureBox1";
             PictureBox1.Location = new Point(8, 18);
             PictureBox1.Size = new Size(32, 32);
@@ -4492,6 +4504,7 @@ namespace MiroTro
             Timer60.Tick += Timer60_Tick;
             Timer61.Tick += Timer61_Tick;
             AutoScaleMode = AutoScaleMode.Font;
+            BackColor = Color.White;
             ClientSize = new Size(720, 600);
             Controls.Add(TextBox27);
             Controls.Add(TextBox4);

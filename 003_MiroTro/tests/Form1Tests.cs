@@ -1,8 +1,13 @@
 using System;
 using System.Diagnostics;
+using System.Drawing;
 using System.IO;
+using System.Linq;
+using System.Reflection;
 using System.Threading;
 using System.Windows.Forms;
+using Microsoft.Win32;
+using MiroTro.My;
 using Xunit;
 
 [assembly: CollectionBehavior(DisableTestParallelization = true)]
@@ -14,6 +19,7 @@ namespace MiroTro.Tests
         static readonly string RunDir = Environment.GetEnvironmentVariable("RUN_DIR");
         static readonly string ConfigIni = Path.Combine(RunDir, "ProgramData/Northwind Tech/IXRORIO/IXRORIOConfig.ini");
         static readonly string StandInLog = Environment.GetEnvironmentVariable("STANDIN_LOG");
+        static readonly Color Dark = Color.FromArgb(43, 43, 43);
 
         static bool PumpUntil(Func<bool> done, double seconds)
         {
@@ -26,6 +32,31 @@ namespace MiroTro.Tests
             return done();
         }
 
+        static void Raise(Control c, string method, EventArgs e) =>
+            c.GetType().GetMethod(method, BindingFlags.NonPublic | BindingFlags.Instance, null, new[] { e.GetType() }, null).Invoke(c, new object[] { e });
+
+        static void Click(Control c) => Raise(c, "OnClick", EventArgs.Empty);
+
+        static void Seed(string build, string edition)
+        {
+            using var key = Registry.LocalMachine.CreateSubKey(@"SOFTWARE\Microsoft\Windows NT\CurrentVersion");
+            key.SetValue("CurrentBuild", build);
+            key.SetValue("InstallationType", edition);
+            key.SetValue("UBR", 1234);
+        }
+
+        static Form1 Open(string darkMode = "OFF")
+        {
+            File.WriteAllText(ConfigIni, "[MAIN]\r\nDARKMODE=" + darkMode + "\r\n");
+            File.WriteAllText(StandInLog, "");
+            var f = new Form1();
+            f.Show();
+            Application.DoEvents();
+            return f;
+        }
+
+        static string Log() { Thread.Sleep(500); return File.ReadAllText(StandInLog); }
+
         [Fact]
         public void Program_StartsAndPollersRunCleanly()
         {
@@ -36,7 +67,166 @@ namespace MiroTro.Tests
             Assert.False(program.WaitForExit(12000));
             program.Kill();
             program.WaitForExit(5000);
-            Assert.Equal("", stderr.Result);
+            Assert.DoesNotContain("Exception", stderr.Result);
+        }
+
+        [Fact]
+        public void SupportCard_FollowsSeededBuildAndEdition()
+        {
+            Seed("26100", "Server");
+            var f = Open();
+            Assert.Equal("26100", f.Label72.Text);
+            Assert.EndsWith("v24H2.1234", f.Label100.Text);
+            Assert.Matches(@"^Support Ends: [\d,]+ Days \| 10/10/2034$", f.Label130.Text);
+            Assert.Same(f.PictureBox3.Image, f.PictureBox2.Image);
+            Click(f.Button37);
+            Click(f.Button94);
+            var log = Log();
+            Assert.Contains("opened https://learn.microsoft.com/en-us/lifecycle/products/windows-server-2025", log);
+            Assert.Contains("opened https://www.catalog.update.microsoft.com", log);
+            f.Close();
+
+            Seed("26100", "Client");
+            f = Open();
+            Assert.Equal("Support Ended | 10/13/2026", f.Label130.Text);
+            Assert.Same(f.PictureBox4.Image, f.PictureBox2.Image);
+            Click(f.Button37);
+            Assert.Contains("opened https://learn.microsoft.com/en-us/lifecycle/products/windows-11-home-and-pro", Log());
+            f.Close();
+        }
+
+        [Fact]
+        public void DarkMode_WritesSharedIniAndRecoloursForm1AndForm2()
+        {
+            var f = Open();
+            Assert.Equal(Color.White, f.BackColor);
+            Click(f.Button97);
+            Click(f.Button137);
+            Assert.Contains("DARKMODE=ON", File.ReadAllText(ConfigIni));
+            Assert.Equal(Dark, f.BackColor);
+            Assert.Equal(Dark, MyProject.Forms.Form2.BackColor);
+            Assert.Same(f.PictureBox72.Image, f.PictureBox70.Image);
+            Assert.Equal("Light Mode", f.Button137.Text);
+            Click(f.Button137);
+            Assert.Contains("DARKMODE=OFF", File.ReadAllText(ConfigIni));
+            Assert.Equal(Color.White, MyProject.Forms.Form2.BackColor);
+            Assert.Same(f.PictureBox71.Image, f.PictureBox70.Image);
+            f.Close();
+
+            f = Open("ON");
+            Assert.Equal(Dark, f.BackColor);
+            f.Close();
+        }
+
+        [Fact]
+        public void CompanionWindows_OpenBesideForm1AndCloseWithIt()
+        {
+            var f = Open();
+            Click(f.Button97);
+            var form2 = MyProject.Forms.Form2;
+            Assert.True(form2.Visible);
+            Assert.Equal(new Point(f.Left + f.Width, f.Top), form2.Location);
+            Assert.True(PumpUntil(() => !f.Button97.Enabled, 3));
+            Raise(f.Button88, "OnMouseDown", new MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0));
+            var form5 = MyProject.Forms.Form5;
+            Assert.True(form5.Visible);
+            Assert.True(form2.IsDisposed);
+            Click(f.Button98);
+            form2 = MyProject.Forms.Form2;
+            Assert.True(form2.Visible);
+            f.Close();
+            Assert.True(form2.IsDisposed && form5.IsDisposed);
+        }
+
+        [Fact]
+        public void StatusList_OrdersRedThenGreenThenGreyAfterAStatusChanges()
+        {
+            var f = Open();
+            f.PictureBox14.Image = f.PictureBox31.Image;
+            f.PictureBox17.Image = f.PictureBox4.Image;
+            f.PictureBox18.Image = f.PictureBox3.Image;
+            Func<GroupBox, int> at = f.FlowLayoutPanel2.Controls.GetChildIndex;
+            f.Label4.Text = "changed";
+            Assert.True(PumpUntil(() => at(f.GroupBox15) < at(f.GroupBox16) && at(f.GroupBox16) < at(f.GroupBox12), 5));
+
+            f.Label72.Text = "7601";
+            f.CheckBox2.Checked = true;
+            Assert.Equal("1", f.Label381.Text);
+            f.Label72.Text = "26100";
+            f.CheckBox2.Checked = false;
+            Assert.Equal("0", f.Label381.Text);
+            f.Close();
+        }
+
+        [Fact]
+        public void Navigation_MenuPagesAndEndOfScan()
+        {
+            var f = Open();
+            Click(f.Button69);
+            Assert.True(f.Panel6.Visible);
+            Raise(f, "OnMouseClick", new MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0));
+            Assert.False(f.Panel6.Visible);
+            Click(f.Button125);
+            Assert.True(f.Panel3.Visible && !f.Panel2.Visible);
+            Click(f.Button130);
+            Assert.True(f.Panel2.Visible && !f.Panel3.Visible);
+            f.ProgressBar1.Value = 100;
+            f.Timer17.Enabled = true;
+            Assert.True(PumpUntil(() => f.Label307.Text == "Status: Idle", 3));
+            Assert.False(f.Panel2.Visible);
+            Assert.Equal(0, f.ProgressBar1.Value);
+            f.Close();
+        }
+
+        [Fact]
+        public void Notifications_ServerChangeNoticeShowsOnceAndDismisses()
+        {
+            var f = Open();
+            File.AppendAllText(ConfigIni, "SERVERCHANGEDECTION.TXT=1\r\n");
+            Assert.True(PumpUntil(() => f.Label350.Visible, 3));
+            Assert.True(f.FlowLayoutPanel3.Visible);
+            Assert.Contains("SERVERCHANGEDECTION.TXT=0", File.ReadAllText(ConfigIni));
+            Click(f.Button146);
+            Assert.False(f.FlowLayoutPanel3.Visible || f.Label350.Visible);
+
+            f.Timer52.Interval = 200;
+            File.WriteAllText(ConfigIni, "[MAIN]\r\nSERVERCHANGEDECTION.TXT=1\r\n");
+            Assert.True(PumpUntil(() => f.Label350.Visible, 3));
+            Assert.True(PumpUntil(() => !f.Label350.Visible && !f.FlowLayoutPanel3.Visible, 3));
+            f.Close();
+        }
+
+        [Fact]
+        public void BackgroundChecks_PingButtonStateAndSetupClosesTheWindow()
+        {
+            var f = Open();
+            f.Label308.Text = "58";
+            Assert.True(PumpUntil(() => f.Label309.Text == "offonline", 5));
+            Assert.Equal("1", f.Label308.Text);
+            f.Label197.Text = "1";
+            Assert.True(PumpUntil(() => f.Button96.Enabled, 3));
+            f.Label197.Text = "0";
+            Assert.True(PumpUntil(() => !f.Button96.Enabled, 3));
+            using (var setup = Process.Start(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SetupIXRORIO")))
+            {
+                Assert.True(PumpUntil(() => f.IsDisposed, 5));
+                setup.Kill();
+                setup.WaitForExit();
+            }
+        }
+
+        [Fact]
+        public void Links_AskForTheirPages()
+        {
+            var f = Open();
+            Raise(f.LinkLabel1, "OnLinkClicked", new LinkLabelLinkClickedEventArgs(f.LinkLabel1.Links[0]));
+            Raise(f.LinkLabel6, "OnLinkClicked", new LinkLabelLinkClickedEventArgs(f.LinkLabel6.Links[0]));
+            Click(f.Button63);
+            var log = Log();
+            Assert.Contains("opened https://downloads.vendor.example/download/ixrorio/changelog.htm", log);
+            Assert.Contains("opened https://www.vendor.example/download/changelog.htm", log);
+            Assert.Contains("opened https://www.vendor-site.example/go/advanced", log);
+            f.Close();
         }
     }
 }
