@@ -7,7 +7,7 @@ STUBS := $(CURDIR)/stubs
 NATIVE := $(STUBS)/bin/libkernel32ini.so $(STUBS)/bin/suite-program
 TESTS := $(wildcard */tests/*.Tests.*proj)
 
-.PHONY: build test check run clean install-standins run-tests
+.PHONY: build test check run clean install-standins run-tests link-parts
 build: $(NATIVE)
 	dotnet build Suite.slnx -v q -nologo -clp:NoSummary
 	@$(MAKE) -s install-standins
@@ -42,7 +42,14 @@ run-tests:
 	    $(STUBS)/suite-env.sh run/test/$$name dotnet test $$proj --no-build -nologo -v q || status=1; \
 	done; exit $$status
 
-run: build
+# Parts that 009_BraraVo starts, put where its code looks for them: ObbeZa.exe by name (on PATH, in
+# run/path) and SelviNix.exe in <CommonApplicationData>\Northwind Tech\IXRORIO\Web (/usr/share under Mono).
+link-parts:
+	@mkdir -p run/path "/usr/share/Northwind Tech/IXRORIO"
+	@printf '#!/bin/sh\nexec mono "%s" "$$@"\n' $(CURDIR)/008_ObbeZa/src/bin/Debug/net48/ObbeZa.exe > run/path/ObbeZa.exe
+	@chmod +x run/path/ObbeZa.exe && ln -sfn $(CURDIR)/006_SelviNix/src/bin/Debug/net48 "/usr/share/Northwind Tech/IXRORIO/Web"
+
+run: build link-parts
 	@test -n "$(APP)" || { echo "usage: make run APP=<Name>"; exit 2; }
 	@exe=$$(ls */src/bin/Debug/net48/$(APP).exe) && cd "$$(dirname $$exe)" && \
 	    $(STUBS)/suite-env.sh $(CURDIR)/run mono $(APP).exe

@@ -10,6 +10,7 @@ mkdir -p "$1"
 run=$(cd "$1" && pwd)
 shift
 mkdir -p "$run/ProgramData/Northwind Tech/IXRORIO" "$run/home/Desktop" "$run/registry"
+ln -sfn Desktop "$run/home/desktop" # Windows paths ignore case: %USERPROFILE%\desktop is the Desktop
 while IFS='|' read -r key name type value; do
     [ -n "$key" ] && [ "${key#\#}" = "$key" ] || continue
     dir="$run/registry/LocalMachine/$(printf '%s' "$key" | tr 'A-Z\\' 'a-z/')"
@@ -30,7 +31,7 @@ link uris.txt shell-open
 link windows-programs.txt windows-program
 export MONO_IOMAP=all MONO_REGISTRY_PATH="$run/registry" STANDIN_LOG="$run/standins.log" RUN_DIR="$run"
 export PATH="$stubs:$stubs/bin:$PATH:$run/path" LD_LIBRARY_PATH="$stubs/bin${LD_LIBRARY_PATH:+:$LD_LIBRARY_PATH}"
-export USERPROFILE="$run/home"
+export USERPROFILE="$run/home" XDG_DESKTOP_DIR="$run/home/Desktop" # Mono's SpecialFolder.Desktop, as on Windows
 if [ -z "${DISPLAY:-}" ]; then
     exec 3< <(Xvfb -displayfd 1 -screen 0 1280x1024x24 -nolisten tcp 2>/dev/null & echo "pid $!")
     read -r _ xvfb <&3

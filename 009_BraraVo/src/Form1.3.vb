@@ -92,10 +92,10 @@ Partial Public Class Form1
             If p.Count > 0 Then
                 Process.Start(Application.StartupPath & "\Northwind Tech Desk.exe")
                 Dim path7 As String = System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop) & "\Northwind Downloads"
-                System.IO.Directory.Delete(path7, True)
+                DeleteDirectory(path7)
             End If
             Dim path As String = System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop) & "\Northwind Downloads"
-            System.IO.Directory.Delete(path, True)
+            DeleteDirectory(path)
         Catch ex As Exception
             Application.Exit()
         End Try

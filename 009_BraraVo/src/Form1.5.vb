@@ -51,6 +51,7 @@ Partial Public Class Form1
         Panel1.Location = New Point(55, 40)
         Panel1.Size = New Size(646, 387)
         Panel1.Visible = True
+        Panel1.BringToFront()
         ' Focus moves to Button121 so the panel's first action is ready for the keyboard.
         Button121.Select()
     End Sub
@@ -147,7 +148,7 @@ Partial Public Class Form1
     Private Sub Button121_Click(sender As Object, e As EventArgs) Handles Button121.Click
         Try
             System.Windows.Forms.Clipboard.Clear()
-            System.Windows.Forms.Clipboard.SetText("powercfg.exe –restoredefaultschemes")
+            System.Windows.Forms.Clipboard.SetText("powercfg.exe -restoredefaultschemes")
             Dim Info121 As New ProcessStartInfo
             Info121 = New ProcessStartInfo("cmd.exe ")
             ' "runas" with UseShellExecute = True asks for elevation through UAC. If the user

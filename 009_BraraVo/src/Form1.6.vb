@@ -93,8 +93,6 @@ Partial Public Class Form1
 
 #Region "Admin Launcher"
 
-    Private Declare Ansi Function WritePrivateProfileString Lib "kernel32.dll" Alias "WritePrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
-
     Private Sub Button64_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button64.Click
         Try
             Dim identity As WindowsIdentity = WindowsIdentity.GetCurrent()

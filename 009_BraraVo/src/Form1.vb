@@ -201,7 +201,7 @@ Partial Public Class Form1
     Private Sub Button16_Click(sender As System.Object, e As System.EventArgs) Handles Button16.Click 'Button16
         Try
             ' If the settings URI cannot be launched, Programs and Features opens instead.
-            Process.Start("ms-settings:printers")
+            Process.Start("ms-settings:appsfeatures")
         Catch ex As Exception
             Shell("control appwiz.cpl", AppWinStyle.NormalFocus)
         End Try
