@@ -740,8 +740,8 @@ Public Class Form1
         Dim WinBuild As Object = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows NT\CurrentVersion\", "CurrentBuild", Nothing)
         TextBox3.Text = (WinBuild)
 
-        If My.Computer.FileSystem.FileExists((TextBox4.Text & "\IXRORIOData.ini")) Then
-            My.Computer.FileSystem.DeleteFile((TextBox4.Text & "\IXRORIOData.ini"))
+        If My.Computer.FileSystem.FileExists((TextBox4.Text)) Then
+            My.Computer.FileSystem.DeleteFile((TextBox4.Text))
             ' DownloadFile runs on the UI thread, so the form does not appear until the download
             ' ends or fails. Under On Error Resume Next a failed download leaves whatever file is
             ' there, and Load continues.
