@@ -15,7 +15,7 @@ build: $(NATIVE)
 # The suite-program stand-in under each name of stubs/suite-programs.txt, next to that part's program.
 install-standins:
 	@grep -v '^#' $(STUBS)/suite-programs.txt | while IFS='|' read -r app name; do \
-	    for exe in */src/bin/Debug/net48/$$app.exe */tests/bin/Debug/net48/$$app.exe; do \
+	    for exe in *_$$app/src/bin/Debug/net48/$$app.exe *_$$app/tests/bin/Debug/net48/$$app.exe; do \
 	        [ -f "$$exe" ] && cp $(STUBS)/bin/suite-program "$$(dirname "$$exe")/$$name"; \
 	    done; done; true
 
@@ -51,7 +51,7 @@ link-parts:
 
 run: build link-parts
 	@test -n "$(APP)" || { echo "usage: make run APP=<Name>"; exit 2; }
-	@exe=$$(ls */src/bin/Debug/net48/$(APP).exe) && cd "$$(dirname $$exe)" && \
+	@exe=$$(ls *_$(APP)/src/bin/Debug/net48/$(APP).exe) && cd "$$(dirname $$exe)" && \
 	    $(STUBS)/suite-env.sh $(CURDIR)/run mono $(APP).exe
 
 clean:
