@@ -9,7 +9,6 @@ Public Class Form1Tests
     ReadOnly Shared Folder As String = Path.Combine(Environment.GetEnvironmentVariable("RUN_DIR"), "ProgramData/Northwind Tech/IXRORIO")
     ReadOnly ConfigIni As String = Path.Combine(Folder, "IXRORIOConfig.ini")
     ReadOnly StandInLog As String = Environment.GetEnvironmentVariable("STANDIN_LOG")
-    Const RunKey As String = "HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Run"
 
     ' The window manager's close (WM_DELETE_WINDOW) for a window of the real program: Xvfb has no window manager.
     Private Declare Function XOpenDisplay Lib "libX11.so.6" (name As IntPtr) As IntPtr
@@ -123,7 +122,6 @@ Public Class Form1Tests
         Assert.False(f.Button12.Enabled)
         f.Button1.PerformClick()
         Assert.True(f.Panel7.Visible)
-        f.Dispose()
     End Sub
 
     <Fact>
@@ -161,7 +159,6 @@ Public Class Form1Tests
             Assert.True(f.Button12.Enabled)
         Finally
             Environment.CurrentDirectory = home
-            f.Dispose()
         End Try
     End Sub
 
@@ -207,7 +204,6 @@ Public Class Form1Tests
         f.Button1.PerformClick()
         Assert.True(f.Panel8.Visible)
         Assert.Equal(Today.AddDays(1095), f.DateTimePicker1.Value)
-        f.Dispose()
     End Sub
 
     <Fact>
@@ -239,7 +235,6 @@ Public Class Form1Tests
         Registry.SetValue(NT, "CurrentBuild", build)
         Raise(f.Button52, "OnClick")
         Assert.True(Logged("ran rundll32.exe van.dll,RunVAN"))
-        f.Dispose()
     End Sub
 
     <Fact>
@@ -254,7 +249,6 @@ Public Class Form1Tests
                            "opened https://www.usa.canon.com/internet/portal/us/home/support/drivers-downloads",
                            "opened https://www.kodak.com/en/consumer/page/support",
                            "opened https://www.dell.com/support/home/en-us?app=drivers&c=us&l=en&~ck=mn"))
-        f.Dispose()
     End Sub
 
     <Fact>
@@ -275,7 +269,6 @@ Public Class Form1Tests
         Assert.Equal("OFF", ReadIni("DARKMODE"))
         Assert.Equal(Color.White, f.Panel1.BackColor)
         Assert.Equal(Color.Black, f.Label1.ForeColor)
-        f.Dispose()
     End Sub
 
     ' Finish and the close prompt start programs from the program folder: the real program is started.
@@ -338,6 +331,5 @@ Public Class Form1Tests
         Dim f = Show()
         Assert.True(f.Panel1.Visible)
         Assert.False(File.Exists(data))
-        f.Dispose()
     End Sub
 End Class
