@@ -51,6 +51,8 @@ link-parts:
 
 run: build link-parts
 	@test -n "$(APP)" || { echo "usage: make run APP=<Name>"; exit 2; }
+	@# EVLARO closes unless the main app runs: its stand-in (up a few seconds each) is started first, and again
+	@[ "$(APP)" != EVLARO ] || (cd 001_EVLARO/src/bin/Debug/net48 && for i in 1 2 3 4 5; do STANDIN_LOG=$(CURDIR)/run/standins.log "./Northwind Tech Help" & sleep 4; done) &
 	@exe=$$(ls *_$(APP)/src/bin/Debug/net48/$(APP).exe) && cd "$$(dirname $$exe)" && \
 	    $(STUBS)/suite-env.sh $(CURDIR)/run mono $(APP).exe
 

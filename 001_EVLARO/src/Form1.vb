@@ -129,7 +129,7 @@ Public Class Form1
         ' that wrapper, so their text must match it exactly.
         Label334.Text = ss.Item(0).ToString
 
-        Label334.Text = Replace(Label334.Text, "@{Friendlyname=", "")
+        Label334.Text = Replace(Label334.Text, "@{FriendlyName=", "")
 
         Label334.Text = Replace(Label334.Text, "}", "")
 
@@ -203,7 +203,7 @@ Public Class Form1
 
         Dim ss0a1 As Collection(Of PSObject) = shell0a1.Invoke()
 
-        ' DeviceID keeps its "DeviceID=" prefix: "@{DeviceID=1}" becomes "DeviceID=1". The index
+        ' DeviceId keeps its "DeviceId=" prefix: "@{DeviceId=1}" becomes "DeviceId=1". The index
         ' search below and the slot's letter lookup both search for that exact text.
         Label268.Text = ss0a1.Item(0).ToString
 
@@ -250,7 +250,7 @@ Public Class Form1
 
         Next
 
-        ' Must run after Label4 and Label338 are set. It replaces "DeviceID=n" in Label338 with
+        ' Must run after Label4 and Label338 are set. It replaces "DeviceId=n" in Label338 with
         ' the drive path and may append " RAID" and " | Encrypted".
         Button1_Click(Button1, EventArgs.Empty)
 
@@ -312,7 +312,7 @@ Public Class Form1
 
         Label334.Text = ss1s.Item(1).ToString
 
-        Label334.Text = Replace(Label334.Text, "@{Friendlyname=", "")
+        Label334.Text = Replace(Label334.Text, "@{FriendlyName=", "")
 
         Label334.Text = Replace(Label334.Text, "}", "")
 
@@ -486,7 +486,7 @@ Public Class Form1
 
             Label334.Text = ss1s1.Item(2).ToString
 
-            Label334.Text = Replace(Label334.Text, "@{Friendlyname=", "")
+            Label334.Text = Replace(Label334.Text, "@{FriendlyName=", "")
 
             Label334.Text = Replace(Label334.Text, "}", "")
 
@@ -654,7 +654,7 @@ Public Class Form1
 
                 Label334.Text = ss1s2.Item(3).ToString
 
-                Label334.Text = Replace(Label334.Text, "@{Friendlyname=", "")
+                Label334.Text = Replace(Label334.Text, "@{FriendlyName=", "")
 
                 Label334.Text = Replace(Label334.Text, "}", "")
 
@@ -820,7 +820,7 @@ Public Class Form1
 
                     Label334.Text = ss1s3.Item(4).ToString
 
-                    Label334.Text = Replace(Label334.Text, "@{Friendlyname=", "")
+                    Label334.Text = Replace(Label334.Text, "@{FriendlyName=", "")
 
                     Label334.Text = Replace(Label334.Text, "}", "")
 
@@ -984,7 +984,7 @@ Public Class Form1
 
                         Label334.Text = ss1s4.Item(5).ToString
 
-                        Label334.Text = Replace(Label334.Text, "@{Friendlyname=", "")
+                        Label334.Text = Replace(Label334.Text, "@{FriendlyName=", "")
 
                         Label334.Text = Replace(Label334.Text, "}", "")
 
@@ -1236,7 +1236,7 @@ Public Class Form1
                     Dim drives() As Label = New Label() {Label338, Label339, Label340, Label341, Label342, Label343}
                     Dim drvList As New List(Of Tuple(Of String, String))
                     ' Matches the first letter, colon and backslash in the line. Such a path
-                    ' exists only after a ButtonN_Click replaced "DeviceID=n".
+                    ' exists only after a ButtonN_Click replaced "DeviceId=n".
                     Dim pathRegex As New Regex("[A-Z]:\\", RegexOptions.IgnoreCase)
                     For Each drv In drives
                         ' Only lines that gained a drive path are kept, so the DH_ indices are
@@ -1397,9 +1397,9 @@ Public Class Form1
                 Button8_Click(Button8, EventArgs.Empty)
             End If
 
-            ' Example: "Disk A | NVMe | SSD | Healthy | DeviceID=0" becomes "Disk A | NVMe | SSD |
+            ' Example: "Disk A | NVMe | SSD | Healthy | DeviceId=0" becomes "Disk A | NVMe | SSD |
             ' Healthy | C:\". Timer3 finds drives only through this path.
-            Label338.Text = Label338.Text.Replace("DeviceID=" & Label4.Text, Label10.Text & "\")
+            Label338.Text = Label338.Text.Replace("DeviceId=" & Label4.Text, Label10.Text & "\")
 
             Dim drivePath = Label10.Text
             Dim status = GetBitLockerStatus(drivePath)
@@ -1467,7 +1467,7 @@ Public Class Form1
                 Button9_Click(Button9, EventArgs.Empty)
             End If
 
-            Label339.Text = Label339.Text.Replace("DeviceID=" & Label5.Text, Label11.Text & "\")
+            Label339.Text = Label339.Text.Replace("DeviceId=" & Label5.Text, Label11.Text & "\")
 
             Dim drivePath = Label11.Text
             Dim status = GetBitLockerStatus(drivePath)
@@ -1491,7 +1491,7 @@ Public Class Form1
                 Button10_Click(Button10, EventArgs.Empty)
             End If
 
-            Label340.Text = Label340.Text.Replace("DeviceID=" & Label6.Text, Label12.Text & "\")
+            Label340.Text = Label340.Text.Replace("DeviceId=" & Label6.Text, Label12.Text & "\")
 
             Dim drivePath = Label12.Text
             Dim status = GetBitLockerStatus(drivePath)
@@ -1515,7 +1515,7 @@ Public Class Form1
                 Button11_Click(Button11, EventArgs.Empty)
             End If
 
-            Label341.Text = Label341.Text.Replace("DeviceID=" & Label7.Text, Label13.Text & "\")
+            Label341.Text = Label341.Text.Replace("DeviceId=" & Label7.Text, Label13.Text & "\")
 
             Dim drivePath = Label13.Text
             Dim status = GetBitLockerStatus(drivePath)
@@ -1539,7 +1539,7 @@ Public Class Form1
                 Button12_Click(Button12, EventArgs.Empty)
             End If
 
-            Label342.Text = Label342.Text.Replace("DeviceID=" & Label8.Text, Label14.Text & "\")
+            Label342.Text = Label342.Text.Replace("DeviceId=" & Label8.Text, Label14.Text & "\")
 
             Dim drivePath = Label14.Text
             Dim status = GetBitLockerStatus(drivePath)
@@ -1563,7 +1563,7 @@ Public Class Form1
                 Button13_Click(Button13, EventArgs.Empty)
             End If
 
-            Label343.Text = Label343.Text.Replace("DeviceID=" & Label9.Text, Label15.Text & "\")
+            Label343.Text = Label343.Text.Replace("DeviceId=" & Label9.Text, Label15.Text & "\")
 
             Dim drivePath = Label15.Text
             Dim status = GetBitLockerStatus(drivePath)
@@ -1578,7 +1578,7 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Storage-space fallback for slot 0. " RAID" is appended while "DeviceID=n" is still in the
+    ''' Storage-space fallback for slot 0. " RAID" is appended while "DeviceId=n" is still in the
     ''' line, so the caller's replacement afterwards still matches.
     ''' </summary>
     Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
