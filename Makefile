@@ -54,7 +54,7 @@ run: build link-parts
 	@# EVLARO closes unless the main app runs: its stand-in (up a few seconds each) is started first, and again
 	@[ "$(APP)" != EVLARO ] || (cd 001_EVLARO/src/bin/Debug/net48 && for i in 1 2 3 4 5; do STANDIN_LOG=$(CURDIR)/run/standins.log "./Northwind Tech Help" & sleep 4; done) &
 	@exe=$$(ls *_$(APP)/src/bin/Debug/net48/$(APP).exe) && cd "$$(dirname $$exe)" && \
-	    $(STUBS)/suite-env.sh $(CURDIR)/run mono $(APP).exe
+	    $(STUBS)/suite-env.sh $(CURDIR)/run $(STUBS)/download-server.py $(CURDIR)/run mono $(APP).exe
 
 clean:
 	rm -rf run $(STUBS)/bin */src/bin */src/obj */tests/bin */tests/obj

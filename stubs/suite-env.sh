@@ -29,6 +29,8 @@ link() { # $1 list, $2 stand-in: each name of the list becomes a link to it in $
 }
 link uris.txt shell-open
 link windows-programs.txt windows-program
+# Mono runs "c:\windows\system32\cmd.exe" (003_MiroTro's winget calls) as /windows/system32/cmd.exe
+[ -e /windows/system32/cmd.exe ] || { mkdir -p /windows/system32 && ln -sf "$stubs/cmd.exe" /windows/system32/cmd.exe; } 2>/dev/null || true
 export MONO_IOMAP=all MONO_REGISTRY_PATH="$run/registry" STANDIN_LOG="$run/standins.log" RUN_DIR="$run"
 export PATH="$stubs:$stubs/bin:$PATH:$run/path" LD_LIBRARY_PATH="$stubs/bin${LD_LIBRARY_PATH:+:$LD_LIBRARY_PATH}"
 export USERPROFILE="$run/home" XDG_DESKTOP_DIR="$run/home/Desktop" # Mono's SpecialFolder.Desktop, as on Windows

@@ -673,7 +673,7 @@ namespace MiroTro
 
         void Timer4_Tick(object sender, EventArgs e)
         {
-            TextBox4.Text = Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + @"\Vendor Downloads\";
+            TextBox4.Text = Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + @"\Fabrikam Downloads\";
             if (Directory.Exists(TextBox4.Text))
             {
                 Button85.Enabled = true;
@@ -691,7 +691,7 @@ namespace MiroTro
             if (string.Compare(Label195.Text, "0", StringComparison.Ordinal) == 0)
             {
                 Button82.Enabled = false;
-                if (Directory.Exists(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + @"\Vendor Downloads\"))
+                if (Directory.Exists(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + @"\Fabrikam Downloads\"))
                     Button84.Enabled = true;
                 else
                     Button84.Enabled = false;

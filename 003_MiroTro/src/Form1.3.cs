@@ -55,7 +55,7 @@ namespace MiroTro {
                 Timer52.Enabled = false;
                 Label424.Text = "3";
             }
-            else if (MiroTro.My.MyProject.Computer.FileSystem.FileExists(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop) + @"\Brightline Downloads\MicrosoftEdgeSetup.exe"))
+            else if (MiroTro.My.MyProject.Computer.FileSystem.FileExists(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop) + @"\Fabrikam Downloads\MicrosoftEdgeSetup.exe"))
             {
                 Button93.Enabled = false;
                 Label449.Text = "1";
@@ -74,7 +74,7 @@ namespace MiroTro {
                     try
                     {
                         Label424.Text = System.Convert.ToString(System.Convert.ToDouble(Label424.Text) + 1);
-                        System.Diagnostics.Process.Start(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop) + @"\Brightline Downloads\MicrosoftEdgeSetup.exe");
+                        System.Diagnostics.Process.Start(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop) + @"\Fabrikam Downloads\MicrosoftEdgeSetup.exe");
                     }
                     catch (Exception ex)
                     {
@@ -120,7 +120,7 @@ namespace MiroTro {
                 Timer52.Enabled = false;
                 Label423.Text = "3";
             }
-            else if (MiroTro.My.MyProject.Computer.FileSystem.FileExists(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop) + @"\Brightline Downloads\ChromeSetup.exe"))
+            else if (MiroTro.My.MyProject.Computer.FileSystem.FileExists(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop) + @"\Fabrikam Downloads\ChromeSetup.exe"))
             {
                 Button99.Enabled = false;
                 Label474.Text = "1";
@@ -139,7 +139,7 @@ namespace MiroTro {
                     try
                     {
                         Label423.Text = System.Convert.ToString(System.Convert.ToDouble(Label423.Text) + 1);
-                        System.Diagnostics.Process.Start(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop) + @"\Brightline Downloads\ChromeSetup.exe");
+                        System.Diagnostics.Process.Start(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop) + @"\Fabrikam Downloads\ChromeSetup.exe");
                     }
                     catch (Exception ex)
                     {
@@ -185,7 +185,7 @@ namespace MiroTro {
                 Timer52.Enabled = false;
                 Label426.Text = "3";
             }
-            else if (MiroTro.My.MyProject.Computer.FileSystem.FileExists(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop) + @"\Brightline Downloads\Firefox Installer.exe"))
+            else if (MiroTro.My.MyProject.Computer.FileSystem.FileExists(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop) + @"\Fabrikam Downloads\Firefox Installer.exe"))
             {
                 Button100.Enabled = false;
                 Label475.Text = "1";
@@ -204,7 +204,7 @@ namespace MiroTro {
                     try
                     {
                         Label426.Text = System.Convert.ToString(System.Convert.ToDouble(Label426.Text) + 1);
-                        System.Diagnostics.Process.Start(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop) + @"\Brightline Downloads\Firefox Installer.exe");
+                        System.Diagnostics.Process.Start(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop) + @"\Fabrikam Downloads\Firefox Installer.exe");
                     }
                     catch (Exception ex)
                     {
@@ -309,7 +309,7 @@ namespace MiroTro {
                 Timer52.Enabled = false;
                 Label428.Text = "3";
             }
-            else if (MiroTro.My.MyProject.Computer.FileSystem.FileExists(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop) + @"\Brightline Downloads\Javax86.exe"))
+            else if (MiroTro.My.MyProject.Computer.FileSystem.FileExists(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop) + @"\Fabrikam Downloads\Javax86.exe"))
             {
                 Button102.Enabled = false;
                 Label476.Text = "1";
@@ -328,7 +328,7 @@ namespace MiroTro {
                     try
                     {
                         Label428.Text = System.Convert.ToString(System.Convert.ToDouble(Label428.Text) + 1);
-                        System.Diagnostics.Process.Start(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop) + @"\Brightline Downloads\Javax86.exe");
+                        System.Diagnostics.Process.Start(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop) + @"\Fabrikam Downloads\Javax86.exe");
                     }
                     catch (Exception ex)
                     {
@@ -378,7 +378,7 @@ namespace MiroTro {
             {
                 Button145_Click(Button145, System.EventArgs.Empty);
             }
-            else if (MiroTro.My.MyProject.Computer.FileSystem.FileExists(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop) + @"\Brightline Downloads\Javax64.exe"))
+            else if (MiroTro.My.MyProject.Computer.FileSystem.FileExists(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop) + @"\Fabrikam Downloads\Javax64.exe"))
             {
                 Button103.Enabled = false;
                 Label481.Text = "1";
@@ -397,7 +397,7 @@ namespace MiroTro {
                     try
                     {
                         Label433.Text = System.Convert.ToString(System.Convert.ToDouble(Label433.Text) + 1);
-                        System.Diagnostics.Process.Start(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop) + @"\Brightline Downloads\Javax64.exe");
+                        System.Diagnostics.Process.Start(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop) + @"\Fabrikam Downloads\Javax64.exe");
                     }
                     catch (Exception ex)
                     {
@@ -447,7 +447,7 @@ namespace MiroTro {
             {
                 Button140_Click(Button40, System.EventArgs.Empty);
             }
-            else if (MiroTro.My.MyProject.Computer.FileSystem.FileExists(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop) + @"\Brightline Downloads\ccsetup.exe"))
+            else if (MiroTro.My.MyProject.Computer.FileSystem.FileExists(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop) + @"\Fabrikam Downloads\ccsetup.exe"))
             {
                 Button104.Enabled = false;
                 Label480.Text = "1";
@@ -466,7 +466,7 @@ namespace MiroTro {
                     try
                     {
                         Label432.Text = System.Convert.ToString(System.Convert.ToDouble(Label432.Text) + 1);
-                        System.Diagnostics.Process.Start(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop) + @"\Brightline Downloads\ccsetup.exe");
+                        System.Diagnostics.Process.Start(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop) + @"\Fabrikam Downloads\ccsetup.exe");
                     }
                     catch (Exception ex)
                     {
@@ -512,7 +512,7 @@ namespace MiroTro {
                 Timer52.Enabled = false;
                 Label431.Text = "3";
             }
-            else if (MiroTro.My.MyProject.Computer.FileSystem.FileExists(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop) + @"\Brightline Downloads\iTunes64Full.exe"))
+            else if (MiroTro.My.MyProject.Computer.FileSystem.FileExists(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop) + @"\Fabrikam Downloads\iTunes64Full.exe"))
             {
                 Button105.Enabled = false;
                 Label479.Text = "1";
@@ -531,7 +531,7 @@ namespace MiroTro {
                     try
                     {
                         Label431.Text = System.Convert.ToString(System.Convert.ToDouble(Label431.Text) + 1);
-                        System.Diagnostics.Process.Start(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop) + @"\Brightline Downloads\iTunes64Full.exe");
+                        System.Diagnostics.Process.Start(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop) + @"\Fabrikam Downloads\iTunes64Full.exe");
                     }
                     catch (Exception ex)
                     {
@@ -555,7 +555,7 @@ namespace MiroTro {
                     }
                 }
             }
-            else if (MiroTro.My.MyProject.Computer.FileSystem.FileExists(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop) + @"\Brightline Downloads\iTunes64.exe"))
+            else if (MiroTro.My.MyProject.Computer.FileSystem.FileExists(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop) + @"\Fabrikam Downloads\iTunes64.exe"))
             {
                 Button105.Enabled = false;
                 Label479.Text = "1";
@@ -570,7 +570,7 @@ namespace MiroTro {
                 {
                     try
                     {
-                        System.Diagnostics.Process.Start(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop) + @"\Brightline Downloads\iTunes64.exe");
+                        System.Diagnostics.Process.Start(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop) + @"\Fabrikam Downloads\iTunes64.exe");
                     }
                     catch (Exception ex)
                     {

@@ -43,7 +43,7 @@ namespace MiroTro
 
         private void Button140_Click(Object sender, EventArgs e)
         {
-            if (MyProject.Computer.FileSystem.FileExists(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + @"\Northwind Downloads\ccsetup2.exe") == true)
+            if (MyProject.Computer.FileSystem.FileExists(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + @"\Fabrikam Downloads\ccsetup2.exe") == true)
             {
                 Button104.Enabled = false;
                 Label480.Text = "1";
@@ -62,7 +62,7 @@ namespace MiroTro
                         var process1 = new Process();
                         {
                             var withBlock = process1;
-                            withBlock.StartInfo.FileName = Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + @"\Northwind Downloads\ccsetup2.exe";
+                            withBlock.StartInfo.FileName = Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + @"\Fabrikam Downloads\ccsetup2.exe";
                             withBlock.Start();
                         }
                     }

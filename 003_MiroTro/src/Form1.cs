@@ -102,7 +102,7 @@ public partial class Form1 : Form
             {
                 this.Label240.Text = this.ReadINI("MAIN", "ADOBEFLUNWIN1020H2.URL", this.TextBox1.Text);
                 this.Label194.Text = this.ReadINI("MAIN", "ADOBEFLUNWIN1020H2.FILENAME", this.TextBox1.Text);
-                MyProject.Computer.FileSystem.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + "\\Upgrade Downloads");
+                MyProject.Computer.FileSystem.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + "\\Fabrikam Downloads");
                 string address = this.Label240.Text;
                 string str1 = DownloadTargetPath(this.Label194.Text);
                 WebClient webClient = new WebClient();
@@ -114,7 +114,7 @@ public partial class Form1 : Form
             {
                 this.Label240.Text = this.ReadINI("MAIN", "ADOBEFLUNWIN1020H2.URL", this.TextBox1.Text);
                 this.Label194.Text = this.ReadINI("MAIN", "ADOBEFLUNWIN1020H2.FILENAME", this.TextBox1.Text);
-                MyProject.Computer.FileSystem.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + "\\Upgrade Downloads");
+                MyProject.Computer.FileSystem.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + "\\Fabrikam Downloads");
                 string address = this.Label240.Text;
                 string str1 = DownloadTargetPath(this.Label194.Text);
                 WebClient webClient = new WebClient();
@@ -126,7 +126,7 @@ public partial class Form1 : Form
             {
                 this.Label240.Text = this.ReadINI("MAIN", "ADOBEFLUNWIN1020H2.URL", this.TextBox1.Text);
                 this.Label194.Text = this.ReadINI("MAIN", "ADOBEFLUNWIN1020H2.FILENAME", this.TextBox1.Text);
-                MyProject.Computer.FileSystem.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + "\\Upgrade Downloads");
+                MyProject.Computer.FileSystem.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + "\\Fabrikam Downloads");
                 string address = this.Label240.Text;
                 string str1 = DownloadTargetPath(this.Label194.Text);
                 WebClient webClient = new WebClient();
@@ -138,7 +138,7 @@ public partial class Form1 : Form
             {
                 this.Label240.Text = this.ReadINI("MAIN", "ADOBEFLUNWIN1020H2.URL", this.TextBox1.Text);
                 this.Label194.Text = this.ReadINI("MAIN", "ADOBEFLUNWIN1020H2.FILENAME", this.TextBox1.Text);
-                MyProject.Computer.FileSystem.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + "\\Upgrade Downloads");
+                MyProject.Computer.FileSystem.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + "\\Fabrikam Downloads");
                 string address = this.Label240.Text;
                 string str1 = DownloadTargetPath(this.Label194.Text);
                 WebClient webClient = new WebClient();
@@ -150,7 +150,7 @@ public partial class Form1 : Form
             {
                 this.Label240.Text = this.ReadINI("MAIN", "ADOBEFLUNWIN102004.URL", this.TextBox1.Text);
                 this.Label194.Text = this.ReadINI("MAIN", "ADOBEFLUNWIN102004.FILENAME", this.TextBox1.Text);
-                MyProject.Computer.FileSystem.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + "\\Upgrade Downloads");
+                MyProject.Computer.FileSystem.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + "\\Fabrikam Downloads");
                 string address = this.Label240.Text;
                 string str1 = DownloadTargetPath(this.Label194.Text);
                 WebClient webClient = new WebClient();
@@ -162,7 +162,7 @@ public partial class Form1 : Form
             {
                 this.Label240.Text = this.ReadINI("MAIN", "ADOBEFLUNWIN101909.URL", this.TextBox1.Text);
                 this.Label194.Text = this.ReadINI("MAIN", "ADOBEFLUNWIN101909.FILENAME", this.TextBox1.Text);
-                MyProject.Computer.FileSystem.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + "\\Upgrade Downloads");
+                MyProject.Computer.FileSystem.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + "\\Fabrikam Downloads");
                 string address = this.Label240.Text;
                 string str1 = DownloadTargetPath(this.Label194.Text);
                 WebClient webClient = new WebClient();
@@ -174,7 +174,7 @@ public partial class Form1 : Form
             {
                 this.Label240.Text = this.ReadINI("MAIN", "ADOBEFLUNWIN89600.URL", this.TextBox1.Text);
                 this.Label194.Text = this.ReadINI("MAIN", "ADOBEFLUNWIN89600.FILENAME", this.TextBox1.Text);
-                MyProject.Computer.FileSystem.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + "\\Upgrade Downloads");
+                MyProject.Computer.FileSystem.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + "\\Fabrikam Downloads");
                 string address = this.Label240.Text;
                 string str1 = DownloadTargetPath(this.Label194.Text);
                 WebClient webClient = new WebClient();
@@ -186,7 +186,7 @@ public partial class Form1 : Form
             {
                 this.Label240.Text = this.ReadINI("MAIN", "ADOBEFLUNWIN7601.URL", this.TextBox1.Text);
                 this.Label194.Text = this.ReadINI("MAIN", "ADOBEFLUNWIN7601.FILENAME", this.TextBox1.Text);
-                MyProject.Computer.FileSystem.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + "\\Upgrade Downloads");
+                MyProject.Computer.FileSystem.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + "\\Fabrikam Downloads");
                 string address = this.Label240.Text;
                 string str1 = DownloadTargetPath(this.Label194.Text);
                 WebClient webClient = new WebClient();
@@ -198,7 +198,7 @@ public partial class Form1 : Form
             {
                 this.Label240.Text = this.ReadINI("MAIN", "ADOBEFLUNWIN7600.URL", this.TextBox1.Text);
                 this.Label194.Text = this.ReadINI("MAIN", "ADOBEFLUNWIN7600.FILENAME", this.TextBox1.Text);
-                MyProject.Computer.FileSystem.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + "\\Upgrade Downloads");
+                MyProject.Computer.FileSystem.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + "\\Fabrikam Downloads");
                 string address = this.Label240.Text;
                 string str1 = DownloadTargetPath(this.Label194.Text);
                 WebClient webClient = new WebClient();
@@ -229,7 +229,7 @@ public partial class Form1 : Form
 
     private static string DownloadTargetPath(string fileName)
     {
-        string folder = Path.GetFullPath(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + "\\Upgrade Downloads");
+        string folder = Path.GetFullPath(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + "\\Fabrikam Downloads");
         string target = Path.GetFullPath(Path.Combine(folder, fileName));
         if (!target.StartsWith(folder.TrimEnd(Path.DirectorySeparatorChar) + Path.DirectorySeparatorChar, StringComparison.OrdinalIgnoreCase))
             throw new IOException("The download file name does not lie inside the download folder.");

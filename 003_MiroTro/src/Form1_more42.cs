@@ -997,7 +997,7 @@ namespace MiroTro
 			}
 			else
 			{
-				bool flag2 = MyProject.Computer.FileSystem.FileExists(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + "\\Northwind Downloads\\VC_redistx64.exe");
+				bool flag2 = MyProject.Computer.FileSystem.FileExists(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + "\\Fabrikam Downloads\\VC_redistx64.exe");
 				if (flag2)
 				{
 					Button123.Enabled = false;
@@ -1021,7 +1021,7 @@ namespace MiroTro
 						try
 						{
 							Label443.Text = Conversions.ToString(Conversions.ToDouble(Label443.Text) + 1.0);
-							Process.Start(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + "\\Northwind Downloads\\VC_redistx64.exe");
+							Process.Start(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + "\\Fabrikam Downloads\\VC_redistx64.exe");
 						}
 						catch (Exception ex)
 						{

@@ -57,6 +57,26 @@ namespace MiroTro.Tests
 
         static string Log() { Thread.Sleep(500); return File.ReadAllText(StandInLog); }
 
+        static readonly string Downloads = Path.Combine(RunDir, "home/Desktop/Fabrikam Downloads");
+
+        // The vendor download server stand-in, which also writes the run's IXRORIOData.ini.
+        static Process DownloadServer()
+        {
+            var script = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/download-server.py");
+            var server = Process.Start(new ProcessStartInfo("python3", "\"" + script + "\" \"" + RunDir + "\"") { UseShellExecute = false, RedirectStandardOutput = true });
+            Assert.StartsWith("port ", server.StandardOutput.ReadLine());
+            return server;
+        }
+
+        // Answers the modal MessageBoxes a job shows (Return) until the job is done.
+        static void AnsweringMessageBoxes(Action job)
+        {
+            var done = false;
+            var closer = new Thread(() => { while (!done) { Thread.Sleep(400); Process.Start("xdotool", "key Return")?.WaitForExit(); } });
+            closer.Start();
+            try { job(); } finally { done = true; closer.Join(); }
+        }
+
         [Fact]
         public void Program_StartsAndPollersRunCleanly()
         {
@@ -226,6 +246,123 @@ namespace MiroTro.Tests
             Assert.Contains("opened https://downloads.vendor.example/download/ixrorio/changelog.htm", log);
             Assert.Contains("opened https://www.vendor.example/download/changelog.htm", log);
             Assert.Contains("opened https://www.vendor-site.example/go/advanced", log);
+            f.Close();
+        }
+
+        [Fact]
+        public void InstallOneApp_DownloadsThenRunsTheInstaller_RetryLimitAndErrors()
+        {
+            using var server = DownloadServer();
+            try
+            {
+                if (Directory.Exists(Downloads)) Directory.Delete(Downloads, true);
+                var f = Open();
+                Click(f.Button125);
+                Assert.Equal("26", f.Label195.Text);
+                Click(f.Button93);
+                Assert.Equal("Downloading...", f.Label446.Text);
+                Assert.Equal("2", f.Label449.Text);
+                Assert.True(PumpUntil(() => File.ReadAllText(StandInLog).Contains("installed MicrosoftEdgeSetup.exe"), 20));
+                Assert.Equal("Updating...", f.Label446.Text);
+                Assert.Equal("1", f.Label424.Text);
+                Assert.Equal("edge", f.Label278.Text);
+                Click(f.Button124);
+                Assert.False(f.Panel12.Visible);
+                Assert.Equal("25", f.Label195.Text);
+
+                f.Label423.Text = "2";
+                Click(f.Button99);
+                Assert.Equal("3", f.Label423.Text);
+                Assert.True(f.Button99.Enabled);
+
+                f.Label423.Text = "0";
+                File.WriteAllText(Path.Combine(Downloads, "ChromeSetup.exe"), "");
+                Click(f.Button99);
+                Assert.True(f.Label410.Visible);
+                Assert.Contains("Chrome", f.Label410.Text);
+                f.TextBox1.Text = Path.Combine(RunDir, "missing.ini");
+                Click(f.Button47);
+                Assert.True(f.Label241.Visible);
+                f.Close();
+            }
+            finally { server.Kill(); }
+        }
+
+        [Fact]
+        public void InstallAll_WalksTheListReportsAProblemAndStops()
+        {
+            using var server = DownloadServer();
+            try
+            {
+                if (Directory.Exists(Downloads)) Directory.Delete(Downloads, true);
+                var f = Open();
+                Click(f.Button125);
+                foreach (var row in f.FlowLayoutPanel1.Controls.Cast<Control>().Skip(2))
+                    row.Visible = false;
+                Click(f.Button158);
+                Assert.True(PumpUntil(() => f.Label421.Text == "(Install All Module Running)", 3));
+                Assert.True(PumpUntil(() => f.Label8.Text == "0" && !f.Timer53.Enabled, 40));
+                var log = File.ReadAllText(StandInLog);
+                Assert.Contains("installed MicrosoftEdgeSetup.exe", log);
+                Assert.Contains("installed ChromeSetup.exe", log);
+                Assert.False(f.Panel12.Visible || f.Panel13.Visible);
+                Assert.True(PumpUntil(() => f.Label421.Text == "(Install All Module Stopped)", 3));
+
+                f.Panel14.Visible = true;
+                f.Label426.Text = "3";
+                f.Label8.Text = "48";
+                f.Timer53.Enabled = true;
+                Assert.True(PumpUntil(() => f.Panel43.Visible, 3));
+                Assert.Equal("Problem installing Mozilla® Firefox™ Web Browser.", f.Label425.Text);
+
+                f.Timer53.Enabled = true;
+                Click(f.Button159);
+                Assert.False(f.Timer53.Enabled || f.Timer59.Enabled);
+                Assert.Equal("0", f.Label8.Text);
+                f.Close();
+            }
+            finally { server.Kill(); }
+        }
+
+        [Fact]
+        public void RemoveOutdatedSoftware_WingetUninstallersAndFlashRemovalTool()
+        {
+            using var server = DownloadServer();
+            try
+            {
+                var f = Open();
+                AnsweringMessageBoxes(() => { Click(f.Button112); Click(f.Button115); Click(f.Button118); });
+                var log = Log();
+                Assert.Contains("ran winget uninstall Microsoft.Edge.Dev", log);
+                Assert.Contains("ran winget uninstall Piriform.Defraggler", log);
+                Assert.Contains("DSL2=dfrgui.exe", File.ReadAllText(ConfigIni));
+                Assert.Contains("ran ShockwaveUninstaller.exe /S", log);
+
+                f.Label72.Text = "19045";
+                Click(f.Button31);
+                Assert.True(PumpUntil(() => f.ProgressBar42.Value == 100, 10));
+                Click(f.Button133);
+                Assert.True(PumpUntil(() => File.ReadAllText(StandInLog).Contains("installed afpr_2004_20h2_x64_.exe"), 10));
+
+                f.Label519.Text = "Server";
+                Click(f.Button113);
+                Assert.Contains("opened ms-settings:appsfeatures", Log());
+                f.Close();
+            }
+            finally { server.Kill(); }
+        }
+
+        [Fact]
+        public void WingetUpgradeAllAndDownloadsFolder()
+        {
+            var f = Open();
+            Raise(f.Button88, "OnMouseDown", new MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0));
+            Directory.CreateDirectory(Downloads);
+            f.TextBox4.Text = Downloads;
+            Click(f.Button85);
+            var log = Log();
+            Assert.Contains("ran cmd.exe /kwinget upgrade --include-pinned --all", log);
+            Assert.Contains("ran explorer.exe", log);
             f.Close();
         }
     }
