@@ -8,15 +8,6 @@ Public Class Form1Tests
     ReadOnly ConfigIni As String = Path.Combine(RunDir, "ProgramData/Northwind Tech/IXRORIO/IXRORIOConfig.ini")
     ReadOnly Folder As String = AppDomain.CurrentDomain.BaseDirectory
 
-    Private Shared Function PumpUntil(done As Func(Of Boolean), seconds As Double) As Boolean
-        Dim stopAt = DateTime.Now.AddSeconds(seconds)
-        While Not done() AndAlso DateTime.Now < stopAt
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        End While
-        Return done()
-    End Function
-
     Private Shared Function MainAppRuns() As Boolean
         Return Process.GetProcessesByName("Northwind Tech Help").Length > 0
     End Function

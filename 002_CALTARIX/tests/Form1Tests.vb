@@ -10,36 +10,12 @@ Public Class Form1Tests
     ReadOnly ConfigIni As String = Path.Combine(Folder, "IXRORIOConfig.ini")
     ReadOnly StandInLog As String = Environment.GetEnvironmentVariable("STANDIN_LOG")
 
-    ' The window manager's close (WM_DELETE_WINDOW) for a window of the real program: Xvfb has no window manager.
-    Private Declare Function XOpenDisplay Lib "libX11.so.6" (name As IntPtr) As IntPtr
-    Private Declare Function XInternAtom Lib "libX11.so.6" (d As IntPtr, name As String, onlyIfExists As Integer) As IntPtr
-    Private Declare Function XSendEvent Lib "libX11.so.6" (d As IntPtr, w As IntPtr, propagate As Integer, mask As IntPtr, ev As Long()) As Integer
-    Private Declare Function XCloseDisplay Lib "libX11.so.6" (d As IntPtr) As Integer
-
-    Private Shared Sub CloseWindow(window As Long)
-        Dim d = XOpenDisplay(IntPtr.Zero)
-        Dim ev(23) As Long
-        ev(0) = 33 : ev(3) = d.ToInt64() : ev(4) = window : ev(5) = XInternAtom(d, "WM_PROTOCOLS", 0).ToInt64() : ev(6) = 32
-        ev(7) = XInternAtom(d, "WM_DELETE_WINDOW", 0).ToInt64()
-        XSendEvent(d, New IntPtr(window), 0, IntPtr.Zero, ev)
-        XCloseDisplay(d)
-    End Sub
-
     ' Runs a bash script in the background; click NAME clicks the visible window of that caption (xdotool).
     Private Shared Function Bash(script As String) As Process
         Dim p = Process.Start(New ProcessStartInfo("bash") With {.UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
         p.StandardInput.Write("click() { w=$(timeout 10 xdotool search --sync --onlyvisible --name ""^$1$"" | head -1) && xdotool mousemove --window $w 5 5 click 1; sleep 0.4; }" & vbLf & script)
         p.StandardInput.Close()
         Return p
-    End Function
-
-    Private Shared Function PumpUntil(done As Func(Of Boolean), seconds As Double) As Boolean
-        Dim stopAt = DateTime.Now.AddSeconds(seconds)
-        While Not done() AndAlso DateTime.Now < stopAt
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        End While
-        Return done()
     End Function
 
     Private Sub Ini(ParamArray lines As String())

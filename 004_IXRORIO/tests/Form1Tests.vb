@@ -7,15 +7,6 @@ Public Class Form1Tests
     ReadOnly ConfigIni As String = Path.Combine(Environment.GetEnvironmentVariable("RUN_DIR"), "ProgramData/Northwind Tech/IXRORIO/IXRORIOConfig.ini")
     ReadOnly StandInLog As String = Environment.GetEnvironmentVariable("STANDIN_LOG")
 
-    Private Shared Function PumpUntil(done As Func(Of Boolean), seconds As Double) As Boolean
-        Dim stopAt = DateTime.Now.AddSeconds(seconds)
-        While Not done() AndAlso DateTime.Now < stopAt
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        End While
-        Return done()
-    End Function
-
     Private Function ShowSplash(Optional launch As Boolean = True) As Form1
         Dim f As New Form1()
         f.Timer1.Enabled = launch

@@ -11,15 +11,6 @@ Public Class Form1Tests
     ReadOnly StandInLog As String = Environment.GetEnvironmentVariable("STANDIN_LOG")
     Const SystemRestoreKey = "HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows NT\CurrentVersion\SystemRestore"
 
-    Private Shared Function PumpUntil(done As Func(Of Boolean), seconds As Double) As Boolean
-        Dim stopAt = DateTime.Now.AddSeconds(seconds)
-        While Not done() AndAlso DateTime.Now < stopAt
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        End While
-        Return done()
-    End Function
-
     Private Function Open() As Form1
         File.WriteAllText(StandInLog, "")
         Dim f As New Form1()
@@ -133,12 +124,6 @@ Public Class Form1Tests
         f.Dispose()
     End Sub
 
-    ' Closes a window of another program as a window manager does: WM_DELETE_WINDOW.
-    Private Declare Function XOpenDisplay Lib "libX11.so.6" (name As IntPtr) As IntPtr
-    Private Declare Function XInternAtom Lib "libX11.so.6" (display As IntPtr, name As String, onlyIfExists As Boolean) As IntPtr
-    Private Declare Function XSendEvent Lib "libX11.so.6" (display As IntPtr, window As IntPtr, propagate As Boolean, mask As IntPtr, xevent As Long()) As Integer
-    Private Declare Function XCloseDisplay Lib "libX11.so.6" (display As IntPtr) As Integer
-
     <Fact>
     Public Sub Close_StartsTheMainApp()
         ' Started as a user starts it: Application.StartupPath is then the program folder.
@@ -148,17 +133,7 @@ Public Class Form1Tests
         Using program = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(folder, "ValraTor.exe") & """") With {.WorkingDirectory = folder, .UseShellExecute = False})
             Using search = Process.Start(New ProcessStartInfo("xdotool", "search --sync --name ""^Northwind Helpdesk . System Restore$""") With {.UseShellExecute = False, .RedirectStandardOutput = True})
                 Assert.True(search.WaitForExit(15000))
-                Dim window = New IntPtr(Long.Parse(search.StandardOutput.ReadLine()))
-                Dim display = XOpenDisplay(IntPtr.Zero)
-                Dim xevent(23) As Long
-                xevent(0) = 33 ' ClientMessage
-                xevent(3) = display.ToInt64()
-                xevent(4) = window.ToInt64()
-                xevent(5) = XInternAtom(display, "WM_PROTOCOLS", False).ToInt64()
-                xevent(6) = 32
-                xevent(7) = XInternAtom(display, "WM_DELETE_WINDOW", False).ToInt64()
-                XSendEvent(display, window, False, IntPtr.Zero, xevent)
-                XCloseDisplay(display)
+                CloseWindow(Long.Parse(search.StandardOutput.ReadLine()))
             End Using
             Assert.True(program.WaitForExit(15000))
         End Using

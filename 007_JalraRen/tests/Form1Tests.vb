@@ -10,15 +10,6 @@ Public Class Form1Tests
 
     Declare Function WritePrivateProfileStringA Lib "libkernel32ini.so" (section As String, key As String, value As String, file As String) As Integer
 
-    Private Shared Function PumpUntil(done As Func(Of Boolean), seconds As Double) As Boolean
-        Dim stopAt = DateTime.Now.AddSeconds(seconds)
-        While Not done() AndAlso DateTime.Now < stopAt
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        End While
-        Return done()
-    End Function
-
     Private Shared Function Ini(key As String, Optional file As String = Nothing) As String
         Dim m = Text.RegularExpressions.Regex.Match(IO.File.ReadAllText(If(file, ConfigIni)), "(?m)^" & key & "=(.*?)\r?$")
         Return If(m.Success, m.Groups(1).Value, Nothing)

@@ -10,15 +10,6 @@ Public Class Form1Tests
     ReadOnly StandInLog As String = Environment.GetEnvironmentVariable("STANDIN_LOG")
     Dim BoxCaption As String
 
-    Private Shared Function PumpUntil(done As Func(Of Boolean), seconds As Double) As Boolean
-        Dim stopAt = DateTime.Now.AddSeconds(seconds)
-        While Not done() AndAlso DateTime.Now < stopAt
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        End While
-        Return done()
-    End Function
-
     ' Form1 with bcdedit's store holding the given policy ("" = not set).
     Private Function Open(policy As String) As Form1
         Directory.CreateDirectory(Path.GetDirectoryName(PolicyFile))

@@ -10,15 +10,6 @@ Public Class Form1Tests
     Friend Shared ReadOnly StandInLog As String = Environment.GetEnvironmentVariable("STANDIN_LOG")
     Friend Shared ReadOnly Folder As String = AppDomain.CurrentDomain.BaseDirectory
 
-    Friend Shared Function PumpUntil(done As Func(Of Boolean), seconds As Double) As Boolean
-        Dim stopAt = DateTime.Now.AddSeconds(seconds)
-        While Not done() AndAlso DateTime.Now < stopAt
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        End While
-        Return done()
-    End Function
-
     ' The stand-ins write their line when they have started: wait for it.
     Friend Shared Function Logged(text As String) As Boolean
         Return PumpUntil(Function() File.ReadAllText(StandInLog).Contains(text), 5)
