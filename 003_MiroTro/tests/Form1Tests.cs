@@ -72,7 +72,7 @@ namespace MiroTro.Tests
         static void AnsweringMessageBoxes(Action job)
         {
             var done = false;
-            var closer = new Thread(() => { while (!done) { Thread.Sleep(400); Process.Start("xdotool", "key Return")?.WaitForExit(); } });
+            var closer = new Thread(() => { while (!done) { Thread.Sleep(400); Process.Start("xdotool", "search --name Helpdesk windowfocus %1 key Return")?.WaitForExit(); } });
             closer.Start();
             try { job(); } finally { done = true; closer.Join(); }
         }
