@@ -245,6 +245,8 @@ namespace MiroTro
 
         private void Timer23_Tick(object sender, EventArgs e) => WatchDownload(Timer23, ProgressBar35, Label451, Button101, () => Button101_Click(Button101, EventArgs.Empty));
 
+        private void Timer56_Tick(object sender, EventArgs e) => WatchDownload(Timer56, ProgressBar50, Label467, Button123, () => Button123_Click(Button123, EventArgs.Empty));
+
         // Install All: Label8 is the step (50 Edge … 25 Defraggler) that Timer53 and Timer59 watch.
         private (Button, Panel)[] InstallAllSteps() => new (Button, Panel)[]
         {

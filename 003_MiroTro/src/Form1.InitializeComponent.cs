@@ -4515,6 +4515,7 @@ namespace MiroTro
             PictureBox130.VisibleChanged += PictureBox130_VisibleChanged;
             RadioButton1.CheckedChanged += RadioButton1_CheckedChanged;
             Timer1.Tick += Timer1_Tick;
+            Timer56.Tick += Timer56_Tick;
             Timer4.Tick += Timer4_Tick;
             Timer5.Tick += Timer5_Tick;
             Timer10.Tick += Timer10_Tick;
