@@ -22,9 +22,14 @@ while IFS='|' read -r key name type value; do
     sed -i "s|</values>|<value name=\"$name\"\ntype=\"$type\">$value</value>\n</values>|" "$file"
 done < "$stubs/registry-seed.txt"
 touch "$run/standins.log"
-link() { # $1 list, $2 stand-in: each name of the list becomes a link to it in $run/path (on PATH)
+link() { # $1 list, $2 stand-in: each name of the list becomes a link to it in $run/path (on PATH); a name
+    # that another one's path passes through (an address and its longer children) goes to $run/path2
     grep -v '^#' "$stubs/$1" | while read -r name; do
-        [ -n "$name" ] && mkdir -p "$(dirname "$run/path/$name")" && ln -sf "$stubs/$2" "$run/path/$name"
+        [ -n "$name" ] || continue
+        for dir in "$run/path" "$run/path2"; do
+            mkdir -p "$(dirname "$dir/$name")" 2>/dev/null && [ ! -d "$dir/$name" ] && break
+        done
+        ln -sf "$stubs/$2" "$dir/$name"
     done
 }
 link uris.txt shell-open
@@ -32,7 +37,7 @@ link windows-programs.txt windows-program
 # Mono runs "c:\windows\system32\cmd.exe" (003_MiroTro's winget calls) as /windows/system32/cmd.exe
 [ -e /windows/system32/cmd.exe ] || { mkdir -p /windows/system32 && ln -sf "$stubs/cmd.exe" /windows/system32/cmd.exe; } 2>/dev/null || true
 export MONO_IOMAP=all MONO_REGISTRY_PATH="$run/registry" STANDIN_LOG="$run/standins.log" RUN_DIR="$run"
-export PATH="$stubs:$stubs/bin:$PATH:$run/path" LD_LIBRARY_PATH="$stubs/bin${LD_LIBRARY_PATH:+:$LD_LIBRARY_PATH}"
+export PATH="$stubs:$stubs/bin:$PATH:$run/path:$run/path2" LD_LIBRARY_PATH="$stubs/bin${LD_LIBRARY_PATH:+:$LD_LIBRARY_PATH}"
 export USERPROFILE="$run/home" XDG_DESKTOP_DIR="$run/home/Desktop" # Mono's SpecialFolder.Desktop, as on Windows
 if [ -z "${DISPLAY:-}" ]; then
     exec 3< <(Xvfb -displayfd 1 -screen 0 1280x1024x24 -nolisten tcp 2>/dev/null & echo "pid $!")

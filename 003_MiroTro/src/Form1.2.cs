@@ -673,7 +673,7 @@ namespace MiroTro
 
         void Timer4_Tick(object sender, EventArgs e)
         {
-            TextBox4.Text = Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + @"\Fabrikam Downloads\";
+            TextBox4.Text = Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + @"\Fabrikam Downloads";
             if (Directory.Exists(TextBox4.Text))
             {
                 Button85.Enabled = true;
@@ -722,7 +722,7 @@ namespace MiroTro
         void Button85_Click_1(object sender, EventArgs e)
         {
             string myPath = TextBox4.Text;
-            Process.Start("explorer.exe", myPath);
+            Process.Start("explorer.exe", "\"" + myPath + "\"");
             Panel6.Visible = false;
         }
 

@@ -116,6 +116,22 @@ namespace MiroTro.Tests
         }
 
         [Fact]
+        public void LifecycleAndCatalog_OpenTheOlderBuildsPages()
+        {
+            foreach (var (build, page, search) in new[] { ("19045", "windows-10-home-and-pro", "\n"), ("20348", "windows-server-2022", "/Search.aspx?q=windows%20server%202022"), ("7601", "windows-7", "\n") })
+            {
+                Seed(build, "Client");
+                var f = Open();
+                Click(f.Button37);
+                Click(f.Button94);
+                var log = Log();
+                Assert.Contains("opened https://docs.microsoft.com/en-us/lifecycle/products/" + page, log);
+                Assert.Contains("opened https://www.catalog.update.microsoft.com" + search, log);
+                f.Close();
+            }
+        }
+
+        [Fact]
         public void DarkMode_WritesSharedIniAndRecoloursForm1AndForm2()
         {
             var f = Open();
@@ -186,10 +202,14 @@ namespace MiroTro.Tests
             Assert.True(f.Panel6.Visible);
             Raise(f, "OnMouseClick", new MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0));
             Assert.False(f.Panel6.Visible);
+            Assert.True(PumpUntil(() => !f.Panel2.Controls.Cast<Control>().Any(c => c.Visible && c.Text == c.Name), 3));
             Click(f.Button125);
             Assert.True(f.Panel3.Visible && !f.Panel2.Visible);
             Click(f.Button130);
             Assert.True(f.Panel2.Visible && !f.Panel3.Visible);
+            Click(f.Button78);
+            Click(f.Button130);
+            Assert.Equal("Panel2", f.GetChildAtPoint(new Point(360, 350), GetChildAtPointSkip.Invisible).Name);
             f.ProgressBar1.Value = 100;
             f.Timer17.Enabled = true;
             Assert.True(PumpUntil(() => f.Label307.Text == "Status: Idle", 3));
@@ -222,6 +242,7 @@ namespace MiroTro.Tests
             var f = Open();
             f.Label308.Text = "58";
             Assert.True(PumpUntil(() => f.Label309.Text == "offonline", 5));
+            Assert.DoesNotContain(f.Panel2.Controls.Cast<Control>(), c => c != f.Label309 && c.Visible && c.Bounds.IntersectsWith(f.Label309.Bounds));
             Assert.Equal("1", f.Label308.Text);
             f.Label197.Text = "1";
             Assert.True(PumpUntil(() => f.Button96.Enabled, 3));
@@ -258,7 +279,7 @@ namespace MiroTro.Tests
                 if (Directory.Exists(Downloads)) Directory.Delete(Downloads, true);
                 var f = Open();
                 Click(f.Button125);
-                Assert.Equal("26", f.Label195.Text);
+                Assert.Equal("25", f.Label195.Text);
                 Click(f.Button93);
                 Assert.Equal("Downloading...", f.Label446.Text);
                 Assert.Equal("2", f.Label449.Text);
@@ -268,7 +289,7 @@ namespace MiroTro.Tests
                 Assert.Equal("edge", f.Label278.Text);
                 Click(f.Button124);
                 Assert.False(f.Panel12.Visible);
-                Assert.Equal("25", f.Label195.Text);
+                Assert.Equal("24", f.Label195.Text);
 
                 f.Label423.Text = "2";
                 Click(f.Button99);
@@ -358,11 +379,11 @@ namespace MiroTro.Tests
             var f = Open();
             Raise(f.Button88, "OnMouseDown", new MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0));
             Directory.CreateDirectory(Downloads);
-            f.TextBox4.Text = Downloads;
+            Assert.True(PumpUntil(() => f.Button85.Enabled, 3));
             Click(f.Button85);
             var log = Log();
             Assert.Contains("ran cmd.exe /kwinget upgrade --include-pinned --all", log);
-            Assert.Contains("ran explorer.exe", log);
+            Assert.Contains("ran explorer.exe " + f.TextBox4.Text + "\n", log);
             f.Close();
         }
     }
