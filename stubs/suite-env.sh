@@ -4,6 +4,9 @@
 # from stubs/registry-seed.txt ("Common AppData" = the run folder's ProgramData), a home folder,
 # the stand-ins' log (standins.log) and path/, where the URIs of stubs/uris.txt and the names of
 # stubs/windows-programs.txt are linked to their stand-ins. Starts Xvfb when DISPLAY is unset.
+# The command runs in a mount namespace of its own (unshare -m) where /etc/hosts is the run's copy,
+# <run>/hosts, to which download-server.py adds its names while it runs; a CA made for the run
+# (<run>/ca, which signs that server's certificate) is trusted by Mono through XDG_CONFIG_HOME=<run>/config.
 set -e
 stubs=$(cd "$(dirname "$0")" && pwd)
 mkdir -p "$1"
@@ -31,6 +34,14 @@ link uris.txt shell-open
 link windows-programs.txt windows-program
 # Mono runs "c:\windows\system32\cmd.exe" (003_MiroTro's winget calls) as /windows/system32/cmd.exe
 [ -e /windows/system32/cmd.exe ] || { mkdir -p /windows/system32 && ln -sf "$stubs/cmd.exe" /windows/system32/cmd.exe; } 2>/dev/null || true
+cp /etc/hosts "$run/hosts"
+if [ ! -f "$run/ca/ca.crt" ]; then
+    mkdir -p "$run/ca"
+    openssl req -x509 -newkey rsa:2048 -nodes -days 30 -subj "/CN=Suite run CA" -keyout "$run/ca/ca.key" \
+        -out "$run/ca/ca.crt" 2>/dev/null
+    XDG_CONFIG_HOME="$run/config" cert-sync --quiet --user "$run/ca/ca.crt" >/dev/null
+fi
+export XDG_CONFIG_HOME="$run/config"
 export MONO_IOMAP=all MONO_REGISTRY_PATH="$run/registry" STANDIN_LOG="$run/standins.log" RUN_DIR="$run"
 export PATH="$stubs:$stubs/bin:$PATH:$run/path" LD_LIBRARY_PATH="$stubs/bin${LD_LIBRARY_PATH:+:$LD_LIBRARY_PATH}"
 export USERPROFILE="$run/home" XDG_DESKTOP_DIR="$run/home/Desktop" # Mono's SpecialFolder.Desktop, as on Windows
@@ -41,4 +52,4 @@ if [ -z "${DISPLAY:-}" ]; then
     export DISPLAY=":$n"
     trap 'kill $xvfb 2>/dev/null' EXIT
 fi
-"$@"
+unshare -m sh -c 'mount --bind "$0" /etc/hosts && exec "$@"' "$run/hosts" "$@"

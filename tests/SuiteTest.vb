@@ -11,6 +11,15 @@ Friend Module SuiteTest
         Return done()
     End Function
 
+    ' The stand-in web server of the parts' host names (stubs/download-server.py) for this run; the names
+    ' resolve while it runs, so the test goes online until it kills the server.
+    Friend Function DownloadServer() As Process
+        Dim script = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/download-server.py")
+        Dim server = Process.Start(New ProcessStartInfo("python3", """" & script & """ """ & Environment.GetEnvironmentVariable("RUN_DIR") & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Xunit.Assert.StartsWith("serving ", server.StandardOutput.ReadLine())
+        Return server
+    End Function
+
     Private Declare Function XOpenDisplay Lib "libX11.so.6" (name As IntPtr) As IntPtr
     Private Declare Function XInternAtom Lib "libX11.so.6" (d As IntPtr, name As String, onlyIfExists As Integer) As IntPtr
     Private Declare Function XSendEvent Lib "libX11.so.6" (d As IntPtr, w As IntPtr, propagate As Integer, mask As IntPtr, ev As Long()) As Integer

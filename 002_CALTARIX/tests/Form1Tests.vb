@@ -308,4 +308,25 @@ Public Class Form1Tests
         Assert.True(f.Panel1.Visible)
         Assert.False(File.Exists(data))
     End Sub
+
+    <Fact>
+    Public Sub Online_LoadReplacesTheDataFileWithTheServedOne_AndNextReachesTheOnlinePage()
+        Dim data = Path.Combine(Folder, "IXRORIOData.ini")
+        File.WriteAllText(data, "[OLD]")
+        File.Delete(ConfigIni)
+        Dim server = DownloadServer()
+        Try
+            Dim f = Show()
+            Assert.Equal(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../003_MiroTro/src/IXRORIOData.ini")), File.ReadAllText(data))
+            Assert.True(PumpUntil(Function() f.TextBox1.Text = "online", 5))
+            f.Button12.PerformClick()
+            f.Button12.PerformClick()
+            Assert.True(f.Panel2.Visible)
+            f.CheckBox2.Checked = True
+            f.Button12.PerformClick()
+            Assert.True(f.Panel9.Visible)
+        Finally
+            server.Kill()
+        End Try
+    End Sub
 End Class

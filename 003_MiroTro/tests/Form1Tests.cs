@@ -14,7 +14,7 @@ using Xunit;
 
 namespace MiroTro.Tests
 {
-    public class Form1Tests
+    public partial class Form1Tests
     {
         static readonly string RunDir = Environment.GetEnvironmentVariable("RUN_DIR");
         static readonly string ConfigIni = Path.Combine(RunDir, "ProgramData/Northwind Tech/IXRORIO/IXRORIOConfig.ini");
@@ -59,12 +59,14 @@ namespace MiroTro.Tests
 
         static readonly string Downloads = Path.Combine(RunDir, "home/Desktop/Fabrikam Downloads");
 
-        // The vendor download server stand-in, which also writes the run's IXRORIOData.ini.
+        // The stand-in web server, and the run's IXRORIOData.ini fetched from it as 002_CALTARIX's Load does.
         static Process DownloadServer()
         {
             var script = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/download-server.py");
             var server = Process.Start(new ProcessStartInfo("python3", "\"" + script + "\" \"" + RunDir + "\"") { UseShellExecute = false, RedirectStandardOutput = true });
-            Assert.StartsWith("port ", server.StandardOutput.ReadLine());
+            Assert.StartsWith("serving ", server.StandardOutput.ReadLine());
+            using (var web = new System.Net.WebClient())
+                web.DownloadFile("https://www.brasavio.com/download/ixrorio/ixrorio13/IXRORIOData.ini", Path.Combine(RunDir, "ProgramData/Northwind Tech/IXRORIO/IXRORIOData.ini"));
             return server;
         }
 

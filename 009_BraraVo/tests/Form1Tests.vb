@@ -155,11 +155,29 @@ Public Class Form1Tests
         Click(f.Label4)
         Assert.Equal(1, Click(f.Button32, DialogResult.OK))
         Assert.False(f.Timer7.Enabled)
-        f.Label1.Text = "online"
-        Assert.Equal(0, Click(f.Button32))
-        Assert.Equal("Downloading", f.Button32.Text)
-        Assert.True(f.Timer7.Enabled)
         f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Downloads_Online_AutorunsRunsAndCrystalDiskInfoArrives()
+        Dim server = DownloadServer()
+        Try
+            Dim f = Open()
+            Assert.Equal("online", f.Label1.Text)
+            Click(f.Label4)
+            Assert.Equal(0, Click(f.Button32))
+            Assert.Equal("Downloading", f.Button32.Text)
+            Assert.True(Logged("installed autoruns.exe"))
+            Assert.True(File.Exists(Path.Combine(RunDir, "home/Desktop/Northwind Downloads/autoruns.exe")))
+            Assert.Equal("Autoruns", f.Button32.Text)
+            ' Button55 is never shown (Visible False in the designer): its click handler.
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.Button55, {EventArgs.Empty})
+            Assert.True(PumpUntil(Function() f.Button55.Text = "CrystalDiskInfo", 10))
+            Assert.True(File.Exists(Path.Combine(RunDir, "home/Desktop/Example Downloads/CrystalDiskInfo.zip")))
+            f.Dispose()
+        Finally
+            server.Kill()
+        End Try
     End Sub
 
     <Fact>
