@@ -1,4 +1,5 @@
 using System;
+using System.Collections.Generic;
 using System.Diagnostics;
 using System.Drawing;
 using System.Net;
@@ -158,11 +159,14 @@ namespace MiroTro
             Panel32.Size = new Size(555, 80);
             if (!MyProject.Computer.FileSystem.FileExists(fileName))
             {
+                Label417.Text = "2";
                 Label468.Text = "Downloading...";
                 ProgressBar52.Visible = true;
                 DownloadApp("VCREDISTX86", Download_ProgressChanged30);
+                Timer57.Enabled = true;
                 return;
             }
+            Label417.Text = "1";
             Label468.Text = "Updating...";
             if (Operators.CompareString(Label196.Text, "Your device is updating...", false) == 0)
             {
@@ -247,6 +251,8 @@ namespace MiroTro
 
         private void Timer56_Tick(object sender, EventArgs e) => WatchDownload(Timer56, ProgressBar50, Label467, Button123, () => Button123_Click(Button123, EventArgs.Empty));
 
+        private void Timer57_Tick(object sender, EventArgs e) => WatchDownload(Timer57, ProgressBar52, Label468, Button122, () => Button122_Click(Button122, EventArgs.Empty));
+
         // Install All: Label8 is the step (50 Edge … 25 Defraggler) that Timer53 and Timer59 watch.
         private (Button, Panel)[] InstallAllSteps() => new (Button, Panel)[]
         {
@@ -288,29 +294,48 @@ namespace MiroTro
             Label8.Text = "0";
         }
 
-        // The updates list: an app whose installer was started leaves the list; Label195 counts the rest.
+        // The updates list, kept by Button124 itself (a row reads as hidden while its page is): a row leaves it
+        // once its installer was started (state "1", its button disabled); a row CheckBox2 flags as not offered
+        // on this Windows build (Label381-406) is not listed, nor a removal row whose old software is absent (the
+        // sign its button reads, else the product's Uninstall entry). Label195 counts the listed rows.
+        private readonly HashSet<Panel> installedRows = new HashSet<Panel>();
+
         private void Button124_Click(object sender, EventArgs e)
         {
-            var states = new (Panel, Label)[]
+            const string Uninstall = "HKEY_LOCAL_MACHINE\\SOFTWARE\\WOW6432Node\\Microsoft\\Windows\\CurrentVersion\\Uninstall\\";
+            Func<string, string, Func<bool>> sign = (key, value) => () => MyProject.Computer.Registry.GetValue(key, value, null) != null;
+            var rows = new (Button, Panel, Label, Label, Func<bool>)[]
             {
-                (Panel12, Label449), (Panel13, Label474), (Panel14, Label475), (Panel15, Label483), (Panel16, Label476),
-                (Panel17, Label477), (Panel18, Label478), (Panel19, Label479), (Panel20, Label480), (Panel21, Label481),
-                (Panel22, Label482), (Panel25, Label499), (Panel26, Label486), (Panel27, Label487), (Panel28, Label488),
-                (Panel29, Label489), (Panel30, Label490), (Panel31, Label416), (Panel34, Label492),
+                (Button93, Panel12, Label449, Label381, null), (Button99, Panel13, Label474, Label382, null),
+                (Button100, Panel14, Label475, Label383, null), (Button101, Panel15, Label483, Label384, null),
+                (Button102, Panel16, Label476, Label385, null), (Button107, Panel17, Label477, Label386, null),
+                (Button106, Panel18, Label478, Label387, null), (Button105, Panel19, Label479, Label388, null),
+                (Button104, Panel20, Label480, Label389, null), (Button103, Panel21, Label481, Label390, null),
+                (Button117, Panel22, Label482, Label391, sign("HKEY_LOCAL_MACHINE\\SOFTWARE\\WOW6432Node\\Macromedia\\FlashPlayerPlugin\\", "UninstallerPath")),
+                (Button113, Panel23, null, Label392, sign(Uninstall + "Microsoft Edge Beta", "UninstallString")),
+                (Button112, Panel24, null, Label393, sign(Uninstall + "Microsoft Edge Dev", "UninstallString")),
+                (Button116, Panel25, Label499, Label394, sign(Uninstall + "Adobe Flash Player ActiveX", "UninstallString")),
+                (Button114, Panel26, Label486, Label395, null), (Button108, Panel27, Label487, Label396, null),
+                (Button111, Panel28, Label488, Label397, null), (Button110, Panel29, Label489, Label398, null),
+                (Button109, Panel30, Label490, Label399, null), (Button123, Panel31, Label416, Label400, null),
+                (Button122, Panel32, Label417, Label401, null), (Button120, Panel34, Label492, Label403, null),
+                (Button119, Panel35, null, Label404, sign(Uninstall + "Adobe AIR\\", "UninstallString")),
+                (Button118, Panel36, null, Label405, sign(Uninstall + "Adobe Shockwave Player\\", "UninstallString")),
+                (Button115, Panel37, null, Label406, sign(Uninstall + "Defraggler", "UninstallString")),
             };
-            foreach (var (row, state) in states)
-            {
-                if (Operators.CompareString(state.Text, "1", false) != 0)
-                    continue;
-                state.Text = "0";
-                row.Visible = false;
-            }
-            if (!Panel3.Visible)
-                return; // a row reads as hidden while its page is
             int count = 0;
-            foreach (var (_, row) in InstallAllSteps())
-                if (row.Visible)
+            foreach (var (button, row, state, optional, present) in rows)
+            {
+                if (state != null && Operators.CompareString(state.Text, "1", false) == 0 && !button.Enabled)
+                {
+                    state.Text = "0";
+                    installedRows.Add(row);
+                }
+                bool listed = !installedRows.Contains(row) && Operators.CompareString(optional.Text, "1", false) != 0 && (present == null || present());
+                row.Visible = listed;
+                if (listed)
                     count++;
+            }
             Label195.Text = Conversions.ToString(count);
         }
 

@@ -1626,6 +1626,9 @@ namespace MiroTro
         [field: AccessedThroughProperty("Label416")]
         internal virtual Label Label416 { get; set; }
 
+        [field: AccessedThroughProperty("Label417")]
+        internal virtual Label Label417 { get; set; }
+
         [field: AccessedThroughProperty("Label418")]
         internal virtual Label Label418 { get; set; }
 
@@ -2267,6 +2270,9 @@ namespace MiroTro
 
         [field: AccessedThroughProperty("Timer56")]
         internal virtual Timer Timer56 { get; set; }
+
+        [field: AccessedThroughProperty("Timer57")]
+        internal virtual Timer Timer57 { get; set; }
 
         [field: AccessedThroughProperty("Timer58")]
         internal virtual Timer Timer58 { get; set; }

@@ -435,6 +435,7 @@ namespace MiroTro
             Label409 = new Label();
             Label410 = new Label();
             Label416 = new Label();
+            Label417 = new Label();
             Label418 = new Label();
             Label419 = new Label();
             Label420 = new Label();
@@ -811,6 +812,7 @@ namespace MiroTro
             Timer52 = new Timer(components);
             Timer53 = new Timer(components);
             Timer56 = new Timer(components);
+            Timer57 = new Timer(components);
             Timer58 = new Timer(components);
             Timer59 = new Timer(components);
             Timer60 = new Timer(components);
@@ -2412,6 +2414,10 @@ namespace MiroTro
             Label416.AutoSize = true;
             Label416.Text = "";
             Label416.Visible = false;
+            Label417.Name = "Label417";
+            Label417.AutoSize = true;
+            Label417.Text = "";
+            Label417.Visible = false;
             Label418.Name = "Label418";
             Label418.AutoSize = true;
             Label418.Text = "";
@@ -3748,6 +3754,7 @@ namespace MiroTro
             Timer52.Interval = 5000;
             Timer53.Interval = 1000;
             Timer56.Interval = 1000;
+            Timer57.Interval = 1000;
             Timer58.Interval = 1000;
             Timer58.Enabled = true;
             Timer59.Interval = 1000;
@@ -4532,6 +4539,7 @@ namespace MiroTro
             RadioButton1.CheckedChanged += RadioButton1_CheckedChanged;
             Timer1.Tick += Timer1_Tick;
             Timer56.Tick += Timer56_Tick;
+            Timer57.Tick += Timer57_Tick;
             Timer4.Tick += Timer4_Tick;
             Timer5.Tick += Timer5_Tick;
             Timer10.Tick += Timer10_Tick;
@@ -4700,6 +4708,7 @@ namespace MiroTro
             Controls.Add(Label419);
             Controls.Add(Label418);
             Controls.Add(Label416);
+            Controls.Add(Label417);
             Controls.Add(Label408);
             Controls.Add(Label407);
             Controls.Add(Label406);

@@ -8,7 +8,7 @@ namespace MiroTro
     public partial class Form1 : Form
     {
         // Fills what the handlers read and nothing else sets: the shared INI paths, the Windows build and
-        // edition, the date format, the OS bitness; then the theme and the support card.
+        // edition, the date format, the OS bitness; then the theme, the support card and the updates list.
         private void Form1_Load(object sender, EventArgs e)
         {
             object commonAppData = My.MyProject.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\\SOFTWARE\\Microsoft\\Windows\\CurrentVersion\\Explorer\\Shell Folders\\", "Common AppData", null);
@@ -23,6 +23,7 @@ namespace MiroTro
             if (Operators.CompareString(ReadINI("MAIN", "DARKMODE", TextBox2.Text), "ON", false) == 0)
                 Button137_Click(Button137, EventArgs.Empty);
             Button19_Click(Button19, EventArgs.Empty);
+            Button124_Click(Button124, EventArgs.Empty);
         }
 
         // The companion windows open beside Form1 close with it.

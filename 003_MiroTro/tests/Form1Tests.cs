@@ -57,6 +57,8 @@ namespace MiroTro.Tests
 
         static string Log() { Thread.Sleep(500); return File.ReadAllText(StandInLog); }
 
+        const string Shockwave = @"SOFTWARE\WOW6432Node\Microsoft\Windows\CurrentVersion\Uninstall\Adobe Shockwave Player";
+
         static readonly string Downloads = Path.Combine(RunDir, "home/Desktop/Fabrikam Downloads");
 
         // The stand-in web server, and the run's IXRORIOData.ini fetched from it as 002_CALTARIX's Load does.
@@ -281,7 +283,7 @@ namespace MiroTro.Tests
                 if (Directory.Exists(Downloads)) Directory.Delete(Downloads, true);
                 var f = Open();
                 Click(f.Button125);
-                Assert.Equal("25", f.Label195.Text);
+                Assert.Equal("18", f.Label195.Text);
                 Click(f.Button93);
                 Assert.Equal("Downloading...", f.Label446.Text);
                 Assert.Equal("2", f.Label449.Text);
@@ -291,7 +293,7 @@ namespace MiroTro.Tests
                 Assert.Equal("edge", f.Label278.Text);
                 Click(f.Button124);
                 Assert.False(f.Panel12.Visible);
-                Assert.Equal("24", f.Label195.Text);
+                Assert.Equal("17", f.Label195.Text);
 
                 f.Label423.Text = "2";
                 Click(f.Button99);
@@ -311,8 +313,30 @@ namespace MiroTro.Tests
             finally { server.Kill(); }
         }
 
+        // A fresh start lists 18 rows (no removal row's old software is on this PC): Home counts them, CheckBox2's
+        // flags drop the apps not offered on Windows 7, and a seeded Shockwave lists its removal row.
         [Fact]
-        public void InstallAll_WalksTheListReportsAProblemAndStops()
+        public void UpdatesList_CountsTheListedRows_OptionalAndRemovalRows()
+        {
+            Seed("7601", "Client");
+            var f = Open();
+            Assert.Equal("18", f.Label195.Text);
+            Assert.True(PumpUntil(() => f.Label196.Text == "Your device has 18 updates available", 3));
+            Click(f.Button125);
+            Click(f.CheckBox2);
+            Assert.True(PumpUntil(() => f.Label195.Text == "15", 3));
+            Assert.False(f.Panel12.Visible || f.Panel13.Visible || f.Panel26.Visible || f.Panel36.Visible);
+            using (var key = Registry.LocalMachine.CreateSubKey(Shockwave))
+                key.SetValue("UninstallString", "ShockwaveUninstaller.exe /S");
+            Click(f.Button124);
+            Assert.True(f.Panel36.Visible);
+            Assert.Equal("16", f.Label195.Text);
+            f.Close();
+            Registry.LocalMachine.DeleteSubKeyTree(Shockwave);
+        }
+
+        [Fact]
+        public void VcRedistX86_DownloadsInstallsAndLeavesTheList()
         {
             using var server = DownloadServer();
             try
@@ -320,31 +344,53 @@ namespace MiroTro.Tests
                 if (Directory.Exists(Downloads)) Directory.Delete(Downloads, true);
                 var f = Open();
                 Click(f.Button125);
-                foreach (var row in f.FlowLayoutPanel1.Controls.Cast<Control>().Skip(2))
-                    row.Visible = false;
-                Click(f.Button158);
-                Assert.True(PumpUntil(() => f.Label421.Text == "(Install All Module Running)", 3));
-                Assert.True(PumpUntil(() => f.Label8.Text == "0" && !f.Timer53.Enabled, 40));
-                var log = File.ReadAllText(StandInLog);
-                Assert.Contains("installed MicrosoftEdgeSetup.exe", log);
-                Assert.Contains("installed ChromeSetup.exe", log);
-                Assert.False(f.Panel12.Visible || f.Panel13.Visible);
-                Assert.True(PumpUntil(() => f.Label421.Text == "(Install All Module Stopped)", 3));
-
-                f.Panel14.Visible = true;
-                f.Label426.Text = "3";
-                f.Label8.Text = "48";
-                f.Timer53.Enabled = true;
-                Assert.True(PumpUntil(() => f.Panel43.Visible, 3));
-                Assert.Equal("Problem installing Mozilla® Firefox™ Web Browser.", f.Label425.Text);
-
-                f.Timer53.Enabled = true;
-                Click(f.Button159);
-                Assert.False(f.Timer53.Enabled || f.Timer59.Enabled);
-                Assert.Equal("0", f.Label8.Text);
+                Click(f.Button122);
+                Assert.Equal("Downloading...", f.Label468.Text);
+                Assert.True(PumpUntil(() => File.ReadAllText(StandInLog).Contains("installed VC_redistx86.exe"), 20));
+                Assert.True(PumpUntil(() => !f.Panel32.Visible, 3));
+                Assert.Equal("17", f.Label195.Text);
                 f.Close();
             }
             finally { server.Kill(); }
+        }
+
+        [Fact]
+        public void InstallAll_FromAFreshStart_InstallsEachListedAppOnceAndEnds()
+        {
+            using var server = DownloadServer();
+            try
+            {
+                if (Directory.Exists(Downloads)) Directory.Delete(Downloads, true);
+                var f = Open();
+                Click(f.Button125);
+                Click(f.Button158);
+                Assert.True(PumpUntil(() => f.Label421.Text == "(Install All Module Running)", 3));
+                Assert.True(PumpUntil(() => f.Label421.Text == "(Install All Module Stopped)", 300));
+                var installed = File.ReadAllLines(StandInLog).Where(l => l.StartsWith("installed ")).ToList();
+                Assert.Equal(18, installed.Count);
+                Assert.Equal(installed.Count, installed.Distinct().Count());
+                Assert.Equal("0", f.Label195.Text);
+                f.Close();
+            }
+            finally { server.Kill(); }
+        }
+
+        [Fact]
+        public void InstallAll_ThirdTryReportsAProblem_StopHalts()
+        {
+            var f = Open();
+            Click(f.Button125);
+            f.Label426.Text = "3";
+            f.Label8.Text = "48";
+            f.Timer53.Enabled = true;
+            Assert.True(PumpUntil(() => f.Panel43.Visible, 3));
+            Assert.Equal("Problem installing Mozilla® Firefox™ Web Browser.", f.Label425.Text);
+
+            f.Timer53.Enabled = true;
+            Click(f.Button159);
+            Assert.False(f.Timer53.Enabled || f.Timer59.Enabled);
+            Assert.Equal("0", f.Label8.Text);
+            f.Close();
         }
 
         [Fact]
@@ -353,6 +399,8 @@ namespace MiroTro.Tests
             using var server = DownloadServer();
             try
             {
+                using (var key = Registry.LocalMachine.CreateSubKey(Shockwave))
+                    key.SetValue("UninstallString", "ShockwaveUninstaller.exe /S");
                 var f = Open();
                 AnsweringMessageBoxes(() => { Click(f.Button112); Click(f.Button115); Click(f.Button118); });
                 var log = Log();
@@ -372,7 +420,7 @@ namespace MiroTro.Tests
                 Assert.Contains("opened ms-settings:appsfeatures", Log());
                 f.Close();
             }
-            finally { server.Kill(); }
+            finally { server.Kill(); Registry.LocalMachine.DeleteSubKeyTree(Shockwave); }
         }
 
         [Fact]
