@@ -42,12 +42,14 @@ run-tests:
 	    $(STUBS)/suite-env.sh run/test/$$name dotnet test $$proj --no-build -nologo -v q || status=1; \
 	done; exit $$status
 
-# Parts that 009_BraraVo starts, put where its code looks for them: ObbeZa.exe by name (on PATH, in
-# run/path) and SelviNix.exe in <CommonApplicationData>\Northwind Tech\IXRORIO\Web (/usr/share under Mono).
+# Parts that others start, as starters of this build's program in run/path (on PATH): ObbeZa.exe, which 009
+# starts by name; SelviNix.exe and BraraVo.exe, which the links suite-env.sh makes at their Windows paths
+# (stubs/installed-part) start. 003's check of C:\ProgramData\...\IXRORIOData.ini (Mono looks for that
+# name in the working folder) finds the run's data file.
 link-parts:
-	@mkdir -p run/path "/usr/share/Northwind Tech/IXRORIO"
-	@printf '#!/bin/sh\nexec mono "%s" "$$@"\n' $(CURDIR)/008_ObbeZa/src/bin/Debug/net48/ObbeZa.exe > run/path/ObbeZa.exe
-	@chmod +x run/path/ObbeZa.exe && ln -sfn $(CURDIR)/006_SelviNix/src/bin/Debug/net48 "/usr/share/Northwind Tech/IXRORIO/Web"
+	@mkdir -p run/path && for exe in 008_ObbeZa/src/bin/Debug/net48/ObbeZa.exe 006_SelviNix/src/bin/Debug/net48/SelviNix.exe 009_BraraVo/src/bin/Debug/net48/BraraVo.exe; do \
+	    printf '#!/bin/sh\nexec mono "%s" "$$@"\n' $(CURDIR)/$$exe > run/path/$${exe##*/} && chmod +x run/path/$${exe##*/}; done
+	@ln -sfn "$(CURDIR)/run/ProgramData/Northwind Tech/IXRORIO/IXRORIOData.ini" '003_MiroTro/src/bin/Debug/net48/C:\ProgramData\Northwind Tech\IXRORIO\IXRORIOData.ini'
 
 run: build link-parts
 	@test -n "$(APP)" || { echo "usage: make run APP=<Name>"; exit 2; }

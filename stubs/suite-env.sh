@@ -29,8 +29,16 @@ link() { # $1 list, $2 stand-in: each name of the list becomes a link to it in $
 }
 link uris.txt shell-open
 link windows-programs.txt windows-program
-# Mono runs "c:\windows\system32\cmd.exe" (003_MiroTro's winget calls) as /windows/system32/cmd.exe
-[ -e /windows/system32/cmd.exe ] || { mkdir -p /windows/system32 && ln -sf "$stubs/cmd.exe" /windows/system32/cmd.exe; } 2>/dev/null || true
+# Mono's shell-execute start of C:\A\B runs /A/B (drive dropped, case kept): the programs the parts start
+# by such paths are linked there, if missing (/usr/share is Mono's CommonApplicationData)
+root() { [ -e "$1" ] || { mkdir -p "$(dirname "$1")" && ln -sf "$stubs/$2" "$1"; } 2>/dev/null || true; }
+root /windows/system32/cmd.exe cmd.exe # 003_MiroTro's winget calls
+root /Windows/System32/cmd.exe cmd.exe # 009_BraraVo's Repair Microsoft Store (WSReset)
+for name in /Windows/System32/Taskmgr.exe /windows/system32/comexp.msc /windows/system32/gpedit.msc; do root $name windows-program; done
+[ ! -L "/usr/share/Northwind Tech/IXRORIO/Web" ] || rm -f "/usr/share/Northwind Tech/IXRORIO/Web" # earlier runs' link to 006's folder
+root "/usr/share/Northwind Tech/IXRORIO/Web/SelviNix.exe" installed-part # 009's Password buttons
+root "/Program Files/Northwind Tech/Northwind Helpdesk/BraraVo.exe" installed-part # 006's close
+root "/Program Files/Northwind Tech/Northwind Helpdesk/Northwind Helpdesk.exe" bin/suite-program
 export MONO_IOMAP=all MONO_REGISTRY_PATH="$run/registry" STANDIN_LOG="$run/standins.log" RUN_DIR="$run"
 export PATH="$stubs:$stubs/bin:$PATH:$run/path" LD_LIBRARY_PATH="$stubs/bin${LD_LIBRARY_PATH:+:$LD_LIBRARY_PATH}"
 export USERPROFILE="$run/home" XDG_DESKTOP_DIR="$run/home/Desktop" # Mono's SpecialFolder.Desktop, as on Windows

@@ -14,7 +14,7 @@ using Xunit;
 
 namespace MiroTro.Tests
 {
-    public class Form1Tests
+    public partial class Form1Tests
     {
         static readonly string RunDir = Environment.GetEnvironmentVariable("RUN_DIR");
         static readonly string ConfigIni = Path.Combine(RunDir, "ProgramData/Northwind Tech/IXRORIO/IXRORIOConfig.ini");

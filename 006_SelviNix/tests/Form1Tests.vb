@@ -77,13 +77,16 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub Close_Closes_WhenBraraVoRunsAndCannotBeStartedBack()
-        ' BraraVo runs, but its C:\Program Files path finds nothing here: closing goes on.
+    Public Sub Close_StartsBraraVoBack_WhenItRuns()
+        ' Its C:\Program Files path runs the run's BraraVo.exe (make run: a starter of 009's program; here a stand-in).
+        File.Copy(Path.Combine(Folder, "BraraVo"), Path.Combine(Environment.GetEnvironmentVariable("RUN_DIR"), "path/BraraVo.exe"), True)
         Using caller = Process.Start(Path.Combine(Folder, "BraraVo"))
             Dim f = ShowBrowser()
             f.ExitToolStripMenuItem.PerformClick()
             Assert.True(f.IsDisposed)
             caller.Kill()
         End Using
+        Pump(1)
+        Assert.Contains("started BraraVo.exe", File.ReadAllText(Environment.GetEnvironmentVariable("STANDIN_LOG")))
     End Sub
 End Class

@@ -174,6 +174,10 @@ Partial Public Class Form1
         End Try
     End Sub
 
+    Private Sub Button126_Click(sender As Object, e As EventArgs) Handles Button126.Click
+        Shell("control powercfg.cpl", AppWinStyle.NormalFocus)
+    End Sub
+
     ''' <summary>
     ''' Closes Panel1 and undoes Button36_Click by re-enabling the same buttons.
     ''' </summary>

@@ -129,12 +129,43 @@ Public Class Form1Tests
         Assert.False(f.Button26.Enabled)
         Click(f.Button120)
         Click(f.Button121)
+        Click(f.Button126)
         Assert.Equal("powercfg.exe -restoredefaultschemes", Clipboard.GetText())
         Click(f.Label291)
         Assert.False(f.Panel1.Visible)
         Assert.True(f.Button26.Enabled)
         f.Dispose()
         Assert.True(Logged("ran powercfg.exe -duplicatescheme e9a42b02-d5df-448d-aa00-03f14749eb61"))
+        Assert.True(Logged("ran control powercfg.cpl"))
+    End Sub
+
+    <Fact>
+    Public Sub System32Tools_StartByTheirWindowsPaths()
+        File.WriteAllText(StandInLog, "")
+        Dim f = Open()
+        Click(f.Label2)
+        Assert.Equal(0, Click(f.Button51)) ' Task Manager
+        Click(f.Label14)
+        Assert.Equal(0, Click(f.Button45)) ' Component Services
+        Assert.Equal(0, Click(f.Button47)) ' Group Policy Editor
+        Click(f.Label5)
+        Assert.Equal(0, Click(f.Button60)) ' Repair Microsoft Store
+        f.Dispose()
+        For Each line In {"ran Taskmgr.exe", "ran comexp.msc", "ran gpedit.msc", "ran cmd.exe /c WSReset", "ran WSReset.exe"}
+            Assert.True(Logged(line), line)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub PasswordButtons_StartSelviNixFromCommonAppData()
+        ' Its Windows path runs the run's SelviNix.exe (make run: a starter of 006's program; here a stand-in).
+        File.Copy(Path.Combine(Folder, "IXRORIO_RAA_2.exe"), Path.Combine(RunDir, "path/SelviNix.exe"), True)
+        Dim f = Open()
+        Click(f.Label2)
+        Assert.Equal(1, Click(f.Button53, DialogResult.OK))
+        Assert.Equal(1, Click(f.Button54, DialogResult.OK))
+        f.Dispose()
+        Assert.True(PumpUntil(Function() File.ReadAllText(StandInLog).Split(vbLf).Count(Function(l) l = "started SelviNix.exe") = 2, 5))
     End Sub
 
     <Fact>
