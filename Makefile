@@ -44,11 +44,15 @@ run-tests:
 
 # Parts that others start, as starters of this build's program in run/path (on PATH): ObbeZa.exe, which 009
 # starts by name; SelviNix.exe and BraraVo.exe, which the links suite-env.sh makes at their Windows paths
-# (stubs/installed-part) start. 003's check of C:\ProgramData\...\IXRORIOData.ini (Mono looks for that
-# name in the working folder) finds the run's data file.
+# (stubs/installed-part) start. Mono names every program's process after the file it runs as (mono-sgen):
+# these and the program make run starts run as a link to mono named after them (run/mono/<Name>), so a
+# process-name check finds them as on Windows (006 and 008 look for BraraVo). 003's check of
+# C:\ProgramData\...\IXRORIOData.ini (Mono looks for that name in the working folder) finds the run's data file.
+MONO := $(realpath $(shell command -v mono))
 link-parts:
-	@mkdir -p run/path && for exe in 008_ObbeZa/src/bin/Debug/net48/ObbeZa.exe 006_SelviNix/src/bin/Debug/net48/SelviNix.exe 009_BraraVo/src/bin/Debug/net48/BraraVo.exe; do \
-	    printf '#!/bin/sh\nexec mono "%s" "$$@"\n' $(CURDIR)/$$exe > run/path/$${exe##*/} && chmod +x run/path/$${exe##*/}; done
+	@mkdir -p run/path run/mono && for app in ObbeZa SelviNix BraraVo $(APP); do ln -f $(MONO) run/mono/$$app 2>/dev/null || cp -f $(MONO) run/mono/$$app; done
+	@for exe in 008_ObbeZa/src/bin/Debug/net48/ObbeZa.exe 006_SelviNix/src/bin/Debug/net48/SelviNix.exe 009_BraraVo/src/bin/Debug/net48/BraraVo.exe; do \
+	    app=$$(basename $$exe .exe); printf '#!/bin/sh\nexec "%s" "%s" "$$@"\n' $(CURDIR)/run/mono/$$app $(CURDIR)/$$exe > run/path/$$app.exe && chmod +x run/path/$$app.exe; done
 	@ln -sfn "$(CURDIR)/run/ProgramData/Northwind Tech/IXRORIO/IXRORIOData.ini" '003_MiroTro/src/bin/Debug/net48/C:\ProgramData\Northwind Tech\IXRORIO\IXRORIOData.ini'
 
 run: build link-parts
@@ -56,7 +60,7 @@ run: build link-parts
 	@# EVLARO closes unless the main app runs: its stand-in (up a few seconds each) is started first, and again
 	@[ "$(APP)" != EVLARO ] || (cd 001_EVLARO/src/bin/Debug/net48 && for i in 1 2 3 4 5; do STANDIN_LOG=$(CURDIR)/run/standins.log "./Northwind Tech Help" & sleep 4; done) &
 	@exe=$$(ls *_$(APP)/src/bin/Debug/net48/$(APP).exe) && cd "$$(dirname $$exe)" && \
-	    $(STUBS)/suite-env.sh $(CURDIR)/run $(STUBS)/download-server.py $(CURDIR)/run mono $(APP).exe
+	    $(STUBS)/suite-env.sh $(CURDIR)/run $(STUBS)/download-server.py $(CURDIR)/run $(CURDIR)/run/mono/$(APP) $(APP).exe
 
 clean:
 	rm -rf run $(STUBS)/bin */src/bin */src/obj */tests/bin */tests/obj
