@@ -477,6 +477,7 @@ public partial class Form1 : Form
         }
         else if (MyProject.Computer.FileSystem.FileExists(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + "\\Fabrikam Downloads\\BraveBrowserSetup.exe"))
         {
+            Button114.Enabled = false;
             Label486.Text = "1";
             PictureBox56.Image = PictureBox39.Image;
             PictureBox56.Visible = true;
@@ -521,6 +522,7 @@ public partial class Form1 : Form
         }
         else
         {
+            Button114.Enabled = false;
             Label486.Text = "2";
             PictureBox56.Image = PictureBox39.Image;
             PictureBox56.Visible = true;
