@@ -295,41 +295,59 @@ namespace MiroTro
         }
 
         // The updates list, kept by Button124 itself (a row reads as hidden while its page is): a row leaves it
-        // once its installer was started (state "1", its button disabled); a row CheckBox2 flags as not offered
-        // on this Windows build (Label381-406) is not listed, nor a removal row whose old software is absent (the
-        // sign its button reads, else the product's Uninstall entry). Label195 counts the listed rows.
+        // once its installer was started (state "1", its button disabled); a start whose catch enabled the
+        // button again failed, and the row is shown as before the click, ready for the next try; a row CheckBox2
+        // flags as not offered on this Windows build (Label381-406) is not listed, nor a removal row whose old
+        // software is absent (the sign its button reads, else the product's Uninstall entry). Label195 counts
+        // the listed rows.
         private readonly HashSet<Panel> installedRows = new HashSet<Panel>();
 
         private void Button124_Click(object sender, EventArgs e)
         {
             const string Uninstall = "HKEY_LOCAL_MACHINE\\SOFTWARE\\WOW6432Node\\Microsoft\\Windows\\CurrentVersion\\Uninstall\\";
             Func<string, string, Func<bool>> sign = (key, value) => () => MyProject.Computer.Registry.GetValue(key, value, null) != null;
-            var rows = new (Button, Panel, Label, Label, Func<bool>)[]
+            var rows = new (Button, Panel, Label, Label, Func<bool>, Label, PictureBox)[]
             {
-                (Button93, Panel12, Label449, Label381, null), (Button99, Panel13, Label474, Label382, null),
-                (Button100, Panel14, Label475, Label383, null), (Button101, Panel15, Label483, Label384, null),
-                (Button102, Panel16, Label476, Label385, null), (Button107, Panel17, Label477, Label386, null),
-                (Button106, Panel18, Label478, Label387, null), (Button105, Panel19, Label479, Label388, null),
-                (Button104, Panel20, Label480, Label389, null), (Button103, Panel21, Label481, Label390, null),
-                (Button117, Panel22, Label482, Label391, sign("HKEY_LOCAL_MACHINE\\SOFTWARE\\WOW6432Node\\Macromedia\\FlashPlayerPlugin\\", "UninstallerPath")),
-                (Button113, Panel23, null, Label392, sign(Uninstall + "Microsoft Edge Beta", "UninstallString")),
-                (Button112, Panel24, null, Label393, sign(Uninstall + "Microsoft Edge Dev", "UninstallString")),
-                (Button116, Panel25, Label499, Label394, sign(Uninstall + "Adobe Flash Player ActiveX", "UninstallString")),
-                (Button114, Panel26, Label486, Label395, null), (Button108, Panel27, Label487, Label396, null),
-                (Button111, Panel28, Label488, Label397, null), (Button110, Panel29, Label489, Label398, null),
-                (Button109, Panel30, Label490, Label399, null), (Button123, Panel31, Label416, Label400, null),
-                (Button122, Panel32, Label417, Label401, null), (Button120, Panel34, Label492, Label403, null),
-                (Button119, Panel35, null, Label404, sign(Uninstall + "Adobe AIR\\", "UninstallString")),
-                (Button118, Panel36, null, Label405, sign(Uninstall + "Adobe Shockwave Player\\", "UninstallString")),
-                (Button115, Panel37, null, Label406, sign(Uninstall + "Defraggler", "UninstallString")),
+                (Button93, Panel12, Label449, Label381, null, Label446, PictureBox40),
+                (Button99, Panel13, Label474, Label382, null, Label447, PictureBox42),
+                (Button100, Panel14, Label475, Label383, null, Label450, PictureBox44),
+                (Button101, Panel15, Label483, Label384, null, Label451, PictureBox45),
+                (Button102, Panel16, Label476, Label385, null, Label452, PictureBox46),
+                (Button107, Panel17, Label477, Label386, null, Label453, PictureBox47),
+                (Button106, Panel18, Label478, Label387, null, Label454, PictureBox48),
+                (Button105, Panel19, Label479, Label388, null, Label455, PictureBox49),
+                (Button104, Panel20, Label480, Label389, null, Label456, PictureBox50),
+                (Button103, Panel21, Label481, Label390, null, Label457, PictureBox51),
+                (Button117, Panel22, Label482, Label391, sign("HKEY_LOCAL_MACHINE\\SOFTWARE\\WOW6432Node\\Macromedia\\FlashPlayerPlugin\\", "UninstallerPath"), Label458, PictureBox52),
+                (Button113, Panel23, null, Label392, sign(Uninstall + "Microsoft Edge Beta", "UninstallString"), null, null),
+                (Button112, Panel24, null, Label393, sign(Uninstall + "Microsoft Edge Dev", "UninstallString"), null, null),
+                (Button116, Panel25, Label499, Label394, sign(Uninstall + "Adobe Flash Player ActiveX", "UninstallString"), Label459, PictureBox53),
+                (Button114, Panel26, Label486, Label395, null, Label462, PictureBox56),
+                (Button108, Panel27, Label487, Label396, null, Label463, PictureBox57),
+                (Button111, Panel28, Label488, Label397, null, Label464, PictureBox58),
+                (Button110, Panel29, Label489, Label398, null, Label465, PictureBox59),
+                (Button109, Panel30, Label490, Label399, null, Label466, PictureBox60),
+                (Button123, Panel31, Label416, Label400, null, Label467, PictureBox61),
+                (Button122, Panel32, Label417, Label401, null, Label468, PictureBox62),
+                (Button120, Panel34, Label492, Label403, null, Label470, PictureBox64),
+                (Button119, Panel35, null, Label404, sign(Uninstall + "Adobe AIR\\", "UninstallString"), null, null),
+                (Button118, Panel36, null, Label405, sign(Uninstall + "Adobe Shockwave Player\\", "UninstallString"), null, null),
+                (Button115, Panel37, null, Label406, sign(Uninstall + "Defraggler", "UninstallString"), null, null),
             };
             int count = 0;
-            foreach (var (button, row, state, optional, present) in rows)
+            foreach (var (button, row, state, optional, present, status, spinner) in rows)
             {
-                if (state != null && Operators.CompareString(state.Text, "1", false) == 0 && !button.Enabled)
+                if (state != null && Operators.CompareString(state.Text, "1", false) == 0)
                 {
+                    if (!button.Enabled)
+                        installedRows.Add(row);
+                    else
+                    {
+                        status.Visible = false;
+                        spinner.Visible = false;
+                        row.Height = 49;
+                    }
                     state.Text = "0";
-                    installedRows.Add(row);
                 }
                 bool listed = !installedRows.Contains(row) && Operators.CompareString(optional.Text, "1", false) != 0 && (present == null || present());
                 row.Visible = listed;

@@ -55,6 +55,8 @@ namespace MiroTro.Tests
             return f;
         }
 
+        static bool ShowsOwnName(Control page) => page.Controls.Cast<Control>().Any(c => c.Visible && (c.Text == c.Name || ShowsOwnName(c)));
+
         static string Log() { Thread.Sleep(500); return File.ReadAllText(StandInLog); }
 
         const string Shockwave = @"SOFTWARE\WOW6432Node\Microsoft\Windows\CurrentVersion\Uninstall\Adobe Shockwave Player";
@@ -209,6 +211,9 @@ namespace MiroTro.Tests
             Assert.True(PumpUntil(() => !f.Panel2.Controls.Cast<Control>().Any(c => c.Visible && c.Text == c.Name), 3));
             Click(f.Button125);
             Assert.True(f.Panel3.Visible && !f.Panel2.Visible);
+            Assert.False(ShowsOwnName(f.Panel3));
+            Click(f.Button127);
+            Assert.False(ShowsOwnName(f.FlowLayoutPanel2));
             Click(f.Button130);
             Assert.True(f.Panel2.Visible && !f.Panel3.Visible);
             Click(f.Button78);
@@ -295,16 +300,21 @@ namespace MiroTro.Tests
                 Assert.False(f.Panel12.Visible);
                 Assert.Equal("17", f.Label195.Text);
 
-                f.Label423.Text = "2";
+                // An installer that fails to start: the error shows, the page is ready again with the row still
+                // listed, and the third try is the one the try count stops.
+                File.WriteAllText(Path.Combine(Downloads, "ChromeSetup.exe"), "");
+                for (var tries = 1; tries <= 2; tries++)
+                {
+                    Click(f.Button99);
+                    Assert.Equal(tries.ToString(), f.Label423.Text);
+                    Assert.True(f.Label410.Visible);
+                    Assert.Contains("Chrome", f.Label410.Text);
+                    Assert.True(PumpUntil(() => f.Label196.Text == "Your device has 17 updates available" && f.Button103.Left == 456 && !f.Label447.Visible, 3));
+                    Assert.True(f.Panel13.Visible && f.Button99.Enabled);
+                    Assert.Equal("17", f.Label195.Text);
+                }
                 Click(f.Button99);
                 Assert.Equal("3", f.Label423.Text);
-                Assert.True(f.Button99.Enabled);
-
-                f.Label423.Text = "0";
-                File.WriteAllText(Path.Combine(Downloads, "ChromeSetup.exe"), "");
-                Click(f.Button99);
-                Assert.True(f.Label410.Visible);
-                Assert.Contains("Chrome", f.Label410.Text);
                 f.TextBox1.Text = Path.Combine(RunDir, "missing.ini");
                 Click(f.Button47);
                 Assert.True(f.Label241.Visible);
