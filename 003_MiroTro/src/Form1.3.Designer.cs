@@ -698,8 +698,6 @@ namespace MiroTro
             Label390.Text = "0";
             Label391.Text = "0";
             Label392.Text = "0";
-            Label393.Text = "0";
-            Label394.Text = "0";
             Label396.Text = "0";
             Label397.Text = "0";
             Label398.Text = "0";

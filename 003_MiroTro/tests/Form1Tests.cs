@@ -60,6 +60,7 @@ namespace MiroTro.Tests
         static string Log() { Thread.Sleep(500); return File.ReadAllText(StandInLog); }
 
         const string Shockwave = @"SOFTWARE\WOW6432Node\Microsoft\Windows\CurrentVersion\Uninstall\Adobe Shockwave Player";
+        const string FlashActiveX = @"SOFTWARE\WOW6432Node\Microsoft\Windows\CurrentVersion\Uninstall\Adobe Flash Player ActiveX";
 
         static readonly string Downloads = Path.Combine(RunDir, "home/Desktop/Fabrikam Downloads");
 
@@ -324,7 +325,8 @@ namespace MiroTro.Tests
         }
 
         // A fresh start lists 18 rows (no removal row's old software is on this PC): Home counts them, CheckBox2's
-        // flags drop the apps not offered on Windows 7, and a seeded Shockwave lists its removal row.
+        // flags drop the apps not offered on Windows 7 (Flash ActiveX's removal row among them), and a seeded
+        // Shockwave lists its removal row.
         [Fact]
         public void UpdatesList_CountsTheListedRows_OptionalAndRemovalRows()
         {
@@ -336,13 +338,16 @@ namespace MiroTro.Tests
             Click(f.CheckBox2);
             Assert.True(PumpUntil(() => f.Label195.Text == "15", 3));
             Assert.False(f.Panel12.Visible || f.Panel13.Visible || f.Panel26.Visible || f.Panel36.Visible);
-            using (var key = Registry.LocalMachine.CreateSubKey(Shockwave))
-                key.SetValue("UninstallString", "ShockwaveUninstaller.exe /S");
+            foreach (var product in new[] { Shockwave, FlashActiveX })
+                using (var key = Registry.LocalMachine.CreateSubKey(product))
+                    key.SetValue("UninstallString", "Uninstaller.exe /S");
             Click(f.Button124);
             Assert.True(f.Panel36.Visible);
+            Assert.False(f.Panel25.Visible);
             Assert.Equal("16", f.Label195.Text);
             f.Close();
             Registry.LocalMachine.DeleteSubKeyTree(Shockwave);
+            Registry.LocalMachine.DeleteSubKeyTree(FlashActiveX);
         }
 
         [Fact]
