@@ -32,7 +32,7 @@ public partial class Form1 : System.Windows.Forms.Form
                 }
                 else
                 {
-                    Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, "10.13.2026", FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
+                    Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, new DateTime(2026, 10, 13), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
                 }
 
                 Days = Conversions.ToDouble(Label101.Text);
@@ -77,7 +77,7 @@ public partial class Form1 : System.Windows.Forms.Form
                 }
                 else
                 {
-                    Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, "10.10.2034", FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
+                    Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, new DateTime(2034, 10, 10), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
                 }
 
                 Days = Conversions.ToDouble(Label101.Text);
@@ -122,7 +122,7 @@ public partial class Form1 : System.Windows.Forms.Form
                 }
                 else
                 {
-                    Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, "10.13.2026", FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
+                    Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, new DateTime(2026, 10, 13), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
                 }
 
                 Days = Conversions.ToDouble(Label101.Text);
@@ -165,7 +165,7 @@ public partial class Form1 : System.Windows.Forms.Form
             }
             else
             {
-                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, "11.11.2025", FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
+                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, new DateTime(2025, 11, 11), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
             }
 
             Days = Conversions.ToDouble(Label101.Text);
@@ -207,7 +207,7 @@ public partial class Form1 : System.Windows.Forms.Form
             }
             else
             {
-                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, "10.08.2024", FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
+                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, new DateTime(2024, 10, 8), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
             }
 
             Days = Conversions.ToDouble(Label101.Text);
@@ -249,7 +249,7 @@ public partial class Form1 : System.Windows.Forms.Form
             }
             else
             {
-                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, "10.10.2023", FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
+                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, new DateTime(2023, 10, 10), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
             }
 
             Days = Conversions.ToDouble(Label101.Text);
@@ -279,7 +279,7 @@ public partial class Form1 : System.Windows.Forms.Form
         if (Operators.CompareString(Label72.Text, Label233.Text, false) == 0)
         {
             // Insider Program - Release Preview
-            Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, "11.12.2022", FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
+            Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, new DateTime(2022, 11, 12), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
 
             string strDateTime = Conversions.ToString(System.DateTime.Now);
             DateTime enteredDate = Convert.ToDateTime(strDateTime);
@@ -294,7 +294,7 @@ public partial class Form1 : System.Windows.Forms.Form
             }
             else
             {
-                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, "11.12.2022", FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
+                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, new DateTime(2022, 11, 12), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
             }
 
             Days = Conversions.ToDouble(Label101.Text);
@@ -337,7 +337,7 @@ public partial class Form1 : System.Windows.Forms.Form
             }
             else
             {
-                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, "11.12.2022", FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
+                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, new DateTime(2022, 11, 12), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
             }
 
             Days = Conversions.ToDouble(Label101.Text);
@@ -380,7 +380,7 @@ public partial class Form1 : System.Windows.Forms.Form
             }
             else
             {
-                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, "11.12.2022", FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
+                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, new DateTime(2022, 11, 12), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
             }
 
             Days = Conversions.ToDouble(Label101.Text);
@@ -422,7 +422,7 @@ public partial class Form1 : System.Windows.Forms.Form
             }
             else
             {
-                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, "10.14.2031", FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
+                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, new DateTime(2031, 10, 14), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
             }
 
             Days = Conversions.ToDouble(Label101.Text);
@@ -467,7 +467,7 @@ public partial class Form1 : System.Windows.Forms.Form
                 }
                 else
                 {
-                    Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, "10.14.2026", FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
+                    Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, new DateTime(2026, 10, 14), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
                 }
 
                 Days = Conversions.ToDouble(Label101.Text);
@@ -511,7 +511,7 @@ public partial class Form1 : System.Windows.Forms.Form
                 }
                 else
                 {
-                    Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, "10.14.2025", FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
+                    Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, new DateTime(2025, 10, 14), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
                 }
 
                 Days = Conversions.ToDouble(Label101.Text);
@@ -554,7 +554,7 @@ public partial class Form1 : System.Windows.Forms.Form
             }
             else
             {
-                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, "12.13.2022", FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
+                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, new DateTime(2022, 12, 13), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
             }
 
             Days = Conversions.ToDouble(Label101.Text);
@@ -596,7 +596,7 @@ public partial class Form1 : System.Windows.Forms.Form
             }
             else
             {
-                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, "12.13.2022", FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
+                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, new DateTime(2022, 12, 13), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
             }
 
             Days = Conversions.ToDouble(Label101.Text);
@@ -638,7 +638,7 @@ public partial class Form1 : System.Windows.Forms.Form
             }
             else
             {
-                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, "05.10.2022", FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
+                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, new DateTime(2022, 5, 10), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
             }
 
             Days = Conversions.ToDouble(Label101.Text);
@@ -680,7 +680,7 @@ public partial class Form1 : System.Windows.Forms.Form
             }
             else
             {
-                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, "12.14.2021", FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
+                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, new DateTime(2021, 12, 14), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
             }
 
             Days = Conversions.ToDouble(Label101.Text);
@@ -722,7 +722,7 @@ public partial class Form1 : System.Windows.Forms.Form
             }
             else
             {
-                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, "05.11.2021", FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
+                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, new DateTime(2021, 5, 11), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
             }
 
             Days = Conversions.ToDouble(Label101.Text);
@@ -764,7 +764,7 @@ public partial class Form1 : System.Windows.Forms.Form
             }
             else
             {
-                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, "12.08.2020", FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
+                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, new DateTime(2020, 12, 8), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
             }
 
             Days = Conversions.ToDouble(Label101.Text);
@@ -808,7 +808,7 @@ public partial class Form1 : System.Windows.Forms.Form
                 }
                 else
                 {
-                    Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, "01.09.2024", FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
+                    Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, new DateTime(2024, 1, 9), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
                 }
 
                 Days = Conversions.ToDouble(Label101.Text);
@@ -848,7 +848,7 @@ public partial class Form1 : System.Windows.Forms.Form
                     }
                     else
                     {
-                        Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, "01.09.2024", FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
+                        Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, new DateTime(2024, 1, 9), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
                     }
 
                     Days = Conversions.ToDouble(Label101.Text);
@@ -888,7 +888,7 @@ public partial class Form1 : System.Windows.Forms.Form
                         }
                         else
                         {
-                            Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, "11.10.2020", FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
+                            Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, new DateTime(2020, 11, 10), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
                         }
 
                         Days = Conversions.ToDouble(Label101.Text);
@@ -932,7 +932,7 @@ public partial class Form1 : System.Windows.Forms.Form
             }
             else
             {
-                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, "11.12.2019", FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
+                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, new DateTime(2019, 11, 12), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
             }
 
             Days = Conversions.ToDouble(Label101.Text);
@@ -974,7 +974,7 @@ public partial class Form1 : System.Windows.Forms.Form
             }
             else
             {
-                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, "04.09.2019", FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
+                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, new DateTime(2019, 4, 9), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
             }
 
             Days = Conversions.ToDouble(Label101.Text);
@@ -1016,7 +1016,7 @@ public partial class Form1 : System.Windows.Forms.Form
             }
             else
             {
-                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, "10.09.2018", FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
+                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, new DateTime(2018, 10, 9), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
             }
 
             Days = Conversions.ToDouble(Label101.Text);
@@ -1058,7 +1058,7 @@ public partial class Form1 : System.Windows.Forms.Form
             }
             else
             {
-                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, "04.10.2018", FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
+                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, new DateTime(2018, 4, 10), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
             }
 
             Days = Conversions.ToDouble(Label101.Text);
@@ -1100,7 +1100,7 @@ public partial class Form1 : System.Windows.Forms.Form
             }
             else
             {
-                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, "10.10.2017", FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
+                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, new DateTime(2017, 10, 10), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
             }
 
             Days = Conversions.ToDouble(Label101.Text);
@@ -1142,7 +1142,7 @@ public partial class Form1 : System.Windows.Forms.Form
             }
             else
             {
-                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, "05.09.2017", FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
+                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, new DateTime(2017, 5, 9), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
             }
 
             Days = Conversions.ToDouble(Label101.Text);
@@ -1186,7 +1186,7 @@ public partial class Form1 : System.Windows.Forms.Form
                 }
                 else
                 {
-                    Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, "10.10.2023", FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
+                    Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, new DateTime(2023, 10, 10), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
                 }
 
                 Days = Conversions.ToDouble(Label101.Text);
@@ -1227,7 +1227,7 @@ public partial class Form1 : System.Windows.Forms.Form
                 }
                 else
                 {
-                    Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, "01.10.2023", FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
+                    Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, new DateTime(2023, 1, 10), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
                 }
 
                 Days = Conversions.ToDouble(Label101.Text);
@@ -1269,7 +1269,7 @@ public partial class Form1 : System.Windows.Forms.Form
             }
             else
             {
-                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, "01.12.2016", FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
+                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, new DateTime(2016, 1, 12), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
             }
 
             Days = Conversions.ToDouble(Label101.Text);
@@ -1312,7 +1312,7 @@ public partial class Form1 : System.Windows.Forms.Form
             }
             else
             {
-                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, "01.14.2020", FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
+                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, new DateTime(2020, 1, 14), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
             }
 
             Days = Conversions.ToDouble(Label101.Text);
@@ -1354,7 +1354,7 @@ public partial class Form1 : System.Windows.Forms.Form
             }
             else
             {
-                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, "04.09.2013", FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
+                Label101.Text = Conversions.ToString(DateAndTime.DateDiff("d", System.DateTime.Now, new DateTime(2013, 4, 9), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1));
             }
 
             Days = Conversions.ToDouble(Label101.Text);

@@ -1,6 +1,7 @@
 using System;
 using System.Diagnostics;
 using System.Drawing;
+using System.Globalization;
 using System.IO;
 using System.Linq;
 using System.Reflection;
@@ -120,6 +121,17 @@ namespace MiroTro.Tests
             Click(f.Button37);
             Assert.Contains("opened https://learn.microsoft.com/en-us/lifecycle/products/windows-11-home-and-pro", Log());
             f.Close();
+
+            var culture = CultureInfo.CurrentCulture;
+            CultureInfo.CurrentCulture = new CultureInfo("de-DE");
+            try
+            {
+                Seed("7601", "Client");
+                f = Open();
+                Assert.Equal("Support Ended | 01/14/2020", f.Label130.Text);
+                f.Close();
+            }
+            finally { CultureInfo.CurrentCulture = culture; }
         }
 
         [Fact]
