@@ -1026,7 +1026,6 @@ namespace MiroTro
 						catch (Exception ex)
 						{
 							ProjectData.SetProjectError(ex);
-							Exception ex2 = ex;
 							Label408.Text = "1";
 							Button123.Enabled = true;
 							Timer20.Enabled = false;

@@ -137,7 +137,6 @@ namespace MiroTro
           catch (Exception ex)
           {
             ProjectData.SetProjectError(ex);
-            Exception exception = ex;
             this.Label408.Text = "1";
             this.Button116.Enabled = true;
             this.Timer20.Enabled = false;
@@ -209,7 +208,6 @@ namespace MiroTro
         catch (Exception ex)
         {
           ProjectData.SetProjectError(ex);
-          Exception exception = ex;
           this.Label408.Text = "1";
           this.Button116.Enabled = true;
           this.Timer20.Enabled = false;
@@ -262,7 +260,6 @@ namespace MiroTro
         catch (Exception ex)
         {
           ProjectData.SetProjectError(ex);
-          Exception exception = ex;
           this.Label408.Text = "1";
           this.Button116.Enabled = true;
           this.Timer20.Enabled = false;
@@ -315,7 +312,6 @@ namespace MiroTro
         catch (Exception ex)
         {
           ProjectData.SetProjectError(ex);
-          Exception exception = ex;
           this.Label408.Text = "1";
           this.Button116.Enabled = true;
           this.Timer20.Enabled = false;
@@ -533,7 +529,6 @@ namespace MiroTro
           catch (Exception ex)
           {
             ProjectData.SetProjectError(ex);
-            Exception exception = ex;
             this.Label408.Text = "1";
             this.Button138.Enabled = true;
             this.Timer20.Enabled = false;
@@ -598,7 +593,6 @@ namespace MiroTro
           catch (Exception ex)
           {
             ProjectData.SetProjectError(ex);
-            Exception exception = ex;
             this.Label408.Text = "1";
             this.Button139.Enabled = true;
             this.Timer20.Enabled = false;

@@ -125,7 +125,6 @@ public partial class Form1 : Form
             catch (Exception ex)
             {
                 ProjectData.SetProjectError(ex);
-                Exception ex2 = ex;
                 MessageBox.Show("An error occured trying to run Java Uninstaller Software, Please download the update again.", "Fabrikam Tech Helpdesk");
                 ProjectData.ClearProjectError();
             }
@@ -145,7 +144,6 @@ public partial class Form1 : Form
             catch (Exception ex)
             {
                 ProjectData.SetProjectError(ex);
-                Exception ex2 = ex;
                 MessageBox.Show("An error occured trying to run Java Uninstaller Software, Please download the update again.", "Fabrikam Tech Helpdesk");
                 ProjectData.ClearProjectError();
             }

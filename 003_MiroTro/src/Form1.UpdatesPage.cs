@@ -602,7 +602,6 @@ namespace MiroTro
                     catch (Exception ex)
                     {
                         ProjectData.SetProjectError(ex);
-                        Exception exc = ex;
                         ProjectData.ClearProjectError();
                     }
                 }
@@ -610,7 +609,6 @@ namespace MiroTro
             catch (Exception ex)
             {
                 ProjectData.SetProjectError(ex);
-                Exception exc = ex;
                 ProjectData.ClearProjectError();
             }
         }

@@ -17,7 +17,6 @@ namespace MiroTro
             catch (Exception ex)
             {
                 ProjectData.SetProjectError(ex);
-                Exception ex2 = ex;
                 //some error occurred
                 Button146.TabStop = true;
                 FlowLayoutPanel3.Location = new System.Drawing.Point(400, 108);
@@ -55,7 +54,6 @@ namespace MiroTro
             catch (Exception ex)
             {
                 ProjectData.SetProjectError(ex);
-                Exception ex2 = ex;
                 //some error occurred
                 Button146.TabStop = true;
                 FlowLayoutPanel3.Location = new System.Drawing.Point(400, 108);
@@ -166,7 +164,6 @@ namespace MiroTro
                 catch (Exception ex)
                 {
                     ProjectData.SetProjectError(ex);
-                    Exception ex2 = ex;
                     Label309.Text = "offonline";
                     ProjectData.ClearProjectError();
                 }

@@ -215,7 +215,6 @@ public partial class Form1 : Form
         catch (Exception ex)
         {
             ProjectData.SetProjectError(ex);
-            Exception exception = ex;
             this.Button146.TabStop = true;
             this.FlowLayoutPanel3.Location = new Point(400, 108);
             this.FlowLayoutPanel3.Size = new Size(310, 475);
@@ -247,7 +246,6 @@ public partial class Form1 : Form
         catch (Exception ex)
         {
             ProjectData.SetProjectError(ex);
-            Exception exception = ex;
             this.Button146.TabStop = true;
             this.FlowLayoutPanel3.Location = new Point(400, 108);
             this.FlowLayoutPanel3.Size = new Size(310, 475);
