@@ -24,7 +24,7 @@ namespace MiroTro
       this.ProgressBar36.Value = 0;
       this.ProgressBar36.Visible = false;
       this.Button102.Enabled = true;
-      this.Button102_Click((object) this.Button102, EventArgs.Empty);
+      this.Button102_Click(this.Button102, EventArgs.Empty);
     }
 
     private void Timer25_Tick(object sender, EventArgs e)
@@ -41,7 +41,7 @@ namespace MiroTro
       this.ProgressBar37.Value = 0;
       this.ProgressBar37.Visible = false;
       this.Button107.Enabled = true;
-      this.Button107_Click((object) this.Button107, EventArgs.Empty);
+      this.Button107_Click(this.Button107, EventArgs.Empty);
     }
 
     private void Timer26_Tick(object sender, EventArgs e)
@@ -58,7 +58,7 @@ namespace MiroTro
       this.ProgressBar38.Value = 0;
       this.ProgressBar38.Visible = false;
       this.Button106.Enabled = true;
-      this.Button106_Click((object) this.Button106, EventArgs.Empty);
+      this.Button106_Click(this.Button106, EventArgs.Empty);
     }
 
     private void Timer27_Tick(object sender, EventArgs e)
@@ -75,7 +75,7 @@ namespace MiroTro
       this.ProgressBar39.Value = 0;
       this.ProgressBar39.Visible = false;
       this.Button105.Enabled = true;
-      this.Button105_Click((object) this.Button105, EventArgs.Empty);
+      this.Button105_Click(this.Button105, EventArgs.Empty);
     }
 
     private void Timer28_Tick(object sender, EventArgs e)
@@ -92,7 +92,7 @@ namespace MiroTro
       this.ProgressBar40.Value = 0;
       this.ProgressBar40.Visible = false;
       this.Button103.Enabled = true;
-      this.Button103_Click((object) this.Button103, EventArgs.Empty);
+      this.Button103_Click(this.Button103, EventArgs.Empty);
     }
 
     private void Timer29_Tick(object sender, EventArgs e)
@@ -109,7 +109,7 @@ namespace MiroTro
       this.ProgressBar41.Value = 0;
       this.ProgressBar41.Visible = false;
       this.Button117.Enabled = true;
-      this.Button117_Click((object) this.Button117, EventArgs.Empty);
+      this.Button117_Click(this.Button117, EventArgs.Empty);
     }
 
     private void Button133_Click(object sender, EventArgs e)
@@ -167,7 +167,7 @@ namespace MiroTro
         this.Label459.Visible = true;
         this.Label459.Text = "Downloading...";
         this.ProgressBar42.Visible = true;
-        this.Button31_Click((object) this.Button31, EventArgs.Empty);
+        this.Button31_Click(this.Button31, EventArgs.Empty);
         this.Timer43.Enabled = true;
       }
     }
@@ -186,7 +186,7 @@ namespace MiroTro
       this.ProgressBar42.Value = 0;
       this.ProgressBar42.Visible = false;
       this.Button116.Enabled = true;
-      this.Button116_Click((object) this.Button116, EventArgs.Empty);
+      this.Button116_Click(this.Button116, EventArgs.Empty);
     }
 
     private void Button134_Click(object sender, EventArgs e)
@@ -237,7 +237,7 @@ namespace MiroTro
         this.Label458.Visible = true;
         this.Label458.Text = "Downloading...";
         this.ProgressBar42.Visible = true;
-        this.Button31_Click((object) this.Button31, EventArgs.Empty);
+        this.Button31_Click(this.Button31, EventArgs.Empty);
         this.Timer43.Enabled = true;
       }
     }
@@ -289,7 +289,7 @@ namespace MiroTro
         this.Label458.Visible = true;
         this.Label458.Text = "Downloading...";
         this.ProgressBar42.Visible = true;
-        this.Button31_Click((object) this.Button31, EventArgs.Empty);
+        this.Button31_Click(this.Button31, EventArgs.Empty);
         this.Timer43.Enabled = true;
       }
     }
@@ -341,7 +341,7 @@ namespace MiroTro
         this.Label458.Visible = true;
         this.Label458.Text = "Downloading...";
         this.ProgressBar42.Visible = true;
-        this.Button31_Click((object) this.Button31, EventArgs.Empty);
+        this.Button31_Click(this.Button31, EventArgs.Empty);
         this.Timer43.Enabled = true;
       }
     }
@@ -360,7 +360,7 @@ namespace MiroTro
       this.ProgressBar43.Value = 0;
       this.ProgressBar43.Visible = false;
       this.Button113.Enabled = true;
-      this.Button113_Click((object) this.Button113, EventArgs.Empty);
+      this.Button113_Click(this.Button113, EventArgs.Empty);
     }
 
     private void Timer32_Tick(object sender, EventArgs e)
@@ -378,7 +378,7 @@ namespace MiroTro
       this.ProgressBar43.Value = 0;
       this.ProgressBar43.Visible = false;
       this.Button113.Enabled = true;
-      this.Button113_Click((object) this.Button113, EventArgs.Empty);
+      this.Button113_Click(this.Button113, EventArgs.Empty);
     }
 
     private void Timer33_Tick(object sender, EventArgs e)
@@ -395,7 +395,7 @@ namespace MiroTro
       this.ProgressBar44.Value = 0;
       this.ProgressBar44.Visible = false;
       this.Button112.Enabled = true;
-      this.Button112_Click((object) this.Button112, EventArgs.Empty);
+      this.Button112_Click(this.Button112, EventArgs.Empty);
     }
 
     private void Timer34_Tick(object sender, EventArgs e)
@@ -412,7 +412,7 @@ namespace MiroTro
       this.ProgressBar45.Value = 0;
       this.ProgressBar45.Visible = false;
       this.Button114.Enabled = true;
-      this.Button114_Click((object) this.Button114, EventArgs.Empty);
+      this.Button114_Click(this.Button114, EventArgs.Empty);
     }
 
     private void Timer35_Tick(object sender, EventArgs e)
@@ -429,7 +429,7 @@ namespace MiroTro
       this.ProgressBar46.Value = 0;
       this.ProgressBar46.Visible = false;
       this.Button108.Enabled = true;
-      this.Button108_Click((object) this.Button108, EventArgs.Empty);
+      this.Button108_Click(this.Button108, EventArgs.Empty);
     }
 
     private void Timer36_Tick(object sender, EventArgs e)
@@ -446,7 +446,7 @@ namespace MiroTro
       this.ProgressBar47.Value = 0;
       this.ProgressBar47.Visible = false;
       this.Button111.Enabled = true;
-      this.Button111_Click((object) this.Button111, EventArgs.Empty);
+      this.Button111_Click(this.Button111, EventArgs.Empty);
     }
 
     private void Timer37_Tick(object sender, EventArgs e)
@@ -463,7 +463,7 @@ namespace MiroTro
       this.ProgressBar48.Value = 0;
       this.ProgressBar48.Visible = false;
       this.Button110.Enabled = true;
-      this.Button110_Click((object) this.Button110, EventArgs.Empty);
+      this.Button110_Click(this.Button110, EventArgs.Empty);
     }
 
     private void Timer38_Tick(object sender, EventArgs e)
@@ -480,7 +480,7 @@ namespace MiroTro
       this.ProgressBar49.Value = 0;
       this.ProgressBar49.Visible = false;
       this.Button109.Enabled = true;
-      this.Button109_Click((object) this.Button109, EventArgs.Empty);
+      this.Button109_Click(this.Button109, EventArgs.Empty);
     }
 
     private void Timer39_Tick(object sender, EventArgs e)
@@ -497,7 +497,7 @@ namespace MiroTro
       this.ProgressBar51.Value = 0;
       this.ProgressBar51.Visible = false;
       this.Button120.Enabled = true;
-      this.Button120_Click((object) this.Button120, EventArgs.Empty);
+      this.Button120_Click(this.Button120, EventArgs.Empty);
     }
 
     private void Button138_Click(object sender, EventArgs e)
@@ -559,7 +559,7 @@ namespace MiroTro
         this.Label470.Visible = true;
         this.Label470.Text = "Downloading...";
         this.ProgressBar51.Visible = true;
-        this.Button52_Click((object) this.Button52, EventArgs.Empty);
+        this.Button52_Click(this.Button52, EventArgs.Empty);
         this.Timer39.Enabled = true;
       }
     }
@@ -623,7 +623,7 @@ namespace MiroTro
         this.Label470.Visible = true;
         this.Label470.Text = "Downloading...";
         this.ProgressBar51.Visible = true;
-        this.Button52_Click((object) this.Button52, EventArgs.Empty);
+        this.Button52_Click(this.Button52, EventArgs.Empty);
         this.Timer39.Enabled = true;
       }
     }
@@ -642,7 +642,7 @@ namespace MiroTro
       this.ProgressBar54.Value = 0;
       this.ProgressBar54.Visible = false;
       this.Button119.Enabled = true;
-      this.Button119_Click((object) this.Button119, EventArgs.Empty);
+      this.Button119_Click(this.Button119, EventArgs.Empty);
     }
 
     private void Timer41_Tick(object sender, EventArgs e)
@@ -659,7 +659,7 @@ namespace MiroTro
       this.ProgressBar55.Value = 0;
       this.ProgressBar55.Visible = false;
       this.Button118.Enabled = true;
-      this.Button118_Click((object) this.Button118, EventArgs.Empty);
+      this.Button118_Click(this.Button118, EventArgs.Empty);
     }
 
     private void Timer42_Tick(object sender, EventArgs e)
@@ -676,7 +676,7 @@ namespace MiroTro
       this.ProgressBar56.Value = 0;
       this.ProgressBar56.Visible = false;
       this.Button115.Enabled = true;
-      this.Button115_Click((object) this.Button115, EventArgs.Empty);
+      this.Button115_Click(this.Button115, EventArgs.Empty);
     }
 
     private void Timer43_Tick(object sender, EventArgs e)
@@ -693,7 +693,7 @@ namespace MiroTro
       this.ProgressBar42.Value = 0;
       this.ProgressBar42.Visible = false;
       this.Button116.Enabled = true;
-      this.Button116_Click((object) this.Button116, EventArgs.Empty);
+      this.Button116_Click(this.Button116, EventArgs.Empty);
     }
   }
 }
