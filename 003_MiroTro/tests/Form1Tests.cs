@@ -221,7 +221,7 @@ namespace MiroTro.Tests
             Assert.True(f.Panel6.Visible);
             Raise(f, "OnMouseClick", new MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0));
             Assert.False(f.Panel6.Visible);
-            Assert.True(PumpUntil(() => !f.Panel2.Controls.Cast<Control>().Any(c => c.Visible && c.Text == c.Name), 3));
+            Assert.True(PumpUntil(() => !ShowsOwnName(f.Panel2), 3));
             Click(f.Button125);
             Assert.True(f.Panel3.Visible && !f.Panel2.Visible);
             Assert.False(ShowsOwnName(f.Panel3));
