@@ -5,7 +5,7 @@ Imports System.ComponentModel
 Public Class Form1
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer1.Tick
         Try
-            If Application.OpenForms().OfType(Of Form1).Any Then
+            If Application.OpenForms().OfType(Of Form1).Any AndAlso WebView21.CoreWebView2 IsNot Nothing Then
                 ' Disabled before navigating, so this runs at most once, even when Navigate
                 ' throws.
                 Timer1.Enabled = False
@@ -84,12 +84,12 @@ Public Class Form1
 
     Private Sub PasswordCreatorToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PasswordCreatorToolStripMenuItem.Click
         Label2.Text = "https://1password.com/password-generator"
-        WebView21.CoreWebView2.Navigate("https://1password.com/password-generator/")
+        WebView21.CoreWebView2?.Navigate("https://1password.com/password-generator/")
 
     End Sub
     Private Sub PasswordTesterToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PasswordTesterToolStripMenuItem.Click
         Label2.Text = "https://www.grc.com/haystack.htm"
-        WebView21.CoreWebView2.Navigate("https://www.grc.com/haystack.htm")
+        WebView21.CoreWebView2?.Navigate("https://www.grc.com/haystack.htm")
 
     End Sub
 
