@@ -153,21 +153,26 @@ Public Class Form1
         ' Execute the bcdedit command to change the bootmenupolicy
         Dim command As String = $"/c bcdedit /set {{default}} bootmenupolicy {newStatus}"
         Try
-            Dim cmdProcess As New Process()
-            cmdProcess.StartInfo.FileName = "cmd.exe"
-            cmdProcess.StartInfo.Arguments = command
-            cmdProcess.StartInfo.Verb = "runas" ' This will prompt the user for administrative privileges
-            ' The runas verb is honoured only with UseShellExecute True. If the user declines the
-            ' elevation prompt, Start throws, and the status below is not updated.
-            cmdProcess.StartInfo.UseShellExecute = True
-            cmdProcess.StartInfo.CreateNoWindow = True
-            ' Start does not wait, so the UI shows the new value before bcdedit finishes and
-            ' whatever its exit code.
-            cmdProcess.Start()
+            Using cmdProcess As New Process()
+                cmdProcess.StartInfo.FileName = "cmd.exe"
+                cmdProcess.StartInfo.Arguments = command
+                cmdProcess.StartInfo.Verb = "runas" ' This will prompt the user for administrative privileges
+                ' The runas verb is honoured only with UseShellExecute True. If the user declines the
+                ' elevation prompt, Start throws, and the status below is not updated.
+                cmdProcess.StartInfo.UseShellExecute = True
+                cmdProcess.StartInfo.CreateNoWindow = True
+                ' Wait for bcdedit to finish, and show the new value only when it exits with code 0.
+                cmdProcess.Start()
+                cmdProcess.WaitForExit()
+                If cmdProcess.ExitCode <> 0 Then
+                    MessageBox.Show("Error: bcdedit exited with code " & cmdProcess.ExitCode, "Contoso Tech Help")
+                    Return
+                End If
 
-            ' Update the UI with the new status
-            TextBox1.Text = newStatus
-            Label3.Text = "Status Changed to: " & newStatus
+                ' Update the UI with the new status
+                TextBox1.Text = newStatus
+                Label3.Text = "Status Changed to: " & newStatus
+            End Using
 
         Catch ex As Exception
             MessageBox.Show("Error: " & ex.Message)
@@ -200,6 +205,8 @@ Public Class Form1
             bcdProcess.WaitForExit()
         Catch ex As Exception
             Return "Error executing bcdedit: " & ex.Message
+        Finally
+            bcdProcess.Dispose()
         End Try
 
         ' Parse the output to find the bootmenupolicy value
