@@ -756,18 +756,15 @@ Partial Public Class Form1
             Form2.Button18.BackColor = SystemColors.Control
             Form2.Button18.ForeColor = Color.Black
             Form2.Panel1.BackColor = SystemColors.Control
-            ' Unlike Panel1 and Panel2 on this form, Form2's panels keep a White ForeColor in both
-            ' branches, and only their BackColor changes. Child controls that inherit the ambient
-            ' ForeColor get white text on SystemColors.Control here.
-            Form2.Panel1.ForeColor = Color.White
+            Form2.Panel1.ForeColor = Color.Black
             Form2.Panel2.BackColor = SystemColors.Control
-            Form2.Panel2.ForeColor = Color.White
+            Form2.Panel2.ForeColor = Color.Black
             Form2.Panel3.BackColor = SystemColors.Control
-            Form2.Panel3.ForeColor = Color.White
+            Form2.Panel3.ForeColor = Color.Black
             Form2.Panel4.BackColor = SystemColors.Control
-            Form2.Panel4.ForeColor = Color.White
+            Form2.Panel4.ForeColor = Color.Black
             Form2.Panel5.BackColor = SystemColors.Control
-            Form2.Panel5.ForeColor = Color.White
+            Form2.Panel5.ForeColor = Color.Black
 
         End If
 

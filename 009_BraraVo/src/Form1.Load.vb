@@ -63,9 +63,9 @@ Partial Public Class Form1
         Dim oValue = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows NT\CurrentVersion\", "InstallationType", Nothing)
         TextBox4.Text = oValue 'client, server or core
         ' This comparison is exact and case-sensitive. Button59 is disabled only when the text is
-        ' exactly "Core"; every other value leaves it enabled. In dark mode Button59 is still
+        ' exactly "Server Core"; every other value leaves it enabled. In dark mode Button59 is still
         ' restyled further down whether it is enabled or not.
-        If TextBox4.Text = "Core" Then Button59.Enabled = False
+        If TextBox4.Text = "Server Core" Then Button59.Enabled = False
 
         Label79.Text = ReadINI("MAIN", "DARKMODE", TextBox2.Text)
         ' The match is exact and case-sensitive: only "ON" selects the dark palette. Any other
@@ -809,15 +809,15 @@ Partial Public Class Form1
             Form2.Button18.ForeColor = Color.Black
 
             Form2.Panel1.BackColor = SystemColors.Control
-            Form2.Panel1.ForeColor = Color.White
+            Form2.Panel1.ForeColor = Color.Black
             Form2.Panel2.BackColor = SystemColors.Control
-            Form2.Panel2.ForeColor = Color.White
+            Form2.Panel2.ForeColor = Color.Black
             Form2.Panel3.BackColor = SystemColors.Control
-            Form2.Panel3.ForeColor = Color.White
+            Form2.Panel3.ForeColor = Color.Black
             Form2.Panel4.BackColor = SystemColors.Control
-            Form2.Panel4.ForeColor = Color.White
+            Form2.Panel4.ForeColor = Color.Black
             Form2.Panel5.BackColor = SystemColors.Control
-            Form2.Panel5.ForeColor = Color.White
+            Form2.Panel5.ForeColor = Color.Black
         End If
         ' This runs Button33's click handler once after both theme branches have finished.
         ' Whatever that handler changes is not overwritten by the colour assignments above.
@@ -846,8 +846,8 @@ Partial Public Class Form1
                 Label2.BackColor = Color.FromArgb(43, 43, 43)
                 Label2.ForeColor = Color.White
             Else
-                Panel2.BackColor = SystemColors.Control
-                Panel2.ForeColor = Color.Black
+                Label2.BackColor = SystemColors.Control
+                Label2.ForeColor = Color.Black
             End If
 
             ' Timer13 starts on both paths. On the admin path it starts only after the flag has
