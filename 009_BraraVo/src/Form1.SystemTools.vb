@@ -548,11 +548,9 @@ Partial Public Class Form1
 
 
         AddHandler objCommand.DownloadProgressChanged, AddressOf Download_ProgressChanged13
-        ' DownloadFileAsync returns at once. Completion is detected by Timer21 polling
-        ' ProgressBar3, while progress is reported to Download_ProgressChanged13.
+        ' DownloadFileAsync returns at once. Timer21 starts when the download has ended.
+        StartPollingWhenDownloaded(objCommand, ProgressBar3, Timer21, Button55, "CrystalDiskInfo")
         objCommand.DownloadFileAsync(New Uri(strURL), strSavePath)
-
-        Timer21.Enabled = True
     End Sub
 
     Private Sub Timer21_Tick(sender As Object, e As EventArgs) Handles Timer21.Tick

@@ -71,7 +71,11 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button24_Click(sender As Object, e As EventArgs) Handles Button24.Click
-        Process.Start("windowsdefender:")
+        Try
+            Process.Start("windowsdefender:")
+        Catch ex As Exception
+            MessageBox.Show("For Windows® 10 or Windows® 11 only.", "Northwind Tech Desk")
+        End Try
     End Sub
 
     Private Sub Button25_Click(sender As Object, e As EventArgs) Handles Button25.Click
@@ -151,6 +155,7 @@ Partial Public Class Form1
             start1.Start()
             MessageBox.Show("Your device drivers were backed up to your desktop under the folder Driver-Backup.", "Northwind Tech Desk")
         Catch ex As Exception
+            MessageBox.Show("The driver backup could not be started.", "Northwind Tech Desk")
         End Try
     End Sub
 
@@ -169,6 +174,8 @@ Partial Public Class Form1
         Try
             If My.Computer.Network.Ping("www.northwind.example") Then
                 Label1.Text = "online"
+            Else
+                Label1.Text = "offonline"
             End If
         Catch ex As Exception
             Label1.Text = "offonline"
@@ -191,8 +198,8 @@ Partial Public Class Form1
         Dim path1 = Environ("USERPROFILE") & "\desktop" & "\" & "Northwind Downloads" & "\" & "autoruns.exe"
         Dim Client As New System.Net.WebClient
         AddHandler Client.DownloadProgressChanged, AddressOf Download_ProgressChanged8
+        StartPollingWhenDownloaded(Client, ProgressBar10, Timer4, Button32, "Autoruns")
         Client.DownloadFileAsync(New Uri(URL), path1)
-        Timer4.Enabled = True
     End Sub
 
     Private Sub Timer4_Tick(sender As Object, e As EventArgs) Handles Timer4.Tick
@@ -247,6 +254,23 @@ Partial Public Class Form1
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The polling timer starts only when the client's download has ended, with the bar at 100, so
+    ''' the tool opens once its file is written and closed, also when the server sends no length.
+    ''' A failed download gives the button its caption back, so it can be tried again.
+    ''' </summary>
+    Private Sub StartPollingWhenDownloaded(client As System.Net.WebClient, bar As ProgressBar, poll As System.Windows.Forms.Timer, button As Button, caption As String)
+        AddHandler client.DownloadFileCompleted,
+            Sub(sender As Object, e As System.ComponentModel.AsyncCompletedEventArgs)
+                If e.Error Is Nothing AndAlso Not e.Cancelled Then
+                    bar.Value = 100
+                    poll.Enabled = True
+                Else
+                    button.Text = caption
+                End If
+            End Sub
+    End Sub
+
     Public Sub Download_ProgressChanged13(sender As Object, e As System.Net.DownloadProgressChangedEventArgs)
         Try
             Me.ProgressBar3.Value = Math.Round(e.BytesReceived / e.TotalBytesToReceive * 100, 0, MidpointRounding.AwayFromZero)
@@ -275,8 +299,8 @@ Partial Public Class Form1
         Dim path1 = Environ("USERPROFILE") & "\desktop" & "\" & "Northwind Downloads" & "\" & "procexp.exe.exe"
         Dim Client As New System.Net.WebClient
         AddHandler Client.DownloadProgressChanged, AddressOf Download_ProgressChanged9
+        StartPollingWhenDownloaded(Client, ProgressBar11, Timer6, Button106, "Process Explorer")
         Client.DownloadFileAsync(New Uri(URL), path1)
-        Timer6.Enabled = True
     End Sub
 
     Private Sub Timer6_Tick(sender As Object, e As EventArgs) Handles Timer6.Tick
@@ -299,8 +323,8 @@ Partial Public Class Form1
         Dim path1 = Environ("USERPROFILE") & "\desktop" & "\" & "Northwind Downloads" & "\" & "autoruns.exe"
         Dim Client As New System.Net.WebClient
         AddHandler Client.DownloadProgressChanged, AddressOf Download_ProgressChanged10
+        StartPollingWhenDownloaded(Client, ProgressBar10, Timer8, Button32, "Autoruns")
         Client.DownloadFileAsync(New Uri(URL), path1)
-        Timer8.Enabled = True
     End Sub
 
     Private Sub Timer8_Tick(sender As Object, e As EventArgs) Handles Timer8.Tick
@@ -357,8 +381,8 @@ Partial Public Class Form1
         Dim path1 = Environ("USERPROFILE") & "\desktop" & "\" & "Northwind Downloads" & "\" & "wushowhide.diagcab"
         Dim Client As New System.Net.WebClient
         AddHandler Client.DownloadProgressChanged, AddressOf Download_ProgressChanged11
+        StartPollingWhenDownloaded(Client, ProgressBar1, Timer10, Button30, "Show | Hide Updates")
         Client.DownloadFileAsync(New Uri(URL), path1)
-        Timer10.Enabled = True
     End Sub
 
     Private Sub Timer10_Tick(sender As Object, e As EventArgs) Handles Timer10.Tick, Timer16.Tick
@@ -381,8 +405,8 @@ Partial Public Class Form1
         Dim path1 = Environ("USERPROFILE") & "\desktop" & "\" & "Northwind Downloads" & "\" & "NetworkShare.exe"
         Dim Client As New System.Net.WebClient
         AddHandler Client.DownloadProgressChanged, AddressOf Download_ProgressChanged12
+        StartPollingWhenDownloaded(Client, ProgressBar2, Timer12, Button34, "Network Share")
         Client.DownloadFileAsync(New Uri(URL), path1)
-        Timer12.Enabled = True
     End Sub
 
     Private Sub Timer12_Tick(sender As Object, e As EventArgs) Handles Timer12.Tick, Timer18.Tick

@@ -192,10 +192,18 @@ Public Class Form1Tests
     <Fact>
     Public Sub Downloads_Online_AutorunsRunsAndCrystalDiskInfoArrives()
         Dim server = DownloadServer()
+        Dim f = Open()
+        Assert.Equal("online", f.Label1.Text)
+        Click(f.Label4)
+        ' Offline again before the next online check: the download fails and the button can be used again.
+        server.Kill()
+        Assert.True(PumpUntil(Function() Not File.ReadAllText(Path.Combine(RunDir, "hosts")).Contains("live.sysinternals.com"), 5))
+        Assert.Equal(0, Click(f.Button32))
+        Assert.Equal("Downloading", f.Button32.Text)
+        Assert.True(PumpUntil(Function() f.Button32.Text = "Autoruns", 10))
+        server = DownloadServer()
         Try
-            Dim f = Open()
-            Assert.Equal("online", f.Label1.Text)
-            Click(f.Label4)
+            Assert.True(PumpUntil(Function() f.Label1.Text = "online", 12))
             Assert.Equal(0, Click(f.Button32))
             Assert.Equal("Downloading", f.Button32.Text)
             Assert.True(Logged("installed autoruns.exe"))
