@@ -399,6 +399,14 @@ Partial Public Class Form1
             Form2.Button4.BackColor = Color.FromArgb(50, 50, 50)
             Form2.Button4.ForeColor = Color.White
             Form2.Button4.FlatAppearance.BorderColor = Color.Black
+            Form2.Button5.FlatStyle = FlatStyle.Flat
+            Form2.Button5.BackColor = Color.FromArgb(50, 50, 50)
+            Form2.Button5.ForeColor = Color.White
+            Form2.Button5.FlatAppearance.BorderColor = Color.Black
+            Form2.Button6.FlatStyle = FlatStyle.Flat
+            Form2.Button6.BackColor = Color.FromArgb(50, 50, 50)
+            Form2.Button6.ForeColor = Color.White
+            Form2.Button6.FlatAppearance.BorderColor = Color.Black
             Form2.Button7.FlatStyle = FlatStyle.Flat
             Form2.Button7.BackColor = Color.FromArgb(50, 50, 50)
             Form2.Button7.ForeColor = Color.White
