@@ -38,7 +38,7 @@ Public Class Form2
 
         ' These run in this order on the UI thread, and each one waits for PowerShell, so the form
         ' appears only after all three finish. Their labels drive Label5 and, through
-        ' Label11_TextChanged, Button2's caption.
+        ' Label1_TextChanged, Button2's caption.
         Button5_Click(Button5, EventArgs.Empty) 'smb2
         Button13_Click(Button13, EventArgs.Empty) 'signature
         Button14_Click(Button14, EventArgs.Empty) 'inseqguestlogons
@@ -81,9 +81,9 @@ Public Class Form2
     End Sub
 
     ''' <summary>
-    ''' The settings change in pairs. "Allow" turns required signing on and insecure guest logons
-    ''' on; any other caption turns both off. The Button13 call at the end re-reads signing so that
-    ''' Label11_TextChanged can correct the caption.
+    ''' The settings change in pairs. "Allow" turns required signing off and insecure guest logons
+    ''' on; any other caption turns both off. The caption changes only when the guest logon
+    ''' status did. The Button13 call at the end re-reads signing.
     ''' </summary>
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' InsecureGuestLogons
@@ -93,7 +93,7 @@ Public Class Form2
                 ' this branch. Each call starts its own PowerShell process and waits for it.
                 Button11_Click(Button11, EventArgs.Empty)
                 Button16_Click(Button16, EventArgs.Empty)
-                Button2.Text = "Don't Allow"
+                If Label1.Text = "True" Then Button2.Text = "Don't Allow"
             Catch ex As UnauthorizedAccessException
             Catch ex As Exception
             End Try
@@ -103,7 +103,7 @@ Public Class Form2
                 ' here.
                 Button12_Click(Button12, EventArgs.Empty) '' Set-SmbClientConfiguration -RequireSecuritySignature $false -Confirm:$false
                 Button15_Click(Button15, EventArgs.Empty)
-                Button2.Text = "Allow"
+                If Label1.Text = "False" Then Button2.Text = "Allow"
             Catch ex As UnauthorizedAccessException
             Catch ex As Exception
             End Try
@@ -327,18 +327,18 @@ Public Class Form2
 
 
     ''' <summary>
-    ''' Turns required signing on and then enables insecure guest logons through Button16, so a
+    ''' Turns required signing off and then enables insecure guest logons through Button16, so a
     ''' direct click changes both settings. Output and error are read but not used, so a failed
     ''' cmdlet only shows in the refreshed labels.
     ''' </summary>
     Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
         Try
-            '' Set-SmbClientConfiguration -RequireSecuritySignature $true -Confirm:$false
+            '' Set-SmbClientConfiguration -RequireSecuritySignature $false -Confirm:$false
             Dim processStartInfo As New ProcessStartInfo
 
             processStartInfo.FileName = "powershell.exe"
 
-            processStartInfo.Arguments = "-Command Set-SmbClientConfiguration -RequireSecuritySignature $true -Confirm:$false"
+            processStartInfo.Arguments = "-Command Set-SmbClientConfiguration -RequireSecuritySignature $false -Confirm:$false"
 
             processStartInfo.RedirectStandardOutput = True
             processStartInfo.RedirectStandardError = True
@@ -513,7 +513,7 @@ Public Class Form2
     End Sub
 
     ''' <summary>
-    ''' Label1 shows the trimmed raw output; no other code reads it.
+    ''' Label1 shows the trimmed raw output; Button2_Click reads it after "Allow".
     ''' </summary>
     Private Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
         Try
@@ -554,13 +554,13 @@ Public Class Form2
 
 
     ''' <summary>
-    ''' Button2's caption follows the signing status, not the guest logon status. Exactly "False"
-    ''' gives "Allow"; any other text, including empty output, gives "Don't Allow". TextChanged
-    ''' fires only when the text really changes, so a refresh that returns the same value keeps
-    ''' whatever caption Button2_Click set.
+    ''' Button2's caption follows the guest logon status, since "Allow" turns signing off as well
+    ''' as "Don't Allow" does. Exactly "False" gives "Allow"; any other text, including empty
+    ''' output, gives "Don't Allow". TextChanged fires only when the text really changes, so a
+    ''' refresh that returns the same value keeps whatever caption Button2_Click set.
     ''' </summary>
-    Private Sub Label11_TextChanged(sender As Object, e As EventArgs) Handles Label11.TextChanged
-        If Label11.Text = "False" Then
+    Private Sub Label1_TextChanged(sender As Object, e As EventArgs) Handles Label1.TextChanged
+        If Label1.Text = "False" Then
             Button2.Enabled = True
             Button2.Text = "Allow"
         Else

@@ -53,9 +53,12 @@ Public Class Form2Tests
         If Directory.Exists(SmbState) Then Directory.Delete(SmbState, True)
         Dim f = OpenAdvanced()
         Click(f.Button2)
-        Assert.Equal({"Don't Allow", "True", "True", "True"}, {f.Button2.Text, f.Label1.Text,
+        Assert.Equal({"Don't Allow", "True", "False", "True"}, {f.Button2.Text, f.Label1.Text,
                      File.ReadAllText(Path.Combine(SmbState, "smb-RequireSecuritySignature")).Trim(),
                      File.ReadAllText(Path.Combine(SmbState, "smb-EnableInsecureGuestLogons")).Trim()})
+        CloseAll()
+        f = OpenAdvanced() ' opened again, the caption follows the guest logon setting
+        Assert.Equal("Don't Allow", f.Button2.Text)
         Click(f.Button2)
         Assert.Equal({"Allow", "False", "False", "False"}, {f.Button2.Text, f.Label1.Text,
                      File.ReadAllText(Path.Combine(SmbState, "smb-RequireSecuritySignature")).Trim(),
