@@ -87,14 +87,21 @@ Public Class Form1Tests
         Assert.True(PumpUntil(Function() f.IsDisposed, 2))
 
         Using KeepMainAppRunning()
-            f = New Form1()
-            f.Show()
-            PumpUntil(Function() f.IsDisposed, 0.5)
-            Assert.False(f.IsDisposed)
+            Assert.Equal(100, ProgressAtClose(New Form1())) ' closed by the save at the scan's end
             Using setup = Process.Start(Path.Combine(Folder, "SetupIXRORIO"))
-                Assert.True(PumpUntil(Function() f.IsDisposed, 2))
+                Assert.True(ProgressAtClose(New Form1()) < 100)
                 setup.Kill()
             End Using
         End Using
     End Sub
+
+    ' Timer4 ticks every millisecond, so one pump of messages can last until the window closes: the
+    ' scan's progress when it closes tells an early close from the one at the end.
+    Private Shared Function ProgressAtClose(f As Form1) As Integer
+        Dim progress = -1
+        AddHandler f.FormClosing, Sub() progress = f.ProgressBar1.Value
+        f.Show()
+        Assert.True(PumpUntil(Function() f.IsDisposed, 10))
+        Return progress
+    End Function
 End Class
