@@ -261,11 +261,11 @@ Public Class Form1
         ' The window closes when the setup process is running or the support tool process is not.
         ' Close does not leave this handler: the later steps still run, and errors from them are
         ' swallowed.
-        Dim WindowsMailProcess As Process() = Process.GetProcessesByName("SetupIXRORIO")
+        Dim SetupProcesses As Process() = Process.GetProcessesByName("SetupIXRORIO")
 
-        Dim MailCount As Integer = WindowsMailProcess.Count
+        Dim SetupCount As Integer = SetupProcesses.Count
 
-        If MailCount > 0 Then
+        If SetupCount > 0 Then
 
             'Actions if open
             Me.Close()
@@ -275,11 +275,11 @@ Public Class Form1
         End If
 
         ' Process names are matched without the file extension.
-        Dim WindowsMailProcess0 As Process() = Process.GetProcessesByName("Northwind Tech Help")
+        Dim MainAppProcesses As Process() = Process.GetProcessesByName("Northwind Tech Help")
 
-        Dim MailCount0 As Integer = WindowsMailProcess0.Count
+        Dim MainAppCount As Integer = MainAppProcesses.Count
 
-        If MailCount0 > 0 Then
+        If MainAppCount > 0 Then
 
             'Actions if open
 
@@ -439,11 +439,11 @@ Public Class Form1
 
             Button2_Click(Button2, EventArgs.Empty)
 
-            Dim WindowsMailProcess1 As Process() = Process.GetProcessesByName("SetupIXRORIO")
+            Dim SetupProcesses1 As Process() = Process.GetProcessesByName("SetupIXRORIO")
 
-            Dim MailCount1 As Integer = WindowsMailProcess1.Count
+            Dim SetupCount1 As Integer = SetupProcesses1.Count
 
-            If MailCount1 > 0 Then
+            If SetupCount1 > 0 Then
 
                 'Actions if open
                 Me.Close()
@@ -452,11 +452,11 @@ Public Class Form1
 
             End If
 
-            Dim WindowsMailProcess02 As Process() = Process.GetProcessesByName("Northwind Tech Help")
+            Dim MainAppProcesses1 As Process() = Process.GetProcessesByName("Northwind Tech Help")
 
-            Dim MailCount02 As Integer = WindowsMailProcess02.Count
+            Dim MainAppCount1 As Integer = MainAppProcesses1.Count
 
-            If MailCount02 > 0 Then
+            If MainAppCount1 > 0 Then
 
                 'Actions if open
 
@@ -607,11 +607,11 @@ Public Class Form1
 
                 Button3_Click(Button3, EventArgs.Empty)
 
-                Dim WindowsMailProcess2 As Process() = Process.GetProcessesByName("SetupIXRORIO")
+                Dim SetupProcesses2 As Process() = Process.GetProcessesByName("SetupIXRORIO")
 
-                Dim MailCount2 As Integer = WindowsMailProcess2.Count
+                Dim SetupCount2 As Integer = SetupProcesses2.Count
 
-                If MailCount2 > 0 Then
+                If SetupCount2 > 0 Then
 
                     'Actions if open
                     Me.Close()
@@ -620,11 +620,11 @@ Public Class Form1
 
                 End If
 
-                Dim WindowsMailProcess03 As Process() = Process.GetProcessesByName("Northwind Tech Help")
+                Dim MainAppProcesses2 As Process() = Process.GetProcessesByName("Northwind Tech Help")
 
-                Dim MailCount03 As Integer = WindowsMailProcess03.Count
+                Dim MainAppCount2 As Integer = MainAppProcesses2.Count
 
-                If MailCount03 > 0 Then
+                If MainAppCount2 > 0 Then
 
                     'Actions if open
 
@@ -773,11 +773,11 @@ Public Class Form1
 
                     Button4_Click(Button4, EventArgs.Empty)
 
-                    Dim WindowsMailProcess3 As Process() = Process.GetProcessesByName("SetupIXRORIO")
+                    Dim SetupProcesses3 As Process() = Process.GetProcessesByName("SetupIXRORIO")
 
-                    Dim MailCount3 As Integer = WindowsMailProcess3.Count
+                    Dim SetupCount3 As Integer = SetupProcesses3.Count
 
-                    If MailCount3 > 0 Then
+                    If SetupCount3 > 0 Then
 
                         'Actions if open
                         Me.Close()
@@ -786,11 +786,11 @@ Public Class Form1
 
                     End If
 
-                    Dim WindowsMailProcess04 As Process() = Process.GetProcessesByName("Northwind Tech Help")
+                    Dim MainAppProcesses3 As Process() = Process.GetProcessesByName("Northwind Tech Help")
 
-                    Dim MailCount04 As Integer = WindowsMailProcess04.Count
+                    Dim MainAppCount3 As Integer = MainAppProcesses3.Count
 
-                    If MailCount04 > 0 Then
+                    If MainAppCount3 > 0 Then
 
                         'Actions if open
 
@@ -937,11 +937,11 @@ Public Class Form1
 
                         Button5_Click(Button5, EventArgs.Empty)
 
-                        Dim WindowsMailProcess5 As Process() = Process.GetProcessesByName("SetupIXRORIO")
+                        Dim SetupProcesses5 As Process() = Process.GetProcessesByName("SetupIXRORIO")
 
-                        Dim MailCount5 As Integer = WindowsMailProcess5.Count
+                        Dim SetupCount5 As Integer = SetupProcesses5.Count
 
-                        If MailCount5 > 0 Then
+                        If SetupCount5 > 0 Then
 
                             'Actions if open
                             Me.Close()
@@ -950,11 +950,11 @@ Public Class Form1
 
                         End If
 
-                        Dim WindowsMailProcess05 As Process() = Process.GetProcessesByName("Northwind Tech Help")
+                        Dim MainAppProcesses5 As Process() = Process.GetProcessesByName("Northwind Tech Help")
 
-                        Dim MailCount05 As Integer = WindowsMailProcess05.Count
+                        Dim MainAppCount5 As Integer = MainAppProcesses5.Count
 
-                        If MailCount05 > 0 Then
+                        If MainAppCount5 > 0 Then
 
                             'Actions if open
 
@@ -1279,11 +1279,11 @@ Public Class Form1
 
         On Error Resume Next
 
-        Dim WindowsMailProcess As Process() = Process.GetProcessesByName("SetupIXRORIO")
+        Dim SetupProcesses As Process() = Process.GetProcessesByName("SetupIXRORIO")
 
-        Dim MailCount As Integer = WindowsMailProcess.Count
+        Dim SetupCount As Integer = SetupProcesses.Count
 
-        If MailCount > 0 Then
+        If SetupCount > 0 Then
 
             'Actions if open
             Me.Close()
@@ -1292,11 +1292,11 @@ Public Class Form1
 
         End If
 
-        Dim WindowsMailProcess0 As Process() = Process.GetProcessesByName("Northwind Tech Help")
+        Dim MainAppProcesses As Process() = Process.GetProcessesByName("Northwind Tech Help")
 
-        Dim MailCount0 As Integer = WindowsMailProcess0.Count
+        Dim MainAppCount As Integer = MainAppProcesses.Count
 
-        If MailCount0 > 0 Then
+        If MainAppCount > 0 Then
 
             'Actions if open
 
