@@ -69,8 +69,8 @@ Public Class Form1
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         System.Diagnostics.Process.Start(Application.StartupPath & "\Brightwater Tech Assist.exe")
         Dim iProcessCount As Integer = 0
-        Dim ProcessName As System.Diagnostics.Process() = System.Diagnostics.Process.GetProcessesByName("Brightwater Tech Assist.exe")
-        iProcessCount = ProcessName.Count
+        Dim Processes As System.Diagnostics.Process() = System.Diagnostics.Process.GetProcessesByName("Brightwater Tech Assist.exe")
+        iProcessCount = Processes.Count
         If iProcessCount > 0 Then
         Else
             Me.Close()
@@ -92,8 +92,8 @@ Public Class Form1
     ''' </summary>
     Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
         Dim iProcessCount As Integer = 0
-        Dim ProcessName As System.Diagnostics.Process() = System.Diagnostics.Process.GetProcessesByName("SetupIXRORIO")
-        iProcessCount = ProcessName.Count
+        Dim Processes As System.Diagnostics.Process() = System.Diagnostics.Process.GetProcessesByName("SetupIXRORIO")
+        iProcessCount = Processes.Count
         If iProcessCount > 0 Then
             Me.Close()
         End If
