@@ -75,9 +75,9 @@ Public Class Form2
     ''' </summary>
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         'click open advanced share
-        Dim EncriptOn As New ProcessStartInfo("control.exe", "/name Microsoft.NetworkAndSharingCenter /page Advanced")
-        EncriptOn.UseShellExecute = True
-        Process.Start(EncriptOn)
+        Dim advancedSharing As New ProcessStartInfo("control.exe", "/name Microsoft.NetworkAndSharingCenter /page Advanced")
+        advancedSharing.UseShellExecute = True
+        Process.Start(advancedSharing)
     End Sub
 
     ''' <summary>
@@ -128,16 +128,16 @@ Public Class Form2
     ''' </summary>
     Private Sub Button5_Click(sender As Object, e As EventArgs)
         Try
-            Dim powershell1 As New ProcessStartInfo("powershell.exe")
+            Dim smbQuery As New ProcessStartInfo("powershell.exe")
             ' Select-Object prints a table, for example a "EnableSMB1Protocol" header, a dash line
             ' and "False", so Label4 holds all of it, not just the value.
-            powershell1.Arguments = "-Command Get-SmbServerConfiguration | Select-Object EnableSMB1Protocol"
-            powershell1.RedirectStandardOutput = True
-            powershell1.UseShellExecute = False
-            powershell1.CreateNoWindow = True
-            Dim Trim As Process = Process.Start(powershell1)
-            Dim SMB As String = Trim.StandardOutput.ReadToEnd()
-            Trim.WaitForExit()
+            smbQuery.Arguments = "-Command Get-SmbServerConfiguration | Select-Object EnableSMB1Protocol"
+            smbQuery.RedirectStandardOutput = True
+            smbQuery.UseShellExecute = False
+            smbQuery.CreateNoWindow = True
+            Dim powershell As Process = Process.Start(smbQuery)
+            Dim SMB As String = powershell.StandardOutput.ReadToEnd()
+            powershell.WaitForExit()
             SMB = SMB.Trim()
             Label4.Text = SMB
 
