@@ -147,12 +147,12 @@ Partial Public Class Form1
     Private Sub Button31_Click(sender As Object, e As EventArgs) Handles Button31.Click
         Try
             My.Computer.FileSystem.CreateDirectory(Environ("USERPROFILE") & "\desktop" & "\" & "Driver_Backup" & "\")
-            Dim start1 As New Process
-            start1.StartInfo.FileName = "cmd.exe "
-            start1.StartInfo.Arguments = "/c Dism.exe /online /export-driver /destination:""" & Environ("USERPROFILE") & "\desktop" & "\Driver_Backup"""
-            start1.StartInfo.Verb = "runas"
-            start1.StartInfo.UseShellExecute = True
-            start1.Start()
+            Dim driverBackup As New Process
+            driverBackup.StartInfo.FileName = "cmd.exe "
+            driverBackup.StartInfo.Arguments = "/c Dism.exe /online /export-driver /destination:""" & Environ("USERPROFILE") & "\desktop" & "\Driver_Backup"""
+            driverBackup.StartInfo.Verb = "runas"
+            driverBackup.StartInfo.UseShellExecute = True
+            driverBackup.Start()
             MessageBox.Show("Your device drivers were backed up to your desktop under the folder Driver-Backup.", "Northwind Tech Desk")
         Catch ex As Exception
             MessageBox.Show("The driver backup could not be started.", "Northwind Tech Desk")
