@@ -149,13 +149,12 @@ Partial Public Class Form1
         Try
             System.Windows.Forms.Clipboard.Clear()
             System.Windows.Forms.Clipboard.SetText("powercfg.exe -restoredefaultschemes")
-            Dim Info121 As New ProcessStartInfo
-            Info121 = New ProcessStartInfo("cmd.exe ")
+            Dim elevatedCmd As New ProcessStartInfo("cmd.exe ")
             ' "runas" with UseShellExecute = True asks for elevation through UAC. If the user
             ' declines, Process.Start throws and the empty catch ignores it.
-            Info121.Verb = "runas"
-            Info121.UseShellExecute = True
-            Process.Start(Info121)
+            elevatedCmd.Verb = "runas"
+            elevatedCmd.UseShellExecute = True
+            Process.Start(elevatedCmd)
         Catch ex As Exception
 
         End Try
@@ -163,12 +162,11 @@ Partial Public Class Form1
 
     Private Sub Button120_Click(sender As Object, e As EventArgs) Handles Button120.Click
         Try
-            Dim Info120 As New ProcessStartInfo
             ' Creates a copy of the power scheme with the given GUID, run through an elevated cmd.
-            Info120 = New ProcessStartInfo("cmd.exe ", "/c powercfg.exe -duplicatescheme e9a42b02-d5df-448d-aa00-03f14749eb61")
-            Info120.Verb = "runas"
-            Info120.UseShellExecute = True
-            Process.Start(Info120)
+            Dim elevatedCmd As New ProcessStartInfo("cmd.exe ", "/c powercfg.exe -duplicatescheme e9a42b02-d5df-448d-aa00-03f14749eb61")
+            elevatedCmd.Verb = "runas"
+            elevatedCmd.UseShellExecute = True
+            Process.Start(elevatedCmd)
         Catch ex As Exception
 
         End Try
@@ -495,13 +493,12 @@ Partial Public Class Form1
 
     Private Sub Button52_Click(sender As Object, e As EventArgs) Handles Button52.Click
         Try
-            Dim Info126 As New ProcessStartInfo
             ' START /MIN runs printui minimised, and the elevated cmd window closes once START
             ' returns.
-            Info126 = New ProcessStartInfo("cmd.exe ", "/c START /MIN printui.exe /s /t2")
-            Info126.Verb = "runas"
-            Info126.UseShellExecute = True
-            Process.Start(Info126)
+            Dim elevatedCmd As New ProcessStartInfo("cmd.exe ", "/c START /MIN printui.exe /s /t2")
+            elevatedCmd.Verb = "runas"
+            elevatedCmd.UseShellExecute = True
+            Process.Start(elevatedCmd)
         Catch ex As Exception
         End Try
     End Sub
@@ -568,13 +565,12 @@ Partial Public Class Form1
 
     Private Sub Button56_Click(sender As Object, e As EventArgs) Handles Button56.Click
         Try
-            Dim Info225 As New ProcessStartInfo
             ' Upgrades every installed winget package without prompting for source or package
             ' agreements.
-            Info225 = New ProcessStartInfo("c:\windows\system32\cmd.exe", "/c winget upgrade --all --accept-source-agreements --accept-package-agreements")
-            Info225.Verb = "runas"
-            Info225.UseShellExecute = True
-            Process.Start(Info225)
+            Dim elevatedCmd As New ProcessStartInfo("c:\windows\system32\cmd.exe", "/c winget upgrade --all --accept-source-agreements --accept-package-agreements")
+            elevatedCmd.Verb = "runas"
+            elevatedCmd.UseShellExecute = True
+            Process.Start(elevatedCmd)
         Catch ex As Exception
         End Try
     End Sub
@@ -585,24 +581,22 @@ Partial Public Class Form1
             ' netplwiz.
             Select Case MsgBox("Set Windows Local User Account (" & Environment.UserName & ") Password to never expire.", MsgBoxStyle.YesNo, "Example Helpdesk")
                 Case vbYes
-                    Dim Info282 As New ProcessStartInfo
                     ' The account name is enclosed between two copies of TextBox5.Text inside the
                     ' wmic where clause.
-                    Info282 = New ProcessStartInfo("cmd.exe ", "/c wmic UserAccount where Name=" & TextBox5.Text & Environment.UserName & TextBox5.Text & " Set PasswordExpires=false")
-                    Info282.Verb = "runas"
-                    Info282.UseShellExecute = True
-                    Process.Start(Info282)
+                    Dim elevatedCmd As New ProcessStartInfo("cmd.exe ", "/c wmic UserAccount where Name=" & TextBox5.Text & Environment.UserName & TextBox5.Text & " Set PasswordExpires=false")
+                    elevatedCmd.Verb = "runas"
+                    elevatedCmd.UseShellExecute = True
+                    Process.Start(elevatedCmd)
                     ' This message appears as soon as the process starts. It does not wait for
                     ' wmic to finish, or check that elevation was granted.
                     MessageBox.Show("Windows Local User Account (" & Environment.UserName & ") Password set to never expire.", "Example Helpdesk")
                 Case Else
                     Select Case MsgBox("Set Windows Local User Account (" & Environment.UserName & ") Password to expire.", MsgBoxStyle.YesNo, "Example Helpdesk")
                         Case vbYes
-                            Dim Info281 As New ProcessStartInfo
-                            Info281 = New ProcessStartInfo("cmd.exe ", "/c wmic UserAccount where Name=" & TextBox5.Text & Environment.UserName & TextBox5.Text & " Set PasswordExpires=true")
-                            Info281.Verb = "runas"
-                            Info281.UseShellExecute = True
-                            Process.Start(Info281)
+                            Dim elevatedCmd As New ProcessStartInfo("cmd.exe ", "/c wmic UserAccount where Name=" & TextBox5.Text & Environment.UserName & TextBox5.Text & " Set PasswordExpires=true")
+                            elevatedCmd.Verb = "runas"
+                            elevatedCmd.UseShellExecute = True
+                            Process.Start(elevatedCmd)
                             MessageBox.Show("Windows Local User Account (" & Environment.UserName & ") Password set to expire.", "Example Helpdesk")
                         Case vbNo
                     End Select
@@ -627,21 +621,19 @@ Partial Public Class Form1
             ' follows a No.
             Select Case MsgBox("Turn off Windows Lock Screen?", MsgBoxStyle.YesNo, "Example Helpdesk")
                 Case vbYes
-                    Dim Info284 As New ProcessStartInfo
-                    Info284 = New ProcessStartInfo("cmd.exe ", "/c reg add HKLM\SOFTWARE\Policies\Microsoft\Windows\Personalization /v NoLockScreen /t REG_DWORD /d 1 /f")
-                    Info284.Verb = "runas"
-                    Info284.UseShellExecute = True
-                    Process.Start(Info284)
+                    Dim elevatedCmd As New ProcessStartInfo("cmd.exe ", "/c reg add HKLM\SOFTWARE\Policies\Microsoft\Windows\Personalization /v NoLockScreen /t REG_DWORD /d 1 /f")
+                    elevatedCmd.Verb = "runas"
+                    elevatedCmd.UseShellExecute = True
+                    Process.Start(elevatedCmd)
                     Exit Sub
                 Case vbNo
             End Select
             Select Case MsgBox("Turn on Windows Lock Screen?", MsgBoxStyle.YesNo, "Example Helpdesk")
                 Case vbYes
-                    Dim Info283 As New ProcessStartInfo
-                    Info283 = New ProcessStartInfo("cmd.exe ", "/c reg add HKLM\SOFTWARE\Policies\Microsoft\Windows\Personalization /v NoLockScreen /t REG_DWORD /d 0 /f")
-                    Info283.Verb = "runas"
-                    Info283.UseShellExecute = True
-                    Process.Start(Info283)
+                    Dim elevatedCmd As New ProcessStartInfo("cmd.exe ", "/c reg add HKLM\SOFTWARE\Policies\Microsoft\Windows\Personalization /v NoLockScreen /t REG_DWORD /d 0 /f")
+                    elevatedCmd.Verb = "runas"
+                    elevatedCmd.UseShellExecute = True
+                    Process.Start(elevatedCmd)
                 Case vbNo
             End Select
         Catch ex As Exception
@@ -654,13 +646,12 @@ Partial Public Class Form1
 
     Private Sub Button60_Click(sender As Object, e As EventArgs) Handles Button60.Click
         Try
-            Dim Info298 As New ProcessStartInfo
             ' WSReset is run through an elevated cmd. The message box is shown only if starting
             ' cmd throws, for example when elevation is declined.
-            Info298 = New ProcessStartInfo("C:\Windows\System32\cmd.exe", "/c WSReset")
-            Info298.Verb = "runas"
-            Info298.UseShellExecute = True
-            Process.Start(Info298)
+            Dim elevatedCmd As New ProcessStartInfo("C:\Windows\System32\cmd.exe", "/c WSReset")
+            elevatedCmd.Verb = "runas"
+            elevatedCmd.UseShellExecute = True
+            Process.Start(elevatedCmd)
         Catch ex As Exception
             MessageBox.Show("Error resetting Microsoft Store", "Example Helpdesk")
         End Try
