@@ -82,8 +82,9 @@ Public Class Form2
 
     ''' <summary>
     ''' The settings change in pairs. "Allow" turns required signing off and insecure guest logons
-    ''' on; any other caption turns both off. The caption changes only when the guest logon
-    ''' status did. The Button13 call at the end re-reads signing.
+    ''' on; any other caption turns both off. The guest logon refresh in Button16 or Button15 sets
+    ''' the caption through Label1_TextChanged, so it changes only when the status did. The
+    ''' Button13 call at the end re-reads signing.
     ''' </summary>
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' InsecureGuestLogons
@@ -93,7 +94,6 @@ Public Class Form2
                 ' this branch. Each call starts its own PowerShell process and waits for it.
                 Button11_Click(Button11, EventArgs.Empty)
                 Button16_Click(Button16, EventArgs.Empty)
-                If Label1.Text = "True" Then Button2.Text = "Don't Allow"
             Catch ex As UnauthorizedAccessException
             Catch ex As Exception
             End Try
@@ -103,7 +103,6 @@ Public Class Form2
                 ' here.
                 Button12_Click(Button12, EventArgs.Empty) '' Set-SmbClientConfiguration -RequireSecuritySignature $false -Confirm:$false
                 Button15_Click(Button15, EventArgs.Empty)
-                If Label1.Text = "False" Then Button2.Text = "Allow"
             Catch ex As UnauthorizedAccessException
             Catch ex As Exception
             End Try
@@ -513,7 +512,7 @@ Public Class Form2
     End Sub
 
     ''' <summary>
-    ''' Label1 shows the trimmed raw output; Button2_Click reads it after "Allow".
+    ''' Label1 shows the trimmed raw output; Label1_TextChanged sets Button2's caption from it.
     ''' </summary>
     Private Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
         Try
