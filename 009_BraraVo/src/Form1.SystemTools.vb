@@ -641,7 +641,11 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button59_Click(sender As Object, e As EventArgs) Handles Button59.Click
-        Process.Start("gpedit.msc")
+        Try
+            Process.Start("gpedit.msc")
+        Catch ex As Exception
+            MessageBox.Show("Local Group Policy Editor is not available For Windows® 10 Home or Windows® 11 Home.", "Example Helpdesk")
+        End Try
     End Sub
 
     Private Sub Button60_Click(sender As Object, e As EventArgs) Handles Button60.Click

@@ -73,6 +73,15 @@ Public Class Form1Tests
         Click(f.Label14)
         Click(f.Button17)
         Click(f.Label3)
+        ' A Home edition has no gpedit.msc: the same message as the Group Policy Editor button.
+        Dim gpedit = Path.Combine(RunDir, "path/gpedit.msc")
+        Dim standIn = Path.Combine(RunDir, "gpedit.msc")
+        File.Move(gpedit, standIn)
+        Try
+            Assert.Equal(1, Click(f.Button59, DialogResult.OK))
+        Finally
+            File.Move(standIn, gpedit)
+        End Try
         Click(f.Button59)
         f.Dispose()
         For Each line In {"ran control.exe /name Microsoft.NetworkAndSharingCenter", "opened ms-settings:appsfeatures",
