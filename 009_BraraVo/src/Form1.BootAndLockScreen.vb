@@ -131,7 +131,7 @@ Partial Public Class Form1
             ' directory or PATH.
             System.Diagnostics.Process.Start("ObbeZa.exe")
         Catch ex As Exception
-            System.Diagnostics.Process.Start("BraraVo.exe")
+            Me.WindowState = FormWindowState.Normal
         End Try
     End Sub
 #End Region
@@ -145,7 +145,7 @@ Partial Public Class Form1
             ' Desk\IXRORIO\Web.
             System.Diagnostics.Process.Start(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & "\Northwind Tech\IXRORIO\Web\SelviNix.exe")
         Catch ex As Exception
-            System.Diagnostics.Process.Start("BraraVo.exe")
+            Me.WindowState = FormWindowState.Normal
         End Try
     End Sub
 #End Region

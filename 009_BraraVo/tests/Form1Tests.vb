@@ -261,11 +261,15 @@ Public Class Form1Tests
     Public Sub BootMenu_StartsObbeZaByName()
         Dim cwd = Path.Combine(RunDir, "cwd")
         Directory.CreateDirectory(cwd)
-        File.Copy(Path.Combine(Folder, "IXRORIO_RAA_2.exe"), Path.Combine(cwd, "ObbeZa.exe"), True)
+        File.Delete(Path.Combine(cwd, "ObbeZa.exe"))
         Dim before = Environment.CurrentDirectory
         Environment.CurrentDirectory = cwd
         Dim f = Open()
         Click(f.Label3)
+        ' Not found from this folder: the window comes back rather than a second copy starting.
+        Click(f.Button65)
+        Assert.Equal(FormWindowState.Normal, f.WindowState)
+        File.Copy(Path.Combine(Folder, "IXRORIO_RAA_2.exe"), Path.Combine(cwd, "ObbeZa.exe"), True)
         Click(f.Button65)
         Environment.CurrentDirectory = before
         f.Dispose()
